@@ -1,0 +1,753 @@
+namespace oaInterPratica {
+    using System.Runtime.InteropServices;
+    using System.Runtime.CompilerServices;
+    
+    
+    [ComImportAttribute()]
+    [GuidAttribute("5FD2C36D-5DE1-11DF-B617-000C29FFA556")]
+    [TypeLibType(((short)(16)))]
+    public interface CInterPratica___v16 {
+        
+        [DispId(1073938432)]
+        oaPratica.CPratica oPratica {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1073938432)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1073938432)]
+            [param: In()]
+            [param: MarshalAs(UnmanagedType.Interface)]
+            set;
+        }
+        
+        /// <param name="CurNotaio">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        /// <param name="CurAssociazione">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809344)]
+        int NuovoRepVeic(
+            [In()] int CurNotaio, 
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue(0)] ref int CurAssociazione);
+        
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809345)]
+        bool ModRepVeic(
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone);
+        
+        /// <param name="CurNotaio">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        /// <param name="CurAssociazione">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809346)]
+        int NuovoRepVidimaz(
+            [In()] int CurNotaio, 
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue(0)] ref int CurAssociazione);
+        
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809347)]
+        bool ModRepVidimaz(
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone);
+        
+        /// <param name="CurNotaio">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oOperatori">
+        /// Input Parameter
+        /// </param>
+        /// <param name="CurAssociazione">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809348)]
+        int NuovaPratica(
+            [In()] int CurNotaio, 
+            [In()] [MarshalAs(UnmanagedType.IDispatch)] object ParentForm, 
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.clsOperatori oOperatori, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue(0)] ref int CurAssociazione);
+        
+        /// <param name="ParentForm">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oOperatori">
+        /// Input Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809349)]
+        int NuovaPraticaDaContatto(
+            [In()] [MarshalAs(UnmanagedType.IDispatch)] object ParentForm, 
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.clsOperatori oOperatori);
+        
+        /// <param name="CurNotaio">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oOperatori">
+        /// Input Parameter
+        /// </param>
+        /// <param name="CurAssociazione">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809350)]
+        int NuovaPraticaInterna(
+            [In()] int CurNotaio, 
+            [In()] [MarshalAs(UnmanagedType.IDispatch)] object ParentForm, 
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.clsOperatori oOperatori, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue(0)] ref int CurAssociazione, 
+            [In()] [Out()] [Optional()] ref bool bDaContatto);
+        
+        /// <param name="CurNotaio">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oOperatori">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="CurAssociazione">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809351)]
+        int ModPratica(
+            [In()] int CurNotaio, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WNOperatori.clsOperatori oOperatori, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue(0)] ref int CurAssociazione);
+        
+        /// <param name="CurNotaio">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oOperatori">
+        /// Input Parameter
+        /// </param>
+        /// <param name="CurAssociazione">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809352)]
+        int NuovoContatto(
+            [In()] int CurNotaio, 
+            [In()] [MarshalAs(UnmanagedType.IDispatch)] object ParentForm, 
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.clsOperatori oOperatori, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue(0)] ref int CurAssociazione);
+
+        /// <param name="CurNotaio">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oOperatori">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="CurAssociazione">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809353)]
+        int ModContatto(
+            [In()] int CurNotaio, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WNOperatori.clsOperatori oOperatori, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue(0)] ref int CurAssociazione);
+        
+        /// <param name="oGestNotai">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809354)]
+        int RepertorioDaPrat(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] int myIDPratica, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone);
+        
+        /// <param name="CurNotaio">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oGestNotai">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        /// <param name="CurAssociazione">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809356)]
+        int NuovoRepertorio(
+            [In()] int CurNotaio, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue(0)] ref int CurAssociazione);
+        
+        /// <param name="myIDPratica">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oGestNotai">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809357)]
+        int ModRepertorio(
+            [In()] int myIDPratica, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone);
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809363)]
+        void Termina();
+        
+        /// <param name="oGestNotai">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809364)]
+        int DuplicaRepertorio(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone);
+        
+        /// <param name="bInser">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="CurNotaio">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        /// <param name="CurAssociazione">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809365)]
+        bool InsModPrestazioneFuoriRep(
+            [In()] [Out()] ref bool bInser, 
+            [In()] int CurNotaio, 
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue(0)] ref int CurAssociazione);
+        
+        /// <param name="oGestNotai">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="myFaiCalcoloOnorario">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809366)]
+        int RepertorioDaPratEsec(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Out()] ref bool myFaiCalcoloOnorario, 
+            [In()] [Optional()] int myIDPratica, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone);
+        
+        /// <param name="CurNotaio">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        /// <param name="CurAssociazione">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809368)]
+        int NuovaPratCIS(
+            [In()] int CurNotaio, 
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue(0)] ref int CurAssociazione);
+        
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809369)]
+        bool ModPratCIS(
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone);
+        
+        /// <param name="bInser">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="CurNotaio">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        /// <param name="CurAssociazione">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809375)]
+        bool InsModPraticaCIS(
+            [In()] [Out()] ref bool bInser, 
+            [In()] int CurNotaio, 
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue(0)] ref int CurAssociazione);
+        
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809377)]
+        bool ModPratCIS2(
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone, 
+            [In()] [Out()] [Optional()] [MarshalAs(UnmanagedType.BStr)] ref string Titolo);
+        
+        /// <param name="bInser">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="CurNotaio">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        /// <param name="CurAssociazione">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809383)]
+        bool InsModPraticaCIS2(
+            [In()] [Out()] ref bool bInser, 
+            [In()] int CurNotaio, 
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue(0)] ref int CurAssociazione, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue("")] [MarshalAs(UnmanagedType.BStr)] ref string Titolo);
+        
+        /// <param name="oPersone">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809390)]
+        void StampaProspettoCis(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WNPersone.clsPersone oPersone);
+        
+        /// <param name="oGestNotai">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809391)]
+        int RepertorioDaPratAutentica(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] int myIDPratica, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone);
+        
+        /// <param name="oGestNotai">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="oPratica">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809394)]
+        int RepertorioPerAutenica(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref oaPratica.CPratica oPratica, 
+            [In()] [Optional()] int myIDPratica, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone);
+        
+        /// <param name="CurNotaio">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        /// <param name="CurAssociazione">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809403)]
+        bool ImportaPratica(
+            [In()] int CurNotaio, 
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue(0)] ref int CurAssociazione);
+        
+        /// <param name="myPrat">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="myHwnd">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="myGestNotai">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="myPersone">
+        /// Input Parameter
+        /// </param>
+        /// <param name="outChangeDataStipula">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="outReperoriato">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="outCambioDir">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="outOldDir">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="outNewDir">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809406)]
+        int pre_ModRep_RepDaPrat(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref oaPratica.CPratica myPrat, 
+            [In()] [Out()] ref int myHwnd, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WNOperatori.CGestNotai myGestNotai, 
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone myPersone, 
+            [In()] [Out()] ref bool outChangeDataStipula, 
+            [In()] [Out()] [Optional()] ref bool outReperoriato, 
+            [In()] [Out()] [Optional()] ref bool outCambioDir, 
+            [In()] [Out()] [Optional()] [MarshalAs(UnmanagedType.BStr)] ref string outOldDir, 
+            [In()] [Out()] [Optional()] [MarshalAs(UnmanagedType.BStr)] ref string outNewDir);
+        
+        /// <param name="myPratica">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="myOperatori">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809411)]
+        int InsModVisDocumenti(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref oaPratica.CPratica myPratica, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WNOperatori.clsOperatori myOperatori);
+        
+        /// <param name="myODB">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="myID">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809424)]
+        bool Elimina2(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref OAado.clsDB myODB, 
+            [In()] [Out()] ref int myID);
+        
+        /// <param name="bCambiatoResponsabile">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809438)]
+        bool InviaEmail(
+            [In()] [Out()] ref bool bCambiatoResponsabile);
+        
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        /// <param name="Titolo">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809443)]
+        bool ModPratCIS3(
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone, 
+            [In()] [Out()] [Optional()] [MarshalAs(UnmanagedType.BStr)] ref string Titolo);
+        
+        /// <param name="bInser">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="CurNotaio">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        /// <param name="CurAssociazione">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="Titolo">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809450)]
+        bool InsModPraticaCIS3(
+            [In()] [Out()] ref bool bInser, 
+            [In()] int CurNotaio, 
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue(0)] ref int CurAssociazione, 
+            [In()] [Out()] [Optional()] [DefaultParameterValue("")] [MarshalAs(UnmanagedType.BStr)] ref string Titolo);
+        
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809470)]
+        void RefreshDocCis();
+        
+        /// <param name="oPraramImpVisura">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809490)]
+        bool AttivaImportVisure(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref CParamImpVisura oPraramImpVisura);
+        
+        /// <param name="myIDPratica">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809506)]
+        bool ModNotaioAssoc(
+            [In()] [Out()] ref int myIDPratica, 
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai);
+        
+        [DispId(1073938609)]
+        OADichSuccessione.CAllegatiAG oAllegatiAG {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1073938609)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1073938609)]
+            [param: In()]
+            [param: MarshalAs(UnmanagedType.Interface)]
+            set;
+        }
+        
+        /// <param name="oPraramImpVisura">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809529)]
+        bool AttivaImportPlanimetrie(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref CParamImpVisura oPraramImpVisura);
+        
+        /// <param name="oGestNotai">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809545)]
+        int DuplicaPratica(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WNOperatori.CGestNotai oGestNotai);
+        
+        /// <param name="myParamFirmatari">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809569)]
+        bool CompilaFirmatari(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref CParamFirmatari myParamFirmatari);
+        
+        /// <param name="sPathFileXML">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="sNomeFileXML">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="sCodiceInvio">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="sNomeFilePDF">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809592)]
+        bool AvviaOnLineVisPlanimetriche(
+            [In()] [Out()] [MarshalAs(UnmanagedType.BStr)] ref string sPathFileXML, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.BStr)] ref string sNomeFileXML, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.BStr)] ref string sCodiceInvio, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.BStr)] ref string sNomeFilePDF);
+        
+        /// <param name="IDNotaio">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809615)]
+        bool AvviaSiar(
+            [In()] [Out()] ref int IDNotaio);
+        
+        /// <param name="oDB">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="Pratica">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809638)]
+        bool EliminaOperazioniContatto(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref OAado.clsDB oDB, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref OADaImplementare.IPratica Pratica);
+        
+        [DispId(1073938742)]
+        OAado.clsDB oDB {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1073938742)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1073938742)]
+            [param: In()]
+            [param: MarshalAs(UnmanagedType.Interface)]
+            set;
+        }
+        
+        /// <param name="IDSelezionati">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="IdContesto">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="oRSloc">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809639)]
+        void InsVeloceCampiAggiuntiviMultipli(
+            [In()] [Out()] [MarshalAs(UnmanagedType.BStr)] ref string IDSelezionati, 
+            [In()] [Out()] ref OASchede.schContesti IdContesto, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref OAado.clsDBrs oRSloc);
+        
+        /// <param name="oDB">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="oGestNotai">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="nIDPratica">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809662)]
+        bool SetSituazioneContabile(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref OAado.clsDB oDB, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref VBA.Collection nIDPratica);
+        
+        [DispId(1073938766)]
+        OADichSuccessione.CDichiarazione oDichSucces {
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1073938766)]
+            [return: MarshalAs(UnmanagedType.Interface)]
+            get;
+            [MethodImpl(MethodImplOptions.InternalCall)]
+            [DispId(1073938766)]
+            [param: In()]
+            [param: MarshalAs(UnmanagedType.Interface)]
+            set;
+        }
+        
+        /// <param name="oPratica">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="oDichiarazione">
+        /// Input/Output Parameter
+        /// </param>
+        /// <param name="idOggBene">
+        /// Input/Output Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809663)]
+        void AggiornaDevoluzioniOggetto(
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref oaPratica.CPratica oPratica, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref OADichSuccessione.CDichiarazione oDichiarazione, 
+            [In()] [Out()] ref int idOggBene);
+        
+        /// <param name="oGestNotai">
+        /// Input Parameter
+        /// </param>
+        /// <param name="oPersone">
+        /// Input Parameter
+        /// </param>
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809671)]
+        bool StampaPDFDichiarazione(
+            [In()] [MarshalAs(UnmanagedType.Interface)] WNOperatori.CGestNotai oGestNotai, 
+            [In()] [Optional()] [MarshalAs(UnmanagedType.Interface)] WNPersone.clsPersone oPersone, 
+            [In()] [Out()] [Optional()] [MarshalAs(UnmanagedType.BStr)] ref string Titolo);
+
+        [MethodImpl(MethodImplOptions.InternalCall)]
+        [DispId(1610809689)]
+        bool AttivaImportIspezioni(
+            [In()] [Out()] ref int IDPersona, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.Interface)] ref WKSNIspezioneIpotecaria.IspezioneIpotecaria IspezioneIpo, 
+            [In()] [Out()] [MarshalAs(UnmanagedType.BStr)] ref string PathTemporanea);
+    }
+}

@@ -1,0 +1,5 @@
+Option Compare Text
+
+Public Class Form1
+
+End Class
