@@ -11,7 +11,7 @@
 using System;
 using Microsoft.Win32;
 
-namespace GartaLix
+namespace WKSystem.WKServicesLibrary
 {
 	public sealed class WKRegistry
 	{
