@@ -37,8 +37,49 @@ for schema in "$RADICE"/0*/db/*.sql; do
     mariadb "$db" < "$schema"
 done
 
+# The Notaro98 folders (PathMain, PathPratiche) and, in {PathMain}/EXE, the stand-in of the older
+# CreaHeader.exe that 001 launches.
+mkdir -p /opt/suite-notaro/Notaro98/EXE /opt/suite-notaro/Notaro98/Pratiche
+mcs -out:/opt/suite-notaro/Notaro98/EXE/CreaHeader.exe "$RADICE/stubs/CreaHeader/CreaHeader.cs"
+# The controllo di gestione's folders (004): the cubes and their backup, the cube scripts, the pivot layouts.
+mkdir -p /opt/suite-notaro/Notaro98/CDG/Cubi /opt/suite-notaro/Notaro98/CDG/Script \
+         "/opt/suite-notaro/Notaro98/Suite Notaro/CDG/Cubi" "/opt/suite-notaro/Notaro98/Suite Notaro/CDG/Script" \
+         "/opt/suite-notaro/Notaro98/Suite Notaro/CDG/Xml"
+
+# 006: the install data of the electronic invoices (FatturaPA schemas, ministerial tables) in Notaro98's
+# PathDati, and the accounting's data folder (Contab98 PathDati) that holds the invoices' XML files.
+mkdir -p /opt/suite-notaro/Notaro98/Dati /opt/suite-notaro/Contab98/Dati
+cp "$RADICE"/006_SuiteNotaro/dati/* /opt/suite-notaro/Notaro98/Dati/
+
+# The search's local install folder (LocPathMain, 003/005): the index in Dati/Indice, and in Dati/Temp the
+# scripts of the triggers that queue gdoDocumentHeader's changes into FileToIndex.
+mkdir -p /opt/suite-notaro/LocNotaro98/Dati/Temp /opt/suite-notaro/LocNotaro98/Dati/Indice
+cp "$RADICE"/003_LuceneUI/Dati/Temp/*_gdoDocumentHeader.txt /opt/suite-notaro/LocNotaro98/Dati/Temp/
+
+# 007: the page backgrounds of the dichiarazione di successione (install data, PathMain\modelli): blank
+# placeholders named after their file, one per form page and language. GDI+ opens files by itself,
+# without Mono's MONO_IOMAP, so each is linked too under the name its Windows path gives on Linux.
+MODELLI=/opt/suite-notaro/Notaro98/modelli/DichiarazioneSuccessione
+for lingua in "" deu slo; do
+    cartella="$MODELLI${lingua:+/$lingua}"
+    mkdir -p "$cartella"
+    for n in $(seq -f %04g 1 19); do
+        nome="ModSucc_${lingua:+${lingua}_}Pag$n.jpg"
+        [ -e "$cartella/$nome" ] || convert -size 827x1169 xc:white -fill '#999999' -pointsize 14 \
+            -annotate +20+1160 "$nome (segnaposto)" "$cartella/$nome" 2>/dev/null \
+            || convert -size 827x1169 xc:white "$cartella/$nome"
+        ln -sf "$cartella/$nome" "/opt/suite-notaro/Notaro98\\modelli\\DichiarazioneSuccessione${lingua:+\\$lingua}\\$nome"
+    done
+done
+
 # The registry settings, written through Mono's own registry.
 csharp -e '
+Microsoft.Win32.Registry.SetValue(@"HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\Notaro98", "LocPathMain", "/opt/suite-notaro/LocNotaro98");
+Microsoft.Win32.Registry.SetValue(@"HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\Notaro98", "IDStudio", "5d2f6c1e-8a43-4b7e-9c1a-2f0e7b3d4a60");
+Microsoft.Win32.Registry.SetValue(@"HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\Notaro98", "PathMain", "/opt/suite-notaro/Notaro98");
+Microsoft.Win32.Registry.SetValue(@"HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\Notaro98", "PathPratiche", "/opt/suite-notaro/Notaro98/Pratiche");
+Microsoft.Win32.Registry.SetValue(@"HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\Notaro98", "PathDati", "/opt/suite-notaro/Notaro98/Dati");
+Microsoft.Win32.Registry.SetValue(@"HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\Contab98", "PathDati", "/opt/suite-notaro/Contab98/Dati");
 foreach (var k in new[] { "Notaro98", "Protesti", "DocsPaWeb" }) {
     string p = @"HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\" + k + @"\SQL";
     Microsoft.Win32.Registry.SetValue(p, "SERVER", "127.0.0.1");

@@ -147,5 +147,10 @@ namespace oaInterPratica
 
         [DispId(1610809689)]
         public extern virtual bool AttivaImportIspezioni([In][Out] ref int IDPersona, [In][Out][MarshalAs(UnmanagedType.Interface)] ref WKSNIspezioneIpotecaria.IspezioneIpotecaria IspezioneIpo, [In][Out][MarshalAs(UnmanagedType.BStr)] ref string PathTemporanea);
+
+        public extern virtual event __CInterPratica_PraticaInseritaEventHandler PraticaInserita;
+        public extern virtual event __CInterPratica_AdempimentoPRAEventHandler AdempimentoPRA;
+        public extern virtual event __CInterPratica_MessaggioEventHandler Messaggio;
+        public extern virtual event __CInterPratica_snSendMessageEventHandler snSendMessage;
     }
 }

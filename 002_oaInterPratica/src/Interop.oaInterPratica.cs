@@ -276,7 +276,7 @@ namespace oaInterPratica {
 
         public void Dispose()
         {
-            Finalize();
+            Cleanup();
             GC.SuppressFinalize(this);
         }
     }
@@ -554,7 +554,7 @@ namespace oaInterPratica {
 
         public void Dispose()
         {
-            Finalize();
+            Cleanup();
             GC.SuppressFinalize(this);
         }
     }

@@ -199,6 +199,11 @@ namespace oaInterPratica
 		[global::System.Runtime.CompilerServices.SpecialName]
 		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
 		public virtual extern bool get_NroOrdineInOggetto();
+
+		public virtual extern event __CVisGestLV_SpostaSuEventHandler SpostaSu;
+		public virtual extern event __CVisGestLV_SpostaGiuEventHandler SpostaGiu;
+		public virtual extern event __CVisGestLV_CanSpostaSuEventHandler CanSpostaSu;
+		public virtual extern event __CVisGestLV_CanSpostaGiuEventHandler CanSpostaGiu;
 	}
 }
 namespace oaInterPratica

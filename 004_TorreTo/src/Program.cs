@@ -61,7 +61,6 @@ namespace TorreTo
                   "Program",
                   " INIZIO elaborazione /pricing ");
 
-                Application.Exit();
                 Application.EnableVisualStyles();
                 Application.SetCompatibleTextRenderingDefault(false);
 

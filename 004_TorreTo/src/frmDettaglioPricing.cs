@@ -106,7 +106,7 @@ namespace TorreTo
                     DataTable tableFilter = new DataTable("pricing");
                     tableFilter.Columns.Add("ValoreInizialeScaglione", typeof(System.String));
                     tableFilter.Columns.Add("ValoreFinaleScaglione", typeof(System.String));
-                    System.Data.OleDb.OleDbDataAdapter adapterFilter = new System.Data.OleDb.OleDbDataAdapter(sqlString, connection.OleDbConnection);
+                    SqlServerStandIn.OleDbDataAdapter adapterFilter = new SqlServerStandIn.OleDbDataAdapter(sqlString, connection.OleDbConnection);
                     adapterFilter.Fill(tableFilter);
 
                     foreach (DataRow row in tableFilter.Rows)

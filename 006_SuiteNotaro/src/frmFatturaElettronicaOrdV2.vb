@@ -35,8 +35,6 @@ Partial Public Class frmFatturaElettronica
    Private ImportoDaIncassare As Double
    Private ImportoIncassato As Double
 
-   Private Const EmailNamirial As String = "fattura@2csolution.it"
-   Private Const TelefonoNamirial As String = "0499426171"
    Public FormatoTrasmissione As Long
    Public ListaVociDaElaborare As New List(Of CVociFE)
    Private FECodTipoParcella As String

@@ -1001,7 +1001,7 @@ namespace GartaLix {
 							}
 
 							if (SezioneI.SeparazioneSpecified) {
-								if (SezioneI.Separazione.ItemElementName == Dichiarazione_SUC_TypeQuadroEHPrimoModuloSezioneI_DichSostSeparazioneItemChoiceType.FlagCessazioneEffettiCivili) {
+								if (SezioneI.Separazione.ItemElementName == ItemChoiceType1.FlagSeparazione) {
 									this.txtEH9_Flag1.Text = Utils.CheckBoolean((SByte)SezioneI.Separazione.Item);
 								} else {
 									this.txtEH9_Flag2.Text = Utils.CheckBoolean((SByte)SezioneI.Separazione.Item);

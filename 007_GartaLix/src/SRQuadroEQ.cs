@@ -102,7 +102,7 @@ namespace GartaLix
 					if (qGenericoNavi.CodiceDiritto_PSpecified)
 						txtCodDiritto.Text=((XmlEnumAttribute)typeof(CodiciDirittoNonImmobili).GetMember(qGenericoNavi.CodiceDiritto_P.ToString())[0].GetCustomAttributes(typeof(XmlEnumAttribute),false)[0]).Name;
 					txtImpostaEstero.Text=qGenericoNavi.BeniEsteri.ImpostaVersataEstero;
-					if (qGenericoNavi.Tipo.Dimensione.ItemElementName==ItemChoiceType.Lunghezza)
+					if (qGenericoNavi.Tipo.Dimensione.ItemElementName==ItemChoiceType4.Lunghezza)
 					{
 						if (qGenericoNavi.Tipo.Dimensione.Item!=null)
 							txtLunghezza.Text=qGenericoNavi.Tipo.Dimensione.Item.ToString();

@@ -1,6 +1,7 @@
 using System;
 using System.Text;
 using DevExpress.XtraReports.UI;
+using DevExpress.XtraPrinting;
 using System.Drawing;
 using System.Windows.Forms;
 using System.Xml;

@@ -55,9 +55,12 @@ namespace SqlServerStandIn
                 database = System.IO.Path.GetFileNameWithoutExtension(server.Replace('\\', '/'));
                 server = "";
             }
+            // tcp:server,port: the protocol falls away, and SQL Server's own port 1433 is MariaDB's default.
+            if (server.StartsWith("tcp:", StringComparison.OrdinalIgnoreCase)) server = server.Substring(4);
             int virgola = server.IndexOf(',');
             string porta = "";
-            if (virgola > 0) { porta = server.Substring(virgola + 1); server = server.Substring(0, virgola); }
+            if (virgola > 0) { porta = server.Substring(virgola + 1).Trim(); server = server.Substring(0, virgola); }
+            if (porta == "1433") porta = "";
             int barra = server.IndexOf('\\');
             if (barra > 0) server = server.Substring(0, barra);
             if (server == "" || server == "." || server.Equals("(local)", StringComparison.OrdinalIgnoreCase)) server = "127.0.0.1";
@@ -206,7 +209,7 @@ namespace SqlServerStandIn
         {
             if (_connessione == null || _connessione.Interna == null)
                 throw new InvalidOperationException("La connessione non è aperta.");
-            string sql = TraduttoreSql.Traduci(CommandText, _connessione);
+            string sql = TraduttoreSql.ColonneInsert(TraduttoreSql.Traduci(CommandText, _connessione), _connessione.Interna);
             if (sql.Trim() == "") return null;
             var cmd = new MySqlCommand(sql, _connessione.Interna);
             cmd.CommandTimeout = CommandTimeout;

@@ -3,7 +3,7 @@
  * by column name, and with a single column it casts that value directly.
  */
 using System;
-using System.Data.SqlClient;
+using SqlServerStandIn;
 using System.Reflection;
 
 namespace CreaHeader_Light.Extensions

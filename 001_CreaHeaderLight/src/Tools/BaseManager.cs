@@ -1,6 +1,6 @@
 using CreaHeader_Light.Extensions;
 using System.Collections.Generic;
-using System.Data.SqlClient;
+using SqlServerStandIn;
 using System.IO;
 using System.Linq;
 using System.Xml.Serialization;

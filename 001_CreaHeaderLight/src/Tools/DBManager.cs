@@ -2,7 +2,7 @@ using CreaHeader_Light.Extensions;
 using CreaHeader_Light.Models;
 using System;
 using System.Collections.Generic;
-using System.Data.SqlClient;
+using SqlServerStandIn;
 using System.Globalization;
 using System.IO;
 using System.Linq;

@@ -356,7 +356,7 @@ namespace CreaHeader_Light.ViewModels
                 /*** Check chi non sono stati flaggati durante la ricerca su FileSystem        
                  * IGNORO *.bu 
                  * */
-                foreach (var docFlagged in docsDbList.Where(docExt => docExt.FLAG == 0))
+                foreach (var docFlagged in docsDbList.Where(docExt => docExt.FLAG == 0 && !token.IsCancellationRequested))
                 {
                     try
                     {
@@ -552,7 +552,7 @@ namespace CreaHeader_Light.ViewModels
             }
             else
             {
-                if (DateTime.Compare(fi.LastWriteTime, doc.doc_LastChangeDate) > 0)
+                if (DateTime.Compare(fi.LastWriteTime.AddTicks(-(fi.LastWriteTime.Ticks % TimeSpan.TicksPerSecond)), doc.doc_LastChangeDate) > 0) // the stored date keeps whole seconds
                 {
                     status = StatusFile.ToUpdate;
                 }

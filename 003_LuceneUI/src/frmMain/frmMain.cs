@@ -66,7 +66,7 @@ namespace LuceneUI.frmMain
 
                 strquery = "DROP TRIGGER TestUpd";
 
-                System.Data.OleDb.OleDbCommand cmd = new System.Data.OleDb.OleDbCommand(strquery, cnn.OleDbConnection);
+                SqlServerStandIn.OleDbCommand cmd = new SqlServerStandIn.OleDbCommand(strquery, cnn.OleDbConnection);
 
                 try
                 {
@@ -82,7 +82,7 @@ namespace LuceneUI.frmMain
                 cmd = null;
                 strquery = "DROP TRIGGER TestIns";
 
-                cmd = new System.Data.OleDb.OleDbCommand(strquery, cnn.OleDbConnection);
+                cmd = new SqlServerStandIn.OleDbCommand(strquery, cnn.OleDbConnection);
 
                 try
                 {
@@ -99,7 +99,7 @@ namespace LuceneUI.frmMain
 
                 strquery = "DROP TRIGGER TestDel";
 
-                cmd = new System.Data.OleDb.OleDbCommand(strquery, cnn.OleDbConnection);
+                cmd = new SqlServerStandIn.OleDbCommand(strquery, cnn.OleDbConnection);
 
                 try
                 {
@@ -374,7 +374,7 @@ namespace LuceneUI.frmMain
         {
             bool bResult = true;
 
-            string strConfig = Application.StartupPath + "\\" + "BusinessPortalConfig.Xml";
+            string strConfig = Application.StartupPath + "\\" + "BusinessPortalConfig.xml";
             if (File.Exists(strConfig))
             {
                 XmlDocument xmlDoc;
@@ -528,7 +528,7 @@ namespace LuceneUI.frmMain
                     objReader = null;
                     strquery = strquery.Replace("<LocPathMain>", LocPathMain);
 
-                    System.Data.OleDb.OleDbCommand cmd = new System.Data.OleDb.OleDbCommand(strquery, cnn.OleDbConnection);
+                    SqlServerStandIn.OleDbCommand cmd = new SqlServerStandIn.OleDbCommand(strquery, cnn.OleDbConnection);
 
                     try
                     {
@@ -550,7 +550,7 @@ namespace LuceneUI.frmMain
                     objReader = null;
                     strquery = strquery.Replace("<LocPathMain>", LocPathMain);
 
-                    System.Data.OleDb.OleDbCommand cmd = new System.Data.OleDb.OleDbCommand(strquery, cnn.OleDbConnection);
+                    SqlServerStandIn.OleDbCommand cmd = new SqlServerStandIn.OleDbCommand(strquery, cnn.OleDbConnection);
 
                     try
                     {
@@ -571,7 +571,7 @@ namespace LuceneUI.frmMain
                     objReader = null;
                     strquery = strquery.Replace("<LocPathMain>", LocPathMain);
 
-                    System.Data.OleDb.OleDbCommand cmd = new System.Data.OleDb.OleDbCommand(strquery, cnn.OleDbConnection);
+                    SqlServerStandIn.OleDbCommand cmd = new SqlServerStandIn.OleDbCommand(strquery, cnn.OleDbConnection);
 
                     try
                     {
@@ -602,7 +602,7 @@ namespace LuceneUI.frmMain
                      "RECONFIGURE ";
 
                     
-                    System.Data.OleDb.OleDbCommand cmd2 = new System.Data.OleDb.OleDbCommand(strquery, cnn.OleDbConnection);
+                    SqlServerStandIn.OleDbCommand cmd2 = new SqlServerStandIn.OleDbCommand(strquery, cnn.OleDbConnection);
 
                     try
                     {

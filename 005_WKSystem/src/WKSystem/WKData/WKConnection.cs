@@ -10,7 +10,7 @@ namespace WKSystem.WKData
     /// and password from that product's registry key; ctor() leaves them to the caller. The open
     /// connection is the SQL Server stand-in's, under the name the callers use (OleDbConnection).
     /// </summary>
-    public class WKConnection : IDisposable
+    public class WKConnection : WKBaseClass
     {
         private const string RadiceRegistro = "HKEY_LOCAL_MACHINE\\SOFTWARE\\PelsaFen\\";
         private string _connectionString = "";
@@ -129,6 +129,6 @@ namespace WKSystem.WKData
             if (_connessione != null) { _connessione.Dispose(); _connessione = null; }
         }
 
-        public void Dispose() { Close(); }
+        public override void Dispose() { Close(); }
     }
 }

@@ -1,7 +1,6 @@
 using System;
 using System.Collections.Generic;
-using System.Data.SqlClient;
-using System.Data.OleDb;
+using SqlServerStandIn;
 using System.Xml;
 using System.Windows.Forms;
 using System.Data;

@@ -9,37 +9,41 @@ using System.IO;
 
 using Lucene.Net.Analysis;
 using Lucene.Net.Analysis.Standard;
+using Lucene.Net.Analysis.Core;
+using Lucene.Net.Analysis.Util;
 using Lucene.Net.Util;
 
 namespace WKSystem.WKSearch
 {
-    public class WKAnalizer : StandardAnalyzer
+    public class WKAnalizer : Analyzer
     {
-        public WKAnalizer(Lucene.Net.Util.Version version)
-            : base(version)
+        public WKAnalizer(Lucene.Net.Util.LuceneVersion version)
+            : base()
         {
 
         }
         /// <summary>
-        /// The tokenizer is fixed to LUCENE_30 whatever version the constructor received; that
-        /// version only reaches the base class. Splitting "l'atto" at the apostrophe leaves "l" and
-        /// "atto", and the stop filter then drops "l".
+        /// The tokenizer is fixed to LUCENE_30 whatever version the constructor received. Splitting
+        /// "l'atto" at the apostrophe leaves "l" and "atto", and the stop filter then drops "l".
         /// </summary>
-        public override TokenStream TokenStream(System.String fieldName, TextReader reader)
+        protected override TextReader InitReader(System.String fieldName, TextReader reader)
         {
             // Output filter: sostituisce gli apostrofi e i punti con un carattere vuoto
-            OAFilterReader oaFilterReader = new OAFilterReader(reader);
+            return new OAFilterReader(reader);
+        }
 
+        protected override TokenStreamComponents CreateComponents(System.String fieldName, TextReader reader)
+        {
             // Inizializziamo il tokenizer
-            TokenStream tokenizer = new StandardTokenizer(Lucene.Net.Util.Version.LUCENE_30, oaFilterReader);
+            Tokenizer source = new StandardTokenizer(Lucene.Net.Util.LuceneVersion.LUCENE_30, reader);
             // Rimuove l'apostrofo e il punto presenti nelle etichette
-            tokenizer = new StandardFilter(tokenizer);
+            TokenStream tokenizer = new StandardFilter(Lucene.Net.Util.LuceneVersion.LUCENE_30, source);
             // Converte tutte le lettere in minuscolo
-            tokenizer = new LowerCaseFilter(tokenizer); 
+            tokenizer = new LowerCaseFilter(Lucene.Net.Util.LuceneVersion.LUCENE_30, tokenizer);
             // Rimuove le stopwords
-            tokenizer = new StopFilter(true, tokenizer, StopFilter.MakeStopSet(ItalianStopWords.getStopWords()));
+            tokenizer = new StopFilter(Lucene.Net.Util.LuceneVersion.LUCENE_30, tokenizer, StopFilter.MakeStopSet(Lucene.Net.Util.LuceneVersion.LUCENE_30, ItalianStopWords.getStopWords()));
 
-            return tokenizer;
+            return new TokenStreamComponents(source, tokenizer);
         }
     }
 

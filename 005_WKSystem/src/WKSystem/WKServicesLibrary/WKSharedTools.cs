@@ -4,8 +4,18 @@ using System.Reflection;
 
 namespace WKSystem.WKServicesLibrary
 {
+    public enum RegistryArea { LocalMachine, CurrentUser }
+
     public static class WKSharedTools
     {
+        /// <summary>The value valueName of key, a full "HKEY_...\..." path or one under area; "" when missing.</summary>
+        public static string RegistryKeyRead(RegistryArea area, string key, string valueName)
+        {
+            if (!key.StartsWith("HKEY_", StringComparison.OrdinalIgnoreCase))
+                key = (area == RegistryArea.LocalMachine ? "HKEY_LOCAL_MACHINE\\" : "HKEY_CURRENT_USER\\") + key;
+            return WKRegistry.GetKeyValue(key, valueName);
+        }
+
         /// <summary>
         /// Builds the object that "Assembly;Namespace.Type" names, with its parameterless constructor.
         /// The assembly is looked for beside the application, then by name; null when it can't be had.

@@ -2,7 +2,7 @@ using System;
 using System.Collections.Generic;
 using System.Windows.Forms;
 using System.Data;
-using System.Data.OleDb;
+using SqlServerStandIn;
 using Lucene.Net.Index;
 using Lucene.Net.Search;
 using Lucene.Net.QueryParsers;
@@ -214,8 +214,8 @@ namespace WKSystem.WKSearch.Index
                 IndexWriter writer = null;
                 try
                 {
-                    WKAnalizer analizer = new WKAnalizer(Lucene.Net.Util.Version.LUCENE_30);
-                    writer = new IndexWriter(directory, analizer, false, IndexWriter.MaxFieldLength.UNLIMITED);
+                    WKAnalizer analizer = new WKAnalizer(Lucene.Net.Util.LuceneVersion.LUCENE_30);
+                    writer = new IndexWriter(directory, new IndexWriterConfig(Lucene.Net.Util.LuceneVersion.LUCENE_48, analizer) { OpenMode = OpenMode.APPEND });
                     System.IO.FileInfo file = new System.IO.FileInfo(newDocument);
                     writer.AddDocument(WKSystem.WKSearch.MakeFileDoc.FileDocument.Document(file, doc_InstanceGuid, typeDoc, oasReGuid, IdStudio, path, iddoc, Descrizione, false, InfoIndice), analizer);
                     bOk = true;
@@ -276,8 +276,8 @@ namespace WKSystem.WKSearch.Index
                 IndexWriter writer = null;
                 try
                 {
-                    WKAnalizer analizer = new WKAnalizer(Lucene.Net.Util.Version.LUCENE_30);
-                    writer = new IndexWriter(directory, analizer, false, IndexWriter.MaxFieldLength.UNLIMITED);
+                    WKAnalizer analizer = new WKAnalizer(Lucene.Net.Util.LuceneVersion.LUCENE_30);
+                    writer = new IndexWriter(directory, new IndexWriterConfig(Lucene.Net.Util.LuceneVersion.LUCENE_48, analizer) { OpenMode = OpenMode.APPEND });
                     Lucene.Net.Index.Term delTerm = new Lucene.Net.Index.Term("GuidDoc", removedDocument);
                     writer.DeleteDocuments(delTerm);
                     bOk = true;
@@ -348,8 +348,8 @@ namespace WKSystem.WKSearch.Index
                 try
                 {
 
-                    WKAnalizer analizer = new WKAnalizer(Lucene.Net.Util.Version.LUCENE_30);
-                    writer = new IndexWriter(directory, analizer, false, IndexWriter.MaxFieldLength.UNLIMITED);
+                    WKAnalizer analizer = new WKAnalizer(Lucene.Net.Util.LuceneVersion.LUCENE_30);
+                    writer = new IndexWriter(directory, new IndexWriterConfig(Lucene.Net.Util.LuceneVersion.LUCENE_48, analizer) { OpenMode = OpenMode.APPEND });
                     Lucene.Net.Index.Term delTerm = new Lucene.Net.Index.Term("GuidDoc", doc_InstanceGuid.ToString());
                     writer.DeleteDocuments(delTerm);
                     System.IO.FileInfo file = new System.IO.FileInfo(newname);
@@ -487,7 +487,7 @@ namespace WKSystem.WKSearch.Index
             if (!Config.m_Saas)
             {
                 WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Crea Indice", "Installazione Client Server", true);
-                writer = new IndexWriter(directory, new WKAnalizer(Lucene.Net.Util.Version.LUCENE_30), true, IndexWriter.MaxFieldLength.UNLIMITED);
+                writer = new IndexWriter(directory, new IndexWriterConfig(Lucene.Net.Util.LuceneVersion.LUCENE_48, new WKAnalizer(Lucene.Net.Util.LuceneVersion.LUCENE_30)) { OpenMode = OpenMode.CREATE });
                 WKConnection oCnn = new WKConnection(eWKProduct.base_);
                
                 oCnn.Connect();
@@ -560,7 +560,7 @@ namespace WKSystem.WKSearch.Index
 
 
                 this.OnPercentCompleteChangedEvent(this, args, 100, mlngNumDocsIndexed, "Finishing up...");
-                writer.Optimize();
+                writer.ForceMerge(1);
                 writer.Dispose();
                 writer = null;
                 DateTime dtmEnd = DateTime.Now;
@@ -586,7 +586,7 @@ namespace WKSystem.WKSearch.Index
             if (!Config.m_Saas)
             {
                 WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Crea Indice", "Installazione Client Server", true);
-                writer = new IndexWriter(directory, new WKAnalizer(Lucene.Net.Util.Version.LUCENE_30), true, IndexWriter.MaxFieldLength.UNLIMITED);
+                writer = new IndexWriter(directory, new IndexWriterConfig(Lucene.Net.Util.LuceneVersion.LUCENE_48, new WKAnalizer(Lucene.Net.Util.LuceneVersion.LUCENE_30)) { OpenMode = OpenMode.CREATE });
                 WKConnection oCnn = new WKConnection(eWKProduct.base_);
                 
                 oCnn.Connect();
@@ -656,7 +656,7 @@ namespace WKSystem.WKSearch.Index
                 }
                 finally
                 {
-                    writer.Optimize();
+                    writer.ForceMerge(1);
                     writer.Dispose();
                     writer = null;
                 }
@@ -710,7 +710,7 @@ namespace WKSystem.WKSearch.Index
 
 
             WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Crea Indice", "Installazione Client Server", true);
-            writer = new IndexWriter(directory, new WKAnalizer(Lucene.Net.Util.Version.LUCENE_30), true, IndexWriter.MaxFieldLength.UNLIMITED);
+            writer = new IndexWriter(directory, new IndexWriterConfig(Lucene.Net.Util.LuceneVersion.LUCENE_48, new WKAnalizer(Lucene.Net.Util.LuceneVersion.LUCENE_30)) { OpenMode = OpenMode.CREATE });
 
             
            
@@ -802,7 +802,7 @@ namespace WKSystem.WKSearch.Index
 
             if (OnPercentCompleteChangedEvent != null)
                 this.OnPercentCompleteChangedEvent(this, args, 100, mlngNumDocsIndexed, "Finishing up...");
-            writer.Optimize();
+            writer.ForceMerge(1);
             writer.Dispose();
             writer = null;
             DateTime dtmEnd = DateTime.Now;
@@ -846,7 +846,7 @@ namespace WKSystem.WKSearch.Index
 
 
             WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Crea Indice", "Installazione SaaS", true);
-            writer = new IndexWriter(directory, new WKAnalizer(Lucene.Net.Util.Version.LUCENE_30), true, IndexWriter.MaxFieldLength.UNLIMITED);
+            writer = new IndexWriter(directory, new IndexWriterConfig(Lucene.Net.Util.LuceneVersion.LUCENE_48, new WKAnalizer(Lucene.Net.Util.LuceneVersion.LUCENE_30)) { OpenMode = OpenMode.CREATE });
 
            
             WKConnection oCnn = new WKConnection();
@@ -928,7 +928,7 @@ namespace WKSystem.WKSearch.Index
             oCnn = null;
             if (OnPercentCompleteChangedEvent != null)
                 this.OnPercentCompleteChangedEvent(this, args, 100, mlngNumDocsIndexed, "Finishing up...");
-            writer.Optimize();
+            writer.ForceMerge(1);
             writer.Dispose();
             writer = null;
             DateTime dtmEnd = DateTime.Now;

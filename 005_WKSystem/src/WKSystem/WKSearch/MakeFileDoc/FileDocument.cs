@@ -240,7 +240,7 @@ namespace WKSystem.WKSearch.MakeFileDoc
 
             // Add the Guid of the file to a field named "GuidDoc". 
             Field guidDocField = new Field("GuidDoc", GuidDoc.ToString(),
-                        Field.Store.YES, Field.Index.ANALYZED);
+                        Field.Store.YES, Field.Index.NOT_ANALYZED);
             doc.Add(guidDocField);
 
             Field guidInstance = new Field("Instance", Instance.ToString(),

@@ -11,7 +11,7 @@ using System;
 using System.IO;
 using Lucene.Net.Analysis.Standard;
 using Lucene.Net.Index;
-using Lucene.Net.QueryParsers;
+using Lucene.Net.QueryParsers.Classic;
 using Lucene.Net.Search;
 using System.Text.RegularExpressions;
 
@@ -173,9 +173,9 @@ namespace WKSystem.WKSearch.Search
             bool blnRit = false;
 
             Lucene.Net.Store.Directory directory = Lucene.Net.Store.FSDirectory.Open(new DirectoryInfo(mstrIndexLocation));
-            IndexReader reader = IndexReader.Open(directory, true); // only searching, so read-only=true
-            Searcher searcher = new IndexSearcher(reader);
-            WKAnalizer analyzer = new WKAnalizer(Lucene.Net.Util.Version.LUCENE_30);
+            IndexReader reader = DirectoryReader.Open(directory); // only searching, so read-only=true
+            IndexSearcher searcher = new IndexSearcher(reader);
+            WKAnalizer analyzer = new WKAnalizer(Lucene.Net.Util.LuceneVersion.LUCENE_30);
 
             try
             {
@@ -191,8 +191,8 @@ namespace WKSystem.WKSearch.Search
                 switch (SearchCriteria)
                 {
                     case enSearchCriteria.ALL_WORDS:        //SearchAll
-                        QueryParser queryParser = new QueryParser(Lucene.Net.Util.Version.LUCENE_30, "contents", analyzer);
-                        QueryParser queryParserName = new QueryParser(Lucene.Net.Util.Version.LUCENE_30, "name", analyzer);
+                        QueryParser queryParser = new QueryParser(Lucene.Net.Util.LuceneVersion.LUCENE_30, "contents", analyzer);
+                        QueryParser queryParserName = new QueryParser(Lucene.Net.Util.LuceneVersion.LUCENE_30, "name", analyzer);
                         BooleanQuery bQueryContent = new BooleanQuery();
                         BooleanQuery bQueryName = new BooleanQuery();
                         // For ALL_WORDS, a document matches when every word is in its contents, or
@@ -209,13 +209,13 @@ namespace WKSystem.WKSearch.Search
                         bQueryMain.Add(bQueryName, Occur.SHOULD);
                         break;
                     case enSearchCriteria.ALL_PHASE:        //SearchPhrase
-                        QueryParser queryParser1 = new QueryParser(Lucene.Net.Util.Version.LUCENE_30, "contents", analyzer);
+                        QueryParser queryParser1 = new QueryParser(Lucene.Net.Util.LuceneVersion.LUCENE_30, "contents", analyzer);
                         // For ALL_PHASE, the whole text is quoted into a phrase query, so the
                         // words must appear adjacent and in order, in either the contents or the
                         // name field.
                         Lucene.Net.Search.Query query1 = queryParser1.Parse("\"" + mstrSearchFor + "\"");
 
-                        QueryParser queryParserName1 = new QueryParser(Lucene.Net.Util.Version.LUCENE_30, "name", analyzer);
+                        QueryParser queryParserName1 = new QueryParser(Lucene.Net.Util.LuceneVersion.LUCENE_30, "name", analyzer);
                         Lucene.Net.Search.Query queryName1 = queryParserName1.Parse("\"" + mstrSearchFor + "\"");
 
                         bQueryMain.Add(query1, Occur.SHOULD);
@@ -228,11 +228,11 @@ namespace WKSystem.WKSearch.Search
 
 
                         MultiFieldQueryParser parser = new MultiFieldQueryParser
-                            (Lucene.Net.Util.Version.LUCENE_30, new string[] { "contents", "name" }, analyzer);
+                            (Lucene.Net.Util.LuceneVersion.LUCENE_30, new string[] { "contents", "name" }, analyzer);
                         // For ONE_WORD, each word is parsed against both fields at once and added
                         // as an optional clause. Any single word in either field is enough, and
                         // documents matching more words score higher.
-                        parser.DefaultOperator = QueryParser.Operator.OR;
+                        parser.DefaultOperator = Operator.OR;
 
                         foreach (string value in aSearchSplit)
                         {
@@ -240,8 +240,8 @@ namespace WKSystem.WKSearch.Search
                         }
                         break;
                     case enSearchCriteria.NO_WORDS:         //SearchNone
-                        QueryParser queryParserContent = new QueryParser(Lucene.Net.Util.Version.LUCENE_30, "name", analyzer);
-                        QueryParser queryParserName2 = new QueryParser(Lucene.Net.Util.Version.LUCENE_30, "contents", analyzer);
+                        QueryParser queryParserContent = new QueryParser(Lucene.Net.Util.LuceneVersion.LUCENE_30, "name", analyzer);
+                        QueryParser queryParserName2 = new QueryParser(Lucene.Net.Util.LuceneVersion.LUCENE_30, "contents", analyzer);
 
                         // For NO_WORDS, this wildcard on name supplies the positive clause,
                         // matching any document that has a name term, because a Lucene query made
@@ -277,7 +277,7 @@ namespace WKSystem.WKSearch.Search
                         searcher.Search(bQueryMain, collector);
                         DateTime nowTime = DateTime.Now;
 
-                        ScoreDoc[] aHits = collector.TopDocs().ScoreDocs;
+                        ScoreDoc[] aHits = collector.GetTopDocs().ScoreDocs;
 
                         mlngNumHitsFound = aHits.Length;
                         {
@@ -440,7 +440,7 @@ namespace WKSystem.WKSearch.Search
                                     }
                                 }
 
-                                searcher.Close();
+                                reader.Dispose();
 
                                 // This is reached after the loop whether or not it broke early, so
                                 // the method reports true even when a hit failed.

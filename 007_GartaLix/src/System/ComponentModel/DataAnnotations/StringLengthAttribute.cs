@@ -61,7 +61,7 @@ namespace System.ComponentModel.DataAnnotations {
         public override string FormatErrorMessage(string name) {
             EnsureLegalLengths();
 
-            bool useMinimumLengthFormat = MinimumLength != 0 && !CustomErrorMessageSet;
+            bool useMinimumLengthFormat = MinimumLength != 0 && ErrorMessage == null && ErrorMessageResourceName == null;
 
             string format = useMinimumLengthFormat ? _Resource.StringLengthAttribute_ValidationErrorIncludingMinimum : ErrorMessageString;
 

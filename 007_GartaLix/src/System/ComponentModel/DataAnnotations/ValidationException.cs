@@ -15,7 +15,7 @@ namespace System.ComponentModel.DataAnnotations
             {
                 if (_validationResult == null)
                 {
-                    _validationResult = new ValidationResult(Message, Value);
+                    _validationResult = new ValidationResult(Message);
                 }
 
                 return _validationResult;

@@ -1,0 +1,9 @@
+using System.ComponentModel;
+
+namespace LuceneUI
+{
+    /// <summary>The container that holds the tray's components and disposes them with it.</summary>
+    public class ControlContainer : Container
+    {
+    }
+}

@@ -1,0 +1,75 @@
+using System.Collections;
+using System.Data;
+using System.Linq;
+using SqlServerStandIn;
+using WKSN_Library;
+using WKSystem.WKData;
+using Xunit;
+
+namespace TorreTo.Tests
+{
+    /// <summary>WKSN_Library's configuration values and riferimenti, on the notaro database.</summary>
+    [Collection("TorreTo")]
+    public class WKSN_LibraryTests
+    {
+        private static WKConnection Notaro()
+        {
+            var conn = new WKConnection(eWKProduct.suite_notaro);
+            conn.Connect();
+            return conn;
+        }
+
+        private static void Esegui(WKConnection conn, string sql)
+        {
+            using (var cmd = new OleDbCommand(sql, conn.OleDbConnection)) cmd.ExecuteNonQuery();
+        }
+
+        [Fact]
+        public void ConfigurazioneScrittaAggiornataECancellata()
+        {
+            using (var conn = Notaro())
+            {
+                WKSN_LibQuery.DeleteInConfigurazione(conn, 0, 0, 0, "", "ZZ_PROVA_TORRETO");
+                Assert.Equal("", WKSN_LibQuery.GetValoreConfigurazione(conn, 0, 0, 0, "ZZ_PROVA_TORRETO"));
+
+                WKSN_LibQuery.InsertInConfigurazione(conn, 0, 0, 0, "01/01/2024 10:00", "ZZ_PROVA_TORRETO");
+                WKSN_LibQuery.InsertInConfigurazione(conn, 0, 0, 0, "02/01/2024 11:00", "ZZ_PROVA_TORRETO");
+                WKSN_LibQuery.InsertInConfigurazione(conn, 7, 0, 0, "altro riferimento", "ZZ_PROVA_TORRETO");
+                Assert.Equal("02/01/2024 11:00", WKSN_LibQuery.GetValoreConfigurazione(conn, 0, 0, 0, "ZZ_PROVA_TORRETO"));
+                Assert.Equal("altro riferimento", WKSN_LibQuery.GetValoreConfigurazione(conn, 7, 0, 0, "ZZ_PROVA_TORRETO"));
+
+                WKSN_LibQuery.DeleteInConfigurazione(conn, 0, 0, 0, "qualsiasi", "ZZ_PROVA_TORRETO");
+                Assert.Equal("", WKSN_LibQuery.GetValoreConfigurazione(conn, 0, 0, 0, "ZZ_PROVA_TORRETO"));
+                Assert.Equal("altro riferimento", WKSN_LibQuery.GetValoreConfigurazione(conn, 7, 0, 0, "ZZ_PROVA_TORRETO"));
+                WKSN_LibQuery.DeleteInConfigurazione(conn, 7, 0, 0, "", "ZZ_PROVA_TORRETO");
+            }
+        }
+
+        [Fact]
+        public void RiferimentiVisibiliConINotaiEICodiciContabili()
+        {
+            using (var conn = Notaro())
+            {
+                Esegui(conn, "DELETE FROM opNotai WHERE not_ID IN (9911, 9912)");
+                Esegui(conn, "DELETE FROM opRiferimenti WHERE rif_ID IN (9901, 9902)");
+                Esegui(conn, "INSERT INTO opRiferimenti (rif_ID, rif_Descrizione, rif_Visibile, rif_CodContab) VALUES (9901, 'zz Studio', 1, 'CT99'), (9902, 'zz Nascosto', 0, NULL)");
+                Esegui(conn, "INSERT INTO opNotai (not_ID, not_Cognome, not_Nome, not_IDRiferimento, not_CodContab) VALUES (9911, 'Rossi', 'Mario', 9901, 'NT11'), (9912, 'Verdi', 'Anna', 9901, NULL)");
+
+                ArrayList visibili = WKSN_LibFunctions.CtrVisRiferimenti(conn, WKSN_LibFunctions.GetLista_Riferimenti(conn));
+                Assert.Contains(visibili.Cast<WKSN_ItemCombo>(), i => i.ID == 9901 && i.Descrizione == "zz Studio");
+                Assert.DoesNotContain(visibili.Cast<WKSN_ItemCombo>(), i => i.ID == 9902);
+
+                var tutti = WKSN_LibFunctions.GetLista_RifAssNotai(conn, true, true, true, true).Cast<WKSN_ItemComboEx>().Where(i => i.ID >= 9901 && i.ID <= 9902).ToList();
+                Assert.Equal(new[] { 0, 9911, 9912 }, tutti.Select(i => i.IDNotaio));
+                Assert.Equal("zz Studio - Rossi Mario", tutti[1].Descrizione);
+                var soloNotai = WKSN_LibFunctions.GetLista_RifAssNotai(conn, false, true, false).Cast<WKSN_ItemComboEx>().Where(i => i.ID >= 9901 && i.ID <= 9902);
+                Assert.Equal(new[] { 9911, 9912 }, soloNotai.Select(i => i.IDNotaio));
+
+                Assert.Equal("NT11", WKSN_LibFunctions.GetCodiceContab(conn, 9911, 9901));
+                Assert.Equal("", WKSN_LibFunctions.GetCodiceContab(conn, 9912, 9901));
+                Assert.Equal("CT99", WKSN_LibFunctions.GetCodiceContab(conn, 0, 9901));
+                Assert.Equal("", WKSN_LibFunctions.GetCodiceContab(conn, 0, 9902));
+            }
+        }
+    }
+}
