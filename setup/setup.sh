@@ -80,6 +80,9 @@ Microsoft.Win32.Registry.SetValue(@"HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\Notaro9
 Microsoft.Win32.Registry.SetValue(@"HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\Notaro98", "PathPratiche", "/opt/suite-notaro/Notaro98/Pratiche");
 Microsoft.Win32.Registry.SetValue(@"HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\Notaro98", "PathDati", "/opt/suite-notaro/Notaro98/Dati");
 Microsoft.Win32.Registry.SetValue(@"HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\Contab98", "PathDati", "/opt/suite-notaro/Contab98/Dati");
+// 006: the hosts of the e-invoice hub (production and test) go to the hub stand-in (stubs/HubSdi) on this machine.
+foreach (var h in new[] { "hubfe.solutiondocondemand.com", "testfe.solutiondocondemand.com" })
+    Microsoft.Win32.Registry.SetValue(@"HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\Namirial\Host", h, "http://127.0.0.1:8089");
 foreach (var k in new[] { "Notaro98", "Protesti", "DocsPaWeb" }) {
     string p = @"HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\" + k + @"\SQL";
     Microsoft.Win32.Registry.SetValue(p, "SERVER", "127.0.0.1");

@@ -19,7 +19,7 @@ ALTER TABLE cdaPricing ADD COLUMN IF NOT EXISTS cpc_Valore DOUBLE NULL;
 CREATE TABLE IF NOT EXISTS opRiferimenti (rif_ID INT NOT NULL PRIMARY KEY);
 ALTER TABLE opRiferimenti ADD COLUMN IF NOT EXISTS rif_Descrizione VARCHAR(255) NULL;
 
--- Issue 7's tables (the OLAP tables and the parcelle they come from), rebuilt from the loaded schema after this file was overwritten by mistake.
+-- The OLAP tables and the parcelle they come from (COlapClass).
 CREATE TABLE IF NOT EXISTS stsRepParcIncassati (pcr_ID INT NOT NULL AUTO_INCREMENT PRIMARY KEY, pcr_Anno INT NOT NULL, pcr_Mese INT NOT NULL,
   pcr_IDRiferimento INT NOT NULL, pcr_IDNotaio INT NOT NULL, pcr_CodSede VARCHAR(50) NOT NULL DEFAULT '', pcr_DescrSede VARCHAR(100) NOT NULL DEFAULT '',
   pcr_CodASA VARCHAR(20) NOT NULL DEFAULT '', pcr_DescrASA VARCHAR(100) NOT NULL DEFAULT '', pcr_Committente VARCHAR(200) NOT NULL DEFAULT '',

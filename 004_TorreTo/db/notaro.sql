@@ -21,7 +21,7 @@ ALTER TABLE opNotai ADD COLUMN IF NOT EXISTS not_Nome VARCHAR(100) NULL;
 ALTER TABLE opNotai ADD COLUMN IF NOT EXISTS not_IDRiferimento INT NULL;
 ALTER TABLE opNotai ADD COLUMN IF NOT EXISTS not_CodContab VARCHAR(50) NULL;
 
--- Issue 7's tables (the controllo di gestione logic), rebuilt from the loaded schema after this file was overwritten by mistake.
+-- The controllo di gestione's costs, revenues, historical prices and the accounting they come from (WKPRS*, WKContabProxy).
 CREATE TABLE IF NOT EXISTS cdaCostiAnno (cca_ID INT NOT NULL AUTO_INCREMENT PRIMARY KEY, cca_Anno INT NOT NULL, cca_Mese INT NOT NULL,
   cca_IDNotaio INT NOT NULL, cca_IDRiferimento INT NOT NULL, cca_CodiceContab VARCHAR(50) NOT NULL DEFAULT '',
   cca_CodSede VARCHAR(50) NOT NULL DEFAULT '', cca_DescrSede VARCHAR(100) NOT NULL DEFAULT '',

@@ -1672,7 +1672,7 @@ Public Class CFatturaElettronica
 		Next
 
 		If esiste = False Then
-			Lista.Add(oVoce1)
+			Lista.Add(New CVociFE With {.CodiceAliquota = oVoce1.CodiceAliquota, .AliquotaIva = oVoce1.AliquotaIva, .Natura = oVoce1.Natura, .RiferimentoNormativo = oVoce1.RiferimentoNormativo, .ImportoImponibile = oVoce1.ImportoImponibile, .Imposta = oVoce1.Imposta})
 		End If
 
 		Return esiste
@@ -1895,7 +1895,7 @@ Public Class CFatturaElettronica
 	''' </summary>
 	''' <param name="pParameters"></param>
 	Public Sub ShowElectronicInvoice(pParameters As String)
-		Dim aParameters As Array = Split(pParameters.Replace(Chr(34), String.Empty), "|")
+		Dim aParameters As Array = Split(pParameters.Replace(Chr(34), String.Empty).Trim(), "|")
 		If aParameters.Length = 2 Then
 			Dim sFatturaElettronica As String = aParameters(0)
 			Dim sTemplate As String = aParameters(1)

@@ -269,9 +269,14 @@ namespace DevExpress.XtraReports.UI
         void ISupportInitialize.BeginInit() { }
         void ISupportInitialize.EndInit() { }
 
-        /// <summary>Runs BeforePrint, lays the bands out on the printing system's pages, then runs AfterPrint.</summary>
+        /// <summary>Takes the report's margins, runs BeforePrint, lays the bands out on the printing system's pages, then runs AfterPrint.</summary>
         public void CreateDocument()
         {
+            XtraPageSettings impostazioni = PrintingSystem.PageSettings;
+            impostazioni.LeftMargin = Margins.Left;
+            impostazioni.RightMargin = Margins.Right;
+            impostazioni.TopMargin = Margins.Top;
+            impostazioni.BottomMargin = Margins.Bottom;
             BeforePrint?.Invoke(this, new PrintEventArgs());
             PrintingSystem.Pages.Clear();
             new ImpaginatoreReport(this, PrintingSystem).Impagina();

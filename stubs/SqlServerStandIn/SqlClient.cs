@@ -220,6 +220,7 @@ namespace SqlServerStandIn
             foreach (DbParameter p in _parametri)
             {
                 object valore = p.Value ?? DBNull.Value;
+                if (posizionali) valore = TraduttoreSql.ValoreParametro(sql, cmd.Parameters.Count, valore, _connessione.Interna);
                 var mp = new MySqlParameter { Value = valore };
                 if (!posizionali) mp.ParameterName = p.ParameterName.StartsWith("@") ? p.ParameterName : "@" + p.ParameterName;
                 cmd.Parameters.Add(mp);

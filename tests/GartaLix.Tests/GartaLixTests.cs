@@ -1,0 +1,216 @@
+using System;
+using System.IO;
+using System.Linq;
+using System.Windows.Forms;
+using System.Xml;
+using DevExpress.XtraPrinting.Preview;
+using DevExpress.XtraReports.UI;
+using GartaLix;
+using Xunit;
+
+namespace GartaLix.Tests
+{
+    /// <summary>
+    /// I lavori della libreria come li chiama un host: numero di pagine, anteprima con il bottone "Pdf",
+    /// anteprima di un quadro, stampa a blocchi, lettura e scrittura della fornitura. Servono Xvfb,
+    /// MONO_IOMAP=all e i modelli delle pagine che crea setup/setup.sh.
+    /// </summary>
+    public class GartaLixTests
+    {
+        private static readonly string Cartella = AppDomain.CurrentDomain.BaseDirectory;
+        private static readonly string Breve = Path.Combine(Cartella, "Dati", "DichiarazioneBreve.xml");
+
+        private static string NuovaCartella()
+        {
+            string cartella = Path.Combine(Path.GetTempPath(), "gartalix-" + Guid.NewGuid().ToString("N"));
+            Directory.CreateDirectory(cartella);
+            return cartella;
+        }
+
+        private static int PaginePdf(string pdf)
+        {
+            iTextSharp.text.pdf.PdfReader reader = new iTextSharp.text.pdf.PdfReader(pdf);
+            int pagine = reader.NumberOfPages;
+            reader.Close();
+            return pagine;
+        }
+
+        private static string Log()
+        {
+            return File.ReadAllText(Path.Combine(Cartella, "WKSystem.log"));
+        }
+
+        /// <summary>La dichiarazione breve con i moduli del quadro EA ripetuti: oltre 51 pagine.</summary>
+        private static string DichiarazioneLunga(string cartella)
+        {
+            XmlDocument doc = new XmlDocument();
+            doc.Load(Breve);
+            XmlNode quadroEA = doc.GetElementsByTagName("QuadroEA")[0];
+            XmlNode modulo = quadroEA.FirstChild;
+            for (int i = 0; i < 30; i++)
+                quadroEA.AppendChild(modulo.CloneNode(true));
+            string file = Path.Combine(cartella, "DichiarazioneLunga.xml");
+            doc.Save(file);
+            return file;
+        }
+
+        /// <summary>
+        /// Fa quello che fa l'utente mentre l'anteprima è aperta: preme "Pdf", scrive il nome del file
+        /// nella finestra di salvataggio, poi chiude l'anteprima.
+        /// </summary>
+        private static void SalvaDallAnteprima(string pdf, Action avvia)
+        {
+            bool premuto = false;
+            Timer timer = new Timer { Interval = 300 };
+            timer.Tick += (s, e) =>
+            {
+                Form[] aperte = Application.OpenForms.Cast<Form>().ToArray();
+                Form salva = aperte.FirstOrDefault(f => !(f is PrintPreviewFormEx) && f.Visible);
+                PrintPreviewFormEx anteprima = aperte.OfType<PrintPreviewFormEx>().FirstOrDefault();
+                if (salva != null)
+                {
+                    ComboBox nome = Controlli(salva).OfType<ComboBox>().First(c => c.DropDownStyle == ComboBoxStyle.DropDown);
+                    nome.Text = pdf;
+                    Controlli(salva).OfType<Button>().First(b => b.Text.Replace("&", "") == "Save").PerformClick();
+                }
+                else if (anteprima != null && !premuto)
+                {
+                    premuto = true;
+                    ToolStrip barra = anteprima.Controls.OfType<ToolStrip>().First();
+                    barra.Items.Cast<ToolStripItem>().First(i => i.Text == "Pdf").PerformClick();
+                }
+                else if (anteprima != null && File.Exists(pdf))
+                {
+                    anteprima.Close();
+                }
+            };
+            timer.Start();
+            try { avvia(); }
+            finally { timer.Stop(); timer.Dispose(); }
+        }
+
+        private static System.Collections.Generic.IEnumerable<Control> Controlli(Control c)
+        {
+            foreach (Control figlio in c.Controls)
+            {
+                yield return figlio;
+                foreach (Control nipote in Controlli(figlio)) yield return nipote;
+            }
+        }
+
+        [Fact]
+        public void NumPagine_ContaLePagineDelModello()
+        {
+            Assert.Equal(26, new WKSNDichiarazione().NumPagine(Breve));
+        }
+
+        [Fact]
+        public void NumPagine_FileMancante_DaZeroEScriveIlLog()
+        {
+            string mancante = Path.Combine(NuovaCartella(), "nessuna.xml");
+            Assert.Equal(0, new WKSNDichiarazione().NumPagine(mancante));
+            Assert.Contains("ERRORE: File inesistente: " + mancante, Log());
+        }
+
+        [Fact]
+        public void GeneraPdf_IlBottonePdfDellAnteprimaScriveTutteLePagine()
+        {
+            string pdf = Path.Combine(NuovaCartella(), "Successione.pdf");
+            SalvaDallAnteprima(pdf, () => new WKSNDichiarazione().GeneraPdf(Breve));
+            Assert.Equal(26, PaginePdf(pdf));
+        }
+
+        [Fact]
+        public void AnteprimaPdf_MostraIlSoloQuadroRichiesto()
+        {
+            string pdf = Path.Combine(NuovaCartella(), "QuadroEA.pdf");
+            SalvaDallAnteprima(pdf, () => new WKSNDichiarazione().AnteprimaPdf(Breve, 2));
+            Assert.Equal(1, PaginePdf(pdf));
+        }
+
+        [Fact]
+        public void StampaReportSegmentato_DichiarazioneLunga_UnisceIBlocchiECancellaIFile()
+        {
+            string cartella = NuovaCartella();
+            string lunga = DichiarazioneLunga(cartella);
+            WKSNStampaReport.StampaReportSegmentato(lunga, 20, cartella, 0);
+            while (Application.OpenForms.Count > 0)
+            {
+                Application.DoEvents();
+                System.Threading.Thread.Sleep(50);
+            }
+            Assert.Equal(56, PaginePdf(Path.Combine(cartella, "StampaSuccessione.pdf")));
+            Assert.Empty(Directory.GetFiles(cartella, "Succ*-*.pdf"));
+        }
+
+        [Fact]
+        public void StampaReportSegmentato_DichiarazioneBreveInTedesco_UsaIModelliDeu()
+        {
+            string pdf = Path.Combine(NuovaCartella(), "Tedesco.pdf");
+            int prima = Log().Length;
+            SalvaDallAnteprima(pdf, () => WKSNStampaReport.StampaReportSegmentato(Breve, 20, Path.GetDirectoryName(pdf), 1));
+            Assert.Equal(26, PaginePdf(pdf));
+            Assert.Contains("\\modelli\\DichiarazioneSuccessione\\deu\\ModSucc_deu_Pag0019.jpg", Log().Substring(prima));
+        }
+
+        [Fact]
+        public void Fornitura_SerializeEDeserialize_RestituisconoLaStessaDichiarazione()
+        {
+            XmlDocument doc = new XmlDocument();
+            doc.Load(Breve);
+            Fornitura letta = Fornitura.Deserialize(doc.DocumentElement.ChildNodes[1].ChildNodes[0].OuterXml);
+            string scritta = letta.Serialize();
+            Fornitura riletta = Fornitura.Deserialize(scritta);
+            Assert.Equal("RSSMRA40A01H501D", riletta.Dichiarazione.Frontespizio.CodiceFiscaleDefunto);
+            Assert.Equal(letta.Dichiarazione.QuadroEA.Length, riletta.Dichiarazione.QuadroEA.Length);
+            Assert.Equal(scritta, riletta.Serialize());
+        }
+
+        private static string Testo(XtraReport report, string nome)
+        {
+            foreach (Band band in report.Bands)
+                foreach (XRControl c in band.Controls)
+                    if (c.Name == nome) return c.Text;
+            return null;
+        }
+
+        [Fact]
+        public void Quadri_StampanoICodiciDegliEnumerativi()
+        {
+            XmlDocument doc = new XmlDocument();
+            doc.Load(Breve);
+            Fornitura fornitura = Fornitura.Deserialize(doc.DocumentElement.ChildNodes[1].ChildNodes[0].OuterXml);
+
+            SRDatiGenerali generali = new SRDatiGenerali();
+            generali.SetFields(fornitura);
+            // CodiciCarica_Type si stampa come ordinale + 1, lo stato civile con il codice XmlEnum.
+            Assert.Equal(((int)fornitura.Dichiarazione.Frontespizio.Presentatore.CodiceCarica + 1).ToString(), Testo(generali, "txtPresentatoreCodCarica"));
+            Assert.Equal(Utils.GetXmlAttrNameFromEnumValue(fornitura.Dichiarazione.Frontespizio.DatiDefunto.UlterioriDati.StatoCivile), Testo(generali, "txtDeCuiusStatoCivile"));
+
+            SRQuadroED passivita = new SRQuadroED();
+            passivita.SetFields(fornitura, 0, 0);
+            Assert.Equal(Utils.GetXmlAttrNameFromEnumValue(fornitura.Dichiarazione.QuadroED[0][0].Tipo), Testo(passivita, "txtTipo"));
+        }
+
+        [Fact]
+        public void ValoreQuota_SeparaLeCifreDecimali()
+        {
+            Assert.Equal("1234  5  6", PrintUtils.ValoreQuota("1234,56"));
+            Assert.Equal(string.Empty, PrintUtils.ValoreQuota(string.Empty));
+        }
+
+        [Fact]
+        public void SetSubReports_NumeraLePagineDiOgniQuadro()
+        {
+            XmlDocument doc = new XmlDocument();
+            doc.Load(Breve);
+            ReportSuccessioni rep = new ReportSuccessioni();
+            rep.bNumPagine = true;
+            rep.fornitura = Fornitura.Deserialize(doc.DocumentElement.ChildNodes[1].ChildNodes[0].OuterXml);
+            rep.SetSubReports();
+            // Frontespizio, dati generali, un modulo per quadro; il quadro EA ne ha uno per modulo.
+            Assert.Equal(new[] { 1, 2, 3, 4, 5, 6, 7 }, rep.m_wmarkspages.Take(7));
+            Assert.Equal(19, rep.m_wmarkspages.Last());
+        }
+    }
+}

@@ -1,0 +1,248 @@
+using System;
+using System.Collections.Generic;
+using System.IO;
+using System.Diagnostics;
+using System.Linq;
+using Microsoft.Win32;
+using SqlServerStandIn;
+using WKSN_Library;
+using WKSystem.WKData;
+using WKSystem.WKDataApplicationDiagram;
+using WKSystem.WKSearch;
+using WKSystem.WKSearch.Index;
+using WKSystem.WKSearch.Search;
+using Xunit;
+
+namespace WKSearch.Tests
+{
+    /// <summary>
+    /// The search's jobs on the MariaDB that setup/setup.sh prepares: full re-index, stop, the change queue
+    /// and search. The installation's local folder (LocPathMain) points, for the user, at a folder of the test's own.
+    /// </summary>
+    public class IndiceTests : IDisposable
+    {
+        private const string ChiaveUtente = @"SOFTWARE\PelsaFen\Notaro98";
+        private readonly string _locale = Path.Combine(Path.GetTempPath(), "wksearch-" + System.Guid.NewGuid().ToString("N"));
+        private readonly string _documenti;
+        private readonly WKConnection _conn = new WKConnection(eWKProduct.SuiteNotaro);
+        private readonly string _config = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BusinessPortalConfig.xml");
+
+        public IndiceTests()
+        {
+            _documenti = Path.Combine(_locale, "Pratiche");
+            Directory.CreateDirectory(Path.Combine(_locale, "Dati", "Indice"));
+            Directory.CreateDirectory(_documenti);
+            string temp = Directory.CreateDirectory(Path.Combine(_locale, "Dati", "Temp")).FullName;
+            foreach (string script in Directory.GetFiles(Path.Combine(Radice(), "003_LuceneUI", "Dati", "Temp")))
+                File.Copy(script, Path.Combine(temp, Path.GetFileName(script)));
+            using (RegistryKey k = Registry.CurrentUser.CreateSubKey(ChiaveUtente)) k.SetValue("LocPathMain", _locale);
+            File.WriteAllText(_config, "<WKExplorer><CustomSearchEngineString value=\"WKNewSearchDocumentManager;WKSystem.WKSearch.Search.SearchFiles\" />" +
+                "<CustomRetrieveSearchEngineString value=\"WKSN_Base;WKSN_Library.InfoIndice\" /></WKExplorer>");
+            _conn.Connect();
+            Esegui("DROP TRIGGER IF EXISTS TestIns"); Esegui("DROP TRIGGER IF EXISTS TestUpd"); Esegui("DROP TRIGGER IF EXISTS TestDel");
+            Esegui("DELETE FROM gdoDocumentHeader WHERE doc_ID BETWEEN 99100 AND 99199");
+            Esegui("DELETE FROM prPratiche WHERE oasreGUID = 'bbbbbbbb-0000-0000-0000-000000000077'");
+            Esegui("INSERT INTO prPratiche (oasreGUID, pra_ID) VALUES ('bbbbbbbb-0000-0000-0000-000000000077', 77)");
+        }
+
+        public void Dispose()
+        {
+            Esegui("DROP TRIGGER IF EXISTS TestIns"); Esegui("DROP TRIGGER IF EXISTS TestUpd"); Esegui("DROP TRIGGER IF EXISTS TestDel");
+            Esegui("DELETE FROM gdoDocumentHeader WHERE doc_ID BETWEEN 99100 AND 99199");
+            Esegui("DELETE FROM FileToIndex WHERE GuidDoc LIKE '99100000-%'");
+            _conn.Dispose();
+            using (RegistryKey k = Registry.CurrentUser.OpenSubKey(ChiaveUtente, true)) k.DeleteValue("LocPathMain", false);
+            try { Directory.Delete(_locale, true); } catch (IOException) { }
+        }
+
+        private static string Radice()
+        {
+            DirectoryInfo d = new DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory);
+            while (!File.Exists(Path.Combine(d.FullName, "NotaroSuite.sln"))) d = d.Parent;
+            return d.FullName;
+        }
+
+        private int Esegui(string sql)
+        {
+            using (OleDbCommand cmd = new OleDbCommand(sql, _conn.OleDbConnection)) return cmd.ExecuteNonQuery();
+        }
+
+        private static string Guid(int id) { return "99100000-0000-0000-0000-" + id.ToString("D12"); }
+
+        /// <summary>A row of gdoDocumentHeader for the file name in the test's folder.</summary>
+        private void Riga(int id, string nome, string descrizione, string pratica = null, string dbDocGuid = null)
+        {
+            using (OleDbCommand cmd = new OleDbCommand("INSERT INTO gdoDocumentHeader (doc_ID, doc_InstanceGUID, oasreGUID, doc_IDTypology, doc_Path, doc_Name, doc_Description, doc_DBDOCGUID) VALUES (?, ?, ?, 1, ?, ?, ?, ?)", _conn.OleDbConnection))
+            {
+                foreach (object v in new object[] { id, (object)pratica ?? DBNull.Value, Guid(id), _documenti, nome, descrizione, (object)dbDocGuid ?? DBNull.Value })
+                    cmd.Parameters.AddWithValue("?", v);
+                cmd.ExecuteNonQuery();
+            }
+        }
+
+        private void QuattroDocumenti()
+        {
+            Documenti.Txt(Path.Combine(_documenti, "nota.txt"), "Promemoria mutuo ipotecario famiglia Bianchi");
+            Documenti.Pdf(Path.Combine(_documenti, "rogito.pdf"), "Atto di compravendita immobile in Milano");
+            Documenti.Rtf(Path.Combine(_documenti, "verbale.rtf"), "Verbale di assemblea condominiale straordinaria");
+            Documenti.Docx(Path.Combine(_documenti, "procura.docx"), "Procura speciale a vendere il terreno agricolo");
+            Riga(99101, "nota.txt", "Promemoria mutuo", "bbbbbbbb-0000-0000-0000-000000000077");
+            Riga(99102, "rogito.pdf", "Rogito compravendita", "bbbbbbbb-0000-0000-0000-000000000077");
+            Riga(99103, "verbale.rtf", "Verbale assemblea");
+            Riga(99104, "procura.docx", "Procura speciale");
+        }
+
+        /// <summary>Runs LuceneUI.exe with arg, as the README starts it: "I" until it ends, "R" until the queue of the test's rows is applied.</summary>
+        private void Avvia(string arg)
+        {
+            ProcessStartInfo psi = new ProcessStartInfo("mono", "LuceneUI.exe " + arg) { WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory, UseShellExecute = false };
+            psi.EnvironmentVariables["MONO_IOMAP"] = "all";
+            using (Process p = Process.Start(psi))
+            {
+                if (arg == "I") { Assert.True(p.WaitForExit(120000)); return; }
+                for (int i = 0; i < 120 && InCoda() > 0; i++) System.Threading.Thread.Sleep(500);
+                p.Kill();
+            }
+        }
+
+        private int InCoda()
+        {
+            return Convert.ToInt32(_conn.OpenDR("SELECT COUNT(*) AS n FROM FileToIndex WHERE GuidDoc LIKE '99100000-%'").Field("n"));
+        }
+
+        private static IndexFiles Indicizzatore()
+        {
+            IndexFiles indice = new IndexFiles();
+            indice.OnPercentCompleteChanged += (s, e, pc, n, msg) => { };
+            indice.IndexLocation = new InfoIndice().GetPathIndice();
+            indice.IdStudio = new InfoIndice().getAllWKConfig()[0].GUID;
+            return indice;
+        }
+
+        private static List<WKSearchResult> Cerca(enSearchCriteria criterio, string testo, string filtro = "")
+        {
+            WKSearchResultCollection coll = new WKSearchResultCollection();
+            new SearchFiles { AdvancedFilter = filtro }.StartSearch(criterio, testo, new InfoIndice().getAllWKConfig()[0].GUID, coll);
+            return coll.Where(r => r.GUID.StartsWith("99100000-")).ToList();
+        }
+
+        private static string[] Nomi(List<WKSearchResult> risultati) { return risultati.Select(r => r.Description).OrderBy(n => n).ToArray(); }
+
+        [Fact]
+        public void CreaIndiceIndicizzaLaDocumentHeaderSvuotaLaCodaERicreaITrigger()
+        {
+            File.WriteAllText(_config, "<WKExplorer></WKExplorer>");
+            QuattroDocumenti();
+            Documenti.Txt(Path.Combine(_documenti, "altrove.txt"), "Documento ippogrifo di un altro archivio");
+            Riga(99105, "altrove.txt", "Altrove", null, "cccccccc-0000-0000-0000-000000000001");
+            new GestioneFileToIndex().InserisciFTI("vecchio.txt", "", Guid(99199), "1", "1", "", "", "", "", "Vecchia");
+
+            Avvia("I");
+
+            Assert.Contains("WKSN_Base;WKSN_Library.InfoIndice", File.ReadAllText(_config));
+            Assert.Equal(0, InCoda());
+            Assert.Equal(3, _conn.OpenDR("SHOW TRIGGERS WHERE `Trigger` IN ('TestIns', 'TestUpd', 'TestDel')").Count());
+            Assert.Equal(new[] { "nota.txt" }, Nomi(Cerca(enSearchCriteria.AllWords, "mutuo ipotecario")));
+            Assert.Equal(new[] { "rogito.pdf" }, Nomi(Cerca(enSearchCriteria.AllWords, "compravendita Milano")));
+            Assert.Equal(new[] { "verbale.rtf" }, Nomi(Cerca(enSearchCriteria.AllWords, "condominiale")));
+            WKSearchResult procura = Assert.Single(Cerca(enSearchCriteria.AllWords, "terreno agricolo"));
+            Assert.Equal("Procura speciale", procura.Code);
+            Assert.Empty(Cerca(enSearchCriteria.AnyWord, "ippogrifo"));
+        }
+
+        [Fact]
+        public void StopInterrompeLIndicizzazione()
+        {
+            QuattroDocumenti();
+            IndexFiles indice = Indicizzatore();
+            indice.OnPercentCompleteChanged += (s, e, pc, n, msg) => { if (n > 0) indice.StopProcessing = true; };
+
+            Assert.True(indice.StartIndexing());
+
+            Assert.Equal(1, indice.NumDocsIndexed);
+        }
+
+        [Fact]
+        public void LaCodaPortaNellIndiceInserimentiModificheECancellazioni()
+        {
+            QuattroDocumenti();
+            Avvia("I");
+            Documenti.Eml(Path.Combine(_documenti, "mail.eml"), "Visura catastale", "In allegato la visura del fabbricato di Pavia");
+
+            Riga(99106, "mail.eml", "Mail visura");
+            Esegui("UPDATE gdoDocumentHeader SET doc_Description = 'Verbale straordinario' WHERE doc_ID = 99103");
+            Esegui("DELETE FROM gdoDocumentHeader WHERE doc_ID = 99101");
+            WKDR coda = _conn.OpenDR("SELECT GuidDoc, Operation FROM FileToIndex WHERE GuidDoc LIKE '99100000-%' ORDER BY IDFile");
+            List<string> operazioni = new List<string>();
+            while (!coda.eof()) operazioni.Add(coda.Field("GuidDoc") + " " + coda.Field("Operation"));
+            Assert.Equal(new[] { Guid(99106) + " 1", Guid(99103) + " 3", Guid(99101) + " 2" }, operazioni);
+
+            Avvia("R");
+
+            Assert.Equal(0, InCoda());
+            Assert.Equal(new[] { "mail.eml" }, Nomi(Cerca(enSearchCriteria.AllWords, "fabbricato Pavia")));
+            Assert.Equal("Verbale straordinario", Assert.Single(Cerca(enSearchCriteria.AllWords, "condominiale")).Code);
+            Assert.Empty(Cerca(enSearchCriteria.AllWords, "mutuo"));
+        }
+
+        [Fact]
+        public void LaCodaLeggeLaRigaCheInserisciFTIScrive()
+        {
+            GestioneFileToIndex coda = new GestioneFileToIndex();
+            coda.InserisciFTI(Path.Combine(_documenti, "nota.txt"), "", Guid(99107), "3", "2", "bbbbbbbb-0000-0000-0000-000000000077", "", "", "", "Nota");
+
+            FileToIndex riga = Assert.Single(coda.getFTI(), f => f.GuidDoc.ToString() == Guid(99107));
+
+            Assert.Equal(TipoOperazione.Modifica, riga.Operation);
+            Assert.Equal(2, riga.typeDoc);
+            Assert.Equal("Nota", riga.Description);
+            Assert.Equal(new System.Guid("bbbbbbbb-0000-0000-0000-000000000077"), riga.Instance);
+            Assert.Equal(1, coda.CancellaFTI(riga.IDFile));
+        }
+
+        [Fact]
+        public void RicercaConIQuattroCriteriEIlFiltroSulNome()
+        {
+            QuattroDocumenti();
+            Avvia("I");
+
+            Assert.Equal(new[] { "procura.docx" }, Nomi(Cerca(enSearchCriteria.AllWords, "procura terreno")));
+            Assert.Empty(Cerca(enSearchCriteria.AllWords, "procura Milano"));
+            Assert.Equal(new[] { "rogito.pdf" }, Nomi(Cerca(enSearchCriteria.ExactPhrase, "compravendita immobile")));
+            Assert.Empty(Cerca(enSearchCriteria.ExactPhrase, "immobile compravendita"));
+            Assert.Equal(new[] { "procura.docx", "rogito.pdf" }, Nomi(Cerca(enSearchCriteria.AnyWord, "Milano terreno")));
+            Assert.Equal(new[] { "nota.txt", "verbale.rtf" }, Nomi(Cerca(enSearchCriteria.NoneOfWords, "Milano terreno")));
+            Assert.Equal(new[] { "procura.docx" }, Nomi(Cerca(enSearchCriteria.AnyWord, "Milano terreno", "procura\n\n")));
+            Assert.Equal(new[] { "verbale.rtf" }, Nomi(Cerca(enSearchCriteria.NoneOfWords, "terreno", "\n78\n")));
+            Assert.Equal(new[] { "nota.txt", "rogito.pdf", "verbale.rtf" }, Nomi(Cerca(enSearchCriteria.NoneOfWords, "terreno", "\n77\n")));
+        }
+
+        [Fact]
+        public void IlTestoDiOgniTipoDiDocumentoEntraNellIndice()
+        {
+            QuattroDocumenti();
+            Avvia("I");
+            Documenti.Eml(Path.Combine(_documenti, "mail.eml"), "Visura", "Visura del fabbricato di Pavia");
+            Documenti.Mht(Path.Combine(_documenti, "pagina.mht"), "Costituzione di usufrutto &amp; nuda propriet&agrave;");
+            Documenti.Txt(Path.Combine(_locale, "successione.txt"), "Dichiarazione di successione del signor Neri");
+            Documenti.Lnk(Path.Combine(_documenti, "collegamento.lnk"), Path.Combine(_locale, "successione.txt"));
+            Documenti.Rtf(Path.Combine(_documenti, "vecchio.doc"), "Atto di donazione");
+            Riga(99106, "mail.eml", "Mail");
+            Riga(99107, "pagina.mht", "Pagina");
+            Riga(99108, "collegamento.lnk", "Collegamento");
+            Riga(99109, "vecchio.doc", "Vecchio");
+
+            Avvia("R");
+
+            Assert.Equal(new[] { "mail.eml" }, Nomi(Cerca(enSearchCriteria.AnyWord, "fabbricato")));
+            Assert.Equal(new[] { "pagina.mht" }, Nomi(Cerca(enSearchCriteria.ExactPhrase, "usufrutto nuda proprietà")));
+            Assert.Equal(new[] { "collegamento.lnk" }, Nomi(Cerca(enSearchCriteria.AnyWord, "successione")));
+            Assert.Equal(new[] { "vecchio.doc" }, Nomi(Cerca(enSearchCriteria.AnyWord, "donazione")));
+            Assert.False(File.Exists(Path.Combine(_documenti, "vecchio.rtf")));
+            Assert.Equal(new[] { "rogito.pdf" }, Nomi(Cerca(enSearchCriteria.AnyWord, "compravendita")));
+            Assert.Equal(new[] { "procura.docx" }, Nomi(Cerca(enSearchCriteria.AnyWord, "agricolo")));
+            Assert.Equal(new[] { "verbale.rtf" }, Nomi(Cerca(enSearchCriteria.AnyWord, "straordinaria")));
+            Assert.Equal(new[] { "nota.txt" }, Nomi(Cerca(enSearchCriteria.AnyWord, "ipotecario")));
+        }
+    }
+}
