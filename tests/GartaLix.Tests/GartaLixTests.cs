@@ -37,7 +37,8 @@ namespace GartaLix.Tests
 
         private static string Log()
         {
-            return File.ReadAllText(Path.Combine(Cartella, "WKSystem.log"));
+            string log = Path.Combine(Cartella, "WKSystem.log");
+            return File.Exists(log) ? File.ReadAllText(log) : string.Empty;
         }
 
         /// <summary>La dichiarazione breve con i moduli del quadro EA ripetuti: oltre 51 pagine.</summary>
@@ -77,7 +78,8 @@ namespace GartaLix.Tests
                 {
                     premuto = true;
                     ToolStrip barra = anteprima.Controls.OfType<ToolStrip>().First();
-                    barra.Items.Cast<ToolStripItem>().First(i => i.Text == "Pdf").PerformClick();
+                    // Dopo il Tick: la finestra di salvataggio è modale e il timer deve tornare a scattare.
+                    anteprima.BeginInvoke((MethodInvoker)(() => barra.Items.Cast<ToolStripItem>().First(i => i.Text == "Pdf").PerformClick()));
                 }
                 else if (anteprima != null && File.Exists(pdf))
                 {
