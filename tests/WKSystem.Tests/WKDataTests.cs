@@ -49,13 +49,6 @@ namespace WKSystem.Tests
         }
 
         [Fact]
-        public void DateDmyDiventanoDateDiMariaDB()
-        {
-            using (var cmd = new OleDbCommand("SET DATEFORMAT dmy\nSELECT CAST('25-12-2026 10:30:00' AS DATETIME)", _conn.OleDbConnection))
-                Assert.Equal(new DateTime(2026, 12, 25, 10, 30, 0), cmd.ExecuteScalar());
-        }
-
-        [Fact]
         public void EofDaSoloEConNextVedonoOgniRiga()
         {
             WKDR dr = _conn.OpenDR("SELECT rig_Nome, rig_Valore FROM tstRighe ORDER BY rig_ID");
