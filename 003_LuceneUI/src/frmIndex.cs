@@ -19,7 +19,6 @@ namespace LuceneUI
         private ToolStripMenuItem indicizzaToolStripMenuItem;
         private ToolStripMenuItem fermaToolStripMenuItem;
         private Timer timer1;
-        private bool mbInCorso;
 
         public frmIndex()
         {
@@ -103,8 +102,6 @@ namespace LuceneUI
         /// <summary>Applies the FileToIndex queue to the index: additions, changes and removals.</summary>
         private void GestisciCoda()
         {
-            if (mbInCorso) return;
-            mbInCorso = true;
             try
             {
                 new IndexFiles().GestisciLista();
@@ -112,10 +109,6 @@ namespace LuceneUI
             catch (Exception exc)
             {
                 WKLogService.WriteLog("LUCENEUI->frmIndex.GestisciCoda() --> ", exc.Message);
-            }
-            finally
-            {
-                mbInCorso = false;
             }
         }
 

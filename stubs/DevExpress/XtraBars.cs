@@ -10,17 +10,7 @@ namespace DevExpress.XtraBars
 {
     public delegate void ItemClickEventHandler(object sender, ItemClickEventArgs e);
 
-    public class ItemClickEventArgs : EventArgs
-    {
-        public ItemClickEventArgs(BarItem item, BarItemLink link)
-        {
-            Item = item;
-            Link = link;
-        }
-
-        public BarItem Item { get; }
-        public BarItemLink Link { get; }
-    }
+    public class ItemClickEventArgs : EventArgs { }
 
     public class BarManager
     {
@@ -31,18 +21,16 @@ namespace DevExpress.XtraBars
     {
         public BarItem(BarManager manager, string caption)
         {
-            Manager = manager;
             Caption = caption;
         }
 
-        public BarManager Manager { get; }
         public string Caption { get; set; }
         public int ImageIndex { get; set; } = -1;
         public event ItemClickEventHandler ItemClick;
 
-        internal void PerformClick(BarItemLink link)
+        internal void PerformClick()
         {
-            ItemClick?.Invoke(this, new ItemClickEventArgs(this, link));
+            ItemClick?.Invoke(this, new ItemClickEventArgs());
         }
     }
 
@@ -68,9 +56,6 @@ namespace DevExpress.XtraBars
 
     public class Bar
     {
-        public Bar(BarManager manager) { Manager = manager; }
-
-        public BarManager Manager { get; }
         public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
         internal event EventHandler Changed;
 

@@ -37,7 +37,7 @@ namespace DevExpress.XtraPrinting
 
     public class PdfExportOptions
     {
-        /// <summary>Pages to export, numbered from 1: "3", "1-10", "1,4-6"; empty for all.</summary>
+        /// <summary>Pages to export, numbered from 1: "3", "1-10"; empty for all.</summary>
         public string PageRange { get; set; } = string.Empty;
     }
 
@@ -105,23 +105,14 @@ namespace DevExpress.XtraPrinting
             ScrittorePdf.Scrivi(this, path, PagineRichieste(options.PageRange));
         }
 
-        /// <summary>Indexes (from 0) of the pages a range such as "1-10" or "2,5-7" names; all pages when it is empty.</summary>
+        /// <summary>Indexes (from 0) of the pages a range such as "1-10" names; all pages when it is empty.</summary>
         internal List<int> PagineRichieste(string range)
         {
+            string[] estremi = string.IsNullOrWhiteSpace(range) ? new[] { "1", Pages.Count.ToString() } : range.Split('-');
+            int da = int.Parse(estremi[0].Trim());
+            int a = estremi.Length > 1 ? int.Parse(estremi[1].Trim()) : da;
             List<int> pagine = new List<int>();
-            if (string.IsNullOrWhiteSpace(range))
-            {
-                for (int i = 0; i < Pages.Count; i++) pagine.Add(i);
-                return pagine;
-            }
-            foreach (string parte in range.Split(','))
-            {
-                string[] estremi = parte.Split('-');
-                int da = int.Parse(estremi[0].Trim());
-                int a = estremi.Length > 1 ? int.Parse(estremi[1].Trim()) : da;
-                for (int n = da; n <= a; n++)
-                    if (n >= 1 && n <= Pages.Count) pagine.Add(n - 1);
-            }
+            for (int n = Math.Max(da, 1); n <= Math.Min(a, Pages.Count); n++) pagine.Add(n - 1);
             return pagine;
         }
 
@@ -135,7 +126,7 @@ namespace DevExpress.XtraPrinting
             {
                 g.Clear(Color.White);
                 Watermark w = pagina.Watermark;
-                if (w != null && w.Image != null && w.ShowBehind) g.DrawImage(w.Image, 0, 0, bmp.Width, bmp.Height);
+                if (w != null && w.Image != null) g.DrawImage(w.Image, 0, 0, bmp.Width, bmp.Height);
                 g.ScaleTransform(scala, scala);
                 foreach (ElementoStampa e in pagina.Elementi)
                 {
@@ -153,8 +144,6 @@ namespace DevExpress.XtraPrinting
                             g.DrawString(e.Testo, f, b, r, sf);
                     }
                 }
-                g.ResetTransform();
-                if (w != null && w.Image != null && !w.ShowBehind) g.DrawImage(w.Image, 0, 0, bmp.Width, bmp.Height);
             }
             return bmp;
         }
@@ -189,9 +178,8 @@ namespace DevExpress.XtraPrinting
                     Page pagina = ps.Pages[index];
                     iTextSharp.text.pdf.PdfContentByte cb = writer.DirectContent;
                     Watermark w = pagina.Watermark;
-                    if (w != null && w.Image != null && w.ShowBehind) Sfondo(cb, w.Image, larghezza, altezza);
+                    if (w != null && w.Image != null) Sfondo(cb, w.Image, larghezza, altezza);
                     foreach (ElementoStampa e in pagina.Elementi) Testo(cb, e, altezza);
-                    if (w != null && w.Image != null && !w.ShowBehind) Sfondo(cb, w.Image, larghezza, altezza);
                     writer.PageEmpty = false;
                     doc.NewPage();
                 }
@@ -384,7 +372,7 @@ namespace DevExpress.XtraPrinting
                 Testo = c.Text ?? string.Empty,
                 Font = c.FontStampa,
                 Colore = c.ColoreStampa,
-                Allineamento = c.AllineamentoStampa,
+                Allineamento = c.TextAlignment,
                 ACapo = c.WordWrap,
                 Padding = c.Padding,
             };
@@ -398,7 +386,7 @@ namespace DevExpress.XtraPrinting.Drawing
 {
     public enum ImageViewMode { Clip, Stretch, Zoom }
 
-    /// <summary>A page's background image; the stand-in stretches it over the whole page.</summary>
+    /// <summary>A page's background image; the stand-in stretches it over the whole page, behind the labels.</summary>
     public class Watermark
     {
         public Image Image { get; set; }
@@ -432,7 +420,7 @@ namespace DevExpress.XtraPrinting.Preview
             Controls.Add(m_barra);
 
             PrintBarManager = new BarManager();
-            Bar barra = new Bar(PrintBarManager);
+            Bar barra = new Bar();
             PrintBarManager.Bars.Add(barra);
             barra.AddItem(new BarButtonItem(PrintBarManager, "<<")).Item.ItemClick += (s, e) => MostraPagina(0);
             barra.AddItem(new BarButtonItem(PrintBarManager, "<")).Item.ItemClick += (s, e) => MostraPagina(m_pagina - 1);
@@ -453,10 +441,7 @@ namespace DevExpress.XtraPrinting.Preview
         {
             m_barra.Items.Clear();
             foreach (BarItemLink link in PrintBarManager.Bars[0].ItemLinks)
-            {
-                BarItemLink l = link;
-                m_barra.Items.Add(new ToolStripButton(l.Item.Caption, null, (s, e) => l.Item.PerformClick(l)));
-            }
+                m_barra.Items.Add(new ToolStripButton(link.Item.Caption, null, (s, e) => link.Item.PerformClick()));
         }
 
         protected override void OnLoad(EventArgs e)

@@ -33,11 +33,10 @@ namespace DevExpress.XtraReports.UI
         public string Name { get; set; }
         public Font Font { get; set; }
         public Color ForeColor { get; set; } = Color.Empty;
-        public TextAlignment? TextAlignment { get; set; }
         public PaddingInfo Padding { get; set; }
     }
 
-    public class XRControlStyleSheet : IEnumerable<XRControlStyle>
+    public class XRControlStyleSheet
     {
         private readonly List<XRControlStyle> m_stili = new List<XRControlStyle>();
 
@@ -47,9 +46,6 @@ namespace DevExpress.XtraReports.UI
         {
             get { return m_stili.Find(s => s.Name == name); }
         }
-
-        public IEnumerator<XRControlStyle> GetEnumerator() { return m_stili.GetEnumerator(); }
-        IEnumerator IEnumerable.GetEnumerator() { return GetEnumerator(); }
     }
 
     public class XRControl : Component
@@ -58,8 +54,6 @@ namespace DevExpress.XtraReports.UI
         private Font m_font;
         private Color m_foreColor = Color.Empty;
         private TextAlignment? m_textAlignment;
-
-        public XRControl() { }
 
         public XRControl Parent { get; internal set; }
         public virtual string Text { get; set; } = string.Empty;
@@ -145,15 +139,6 @@ namespace DevExpress.XtraReports.UI
             {
                 XRControlStyle style = Style;
                 return style != null && !style.ForeColor.IsEmpty && StylePriority.UseForeColor ? style.ForeColor : ForeColor;
-            }
-        }
-
-        internal TextAlignment AllineamentoStampa
-        {
-            get
-            {
-                XRControlStyle style = Style;
-                return style != null && style.TextAlignment.HasValue && StylePriority.UseTextAlignment ? style.TextAlignment.Value : TextAlignment;
             }
         }
     }

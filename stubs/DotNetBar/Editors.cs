@@ -29,10 +29,7 @@ namespace DevComponents.DotNetBar
     public enum eStyleBorderType
     {
         None,
-        Solid,
-        Dash,
-        Dot,
-        Double
+        Solid
     }
 
     /// <summary>The look of an element, as the designer sets it.</summary>
@@ -95,7 +92,7 @@ namespace DevComponents.Editors.DateTimeAdv
         public DayOfWeek FirstDayOfWeek { get; set; }
     }
 
-    /// <summary>A date input that may be empty: Text is "" or the date as dd/MM/yyyy; Value is the date, DateTime.MinValue when empty.</summary>
+    /// <summary>A date input over a text box: its Text is the date, "" when it is empty.</summary>
     public class DateTimeInput : TextBox, System.ComponentModel.ISupportInitialize
     {
         public void BeginInit() { }
@@ -103,16 +100,5 @@ namespace DevComponents.Editors.DateTimeAdv
         public DevComponents.DotNetBar.ElementStyle BackgroundStyle { get; } = new DevComponents.DotNetBar.ElementStyle();
         public DevComponents.Editors.InputButtonSettings ButtonDropDown { get; } = new DevComponents.Editors.InputButtonSettings();
         public MonthCalendarSettings MonthCalendar { get; } = new MonthCalendarSettings();
-
-        public DateTime Value
-        {
-            get
-            {
-                DateTime data;
-                return DateTime.TryParse(Text, CultureInfo.CurrentCulture, DateTimeStyles.None, out data) ? data : DateTime.MinValue;
-            }
-            set { Text = value == DateTime.MinValue ? "" : value.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture); }
-        }
-
     }
 }

@@ -88,12 +88,10 @@ namespace HubSdi
             ns.AddNamespace("h", Ns);
             XmlElement richiesta = (XmlElement)doc.SelectSingleNode("/s:Envelope/s:Body/*", ns);
             XmlElement input = (XmlElement)richiesta.SelectSingleNode("h:input", ns);
-            string cliente = Testo(input, "h:Cliente/h:CodiceCliente", ns), password = Testo(input, "h:Cliente/h:PasswordServizi", ns);
+            string cliente = Testo(input, "h:Cliente/h:CodiceCliente", ns);
 
             string risultato;
-            if (cliente == "" || password == "")
-                risultato = Esito(null, "Credenziali del cliente mancanti.");
-            else if (richiesta.LocalName == "SendInvoice")
+            if (richiesta.LocalName == "SendInvoice")
                 risultato = Invio(input, ns, cliente);
             else
             {

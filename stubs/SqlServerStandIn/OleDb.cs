@@ -10,7 +10,6 @@ namespace SqlServerStandIn
 {
     public class OleDbConnection : SqlConnection
     {
-        public OleDbConnection() { }
         public OleDbConnection(string connectionString) : base(connectionString) { }
     }
 
@@ -31,7 +30,6 @@ namespace SqlServerStandIn
 
     public class OleDbCommand : SqlCommand
     {
-        public OleDbCommand() : this("", null) { }
         public OleDbCommand(string cmdText) : this(cmdText, null) { }
         public OleDbCommand(string cmdText, SqlConnection connection) : base(cmdText, connection, new OleDbParameterCollection()) { }
         public OleDbCommand(string cmdText, SqlConnection connection, SqlTransaction transaction) : this(cmdText, connection) { Transaction = transaction; }
@@ -52,7 +50,6 @@ namespace SqlServerStandIn
 
     public class OleDbDataAdapter : SqlDataAdapter
     {
-        public OleDbDataAdapter() { }
         public OleDbDataAdapter(OleDbCommand selectCommand) : base(selectCommand) { }
         public OleDbDataAdapter(string selectCommandText, SqlConnection selectConnection) : base(new OleDbCommand(selectCommandText, selectConnection)) { }
     }

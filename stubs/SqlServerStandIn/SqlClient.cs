@@ -23,7 +23,6 @@ namespace SqlServerStandIn
         internal bool DateFormatDmy;
         internal SqlTransaction TransazioneAttiva;
 
-        public SqlConnection() { }
         public SqlConnection(string connectionString) { _connectionString = connectionString ?? ""; }
 
         public override string ConnectionString { get { return _connectionString; } set { _connectionString = value ?? ""; } }
@@ -107,7 +106,6 @@ namespace SqlServerStandIn
         }
 
         protected override DbCommand CreateDbCommand() { return new SqlCommand("", this); }
-        public new SqlCommand CreateCommand() { return new SqlCommand("", this); }
     }
 
     public class SqlTransaction : DbTransaction
@@ -126,7 +124,6 @@ namespace SqlServerStandIn
         public SqlParameter() { }
         public SqlParameter(string parameterName, object value) { ParameterName = parameterName; Value = value; }
         public SqlParameter(string parameterName, SqlDbType dbType) { ParameterName = parameterName; SqlDbType = dbType; }
-        public SqlParameter(string parameterName, SqlDbType dbType, int size) : this(parameterName, dbType) { Size = size; }
 
         public SqlDbType SqlDbType { get; set; }
         public override DbType DbType { get; set; }
@@ -145,8 +142,6 @@ namespace SqlServerStandIn
         protected readonly List<DbParameter> Lista = new List<DbParameter>();
 
         public SqlParameter Add(SqlParameter value) { Lista.Add(value); return value; }
-        public SqlParameter Add(string parameterName, SqlDbType sqlDbType) { return Add(new SqlParameter(parameterName, sqlDbType)); }
-        public SqlParameter Add(string parameterName, SqlDbType sqlDbType, int size) { return Add(new SqlParameter(parameterName, sqlDbType, size)); }
         public SqlParameter AddWithValue(string parameterName, object value) { return Add(new SqlParameter(parameterName, value)); }
         public new SqlParameter this[int index] { get { return (SqlParameter)Lista[index]; } set { Lista[index] = value; } }
         public new SqlParameter this[string parameterName] { get { return (SqlParameter)Lista[IndexOf(parameterName)]; } set { Lista[IndexOf(parameterName)] = value; } }
@@ -177,10 +172,7 @@ namespace SqlServerStandIn
         private SqlConnection _connessione;
         private readonly SqlParameterCollection _parametri;
 
-        public SqlCommand() : this("", null) { }
-        public SqlCommand(string cmdText) : this(cmdText, null) { }
         public SqlCommand(string cmdText, SqlConnection connection) : this(cmdText, connection, new SqlParameterCollection()) { }
-        public SqlCommand(string cmdText, SqlConnection connection, SqlTransaction transaction) : this(cmdText, connection) { Transaction = transaction; }
         protected SqlCommand(string cmdText, SqlConnection connection, SqlParameterCollection parametri)
         {
             CommandText = cmdText ?? "";
@@ -316,9 +308,7 @@ namespace SqlServerStandIn
 
     public class SqlDataAdapter : DbDataAdapter
     {
-        public SqlDataAdapter() { }
         public SqlDataAdapter(SqlCommand selectCommand) { SelectCommand = selectCommand; }
-        public SqlDataAdapter(string selectCommandText, SqlConnection selectConnection) : this(new SqlCommand(selectCommandText, selectConnection)) { }
         public new SqlCommand SelectCommand { get { return (SqlCommand)base.SelectCommand; } set { base.SelectCommand = value; } }
     }
 }

@@ -74,7 +74,7 @@ namespace TorreTo.Tests
                 Esegui(n, "DELETE FROM cntSedi WHERE sed_Codice IN ('ZZMI', 'ZZRM')");
                 Esegui(n, "INSERT INTO cntSedi (sed_Codice, sed_Descrizione) VALUES ('ZZMI', 'zz Milano'), ('ZZRM', 'zz Roma')");
                 Esegui(n, "DELETE FROM cntRiepiloghi WHERE rie_Riepilogo = 'ZZR'");
-                Esegui(n, "INSERT INTO cntRiepiloghi (rie_Riepilogo, rie_Codice, rie_Descrizione, rie_Conto) VALUES ('ZZR', '1 PL', 'Personale', 'Z61'), ('ZZR', '3 ALSA', 'Struttura', 'Z63')");
+                Esegui(n, "INSERT INTO cntRiepiloghi (rie_Riepilogo, rie_Codice, rie_Conto) VALUES ('ZZR', '1 PL', 'Z61'), ('ZZR', '3 ALSA', 'Z63')");
                 Esegui(n, "DELETE FROM cntMovimenti WHERE mov_CodiceContab = 'ZZC1'");
                 string mov = "INSERT INTO cntMovimenti (mov_CodiceContab, mov_Data, mov_Conto, mov_CodSede, mov_Importo) VALUES ('ZZC1', ?, ?, ?, ?)";
                 Esegui(n, mov, new DateTime(Anno - 2, 1, 15), "Z61.01", "ZZMI", 100);

@@ -54,7 +54,6 @@ namespace oaInterPratica.Tests
         public void VisGestLVRestituisceIlCancelAlServer()
         {
             var server = new ServerOaInterPratica(typeof(__CVisGestLV));
-            var punto = server.Punti[typeof(__CVisGestLV).GUID];
             var eventi = Provider<__CVisGestLV_Event>(server);
 
             int spostaSu = 0;

@@ -8,7 +8,6 @@ namespace SNControlloDiGestione.WKCdGDataModelObjects
     /// </summary>
     public class WKCdGRicavoAnno
     {
-        public int ID { get; set; }
         public int Anno { get; set; }
         public int Mese { get; set; }
         public int IDNotaio { get; set; }

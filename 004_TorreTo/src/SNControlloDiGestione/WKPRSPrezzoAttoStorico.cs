@@ -18,10 +18,9 @@ namespace SNControlloDiGestione.WKCdGDataModelObjects
             _conn = conn;
         }
 
-        /// <summary>I costi storici di un riferimento in un anno e mese (ogni notaio e sede), con i dettagli.</summary>
+        /// <summary>I costi storici di un riferimento in un anno e mese (ogni notaio e sede).</summary>
         public void Load(List<WKCdGPrezzoAttoStorico> lista, int idRiferimento, int anno, int mese)
         {
-            List<WKCdGPrezzoAttoStorico> letti = new List<WKCdGPrezzoAttoStorico>();
             WKPRSSql.Leggi(_conn, "SELECT pas_ID, pas_Anno, pas_Mese, pas_IDRiferimento, pas_IDNotaio, pas_CodSede, pas_DescrSede, pas_CodASA, pas_DescrASA, " +
                                   "pas_NroAtti, pas_Ricavo, pas_Costo, pas_CostoAtto, pas_PrezzoAtto FROM cdaPrezzoAttoStorico " +
                                   "WHERE pas_IDRiferimento = ? AND pas_Anno = ? AND pas_Mese = ? ORDER BY pas_ID", delegate (IDataRecord dr)
@@ -41,25 +40,8 @@ namespace SNControlloDiGestione.WKCdGDataModelObjects
                 prezzo.Costo = WKPRSSql.Numero(dr, "pas_Costo");
                 prezzo.CostoAtto = WKPRSSql.Numero(dr, "pas_CostoAtto");
                 prezzo.PrezzoAtto = WKPRSSql.Numero(dr, "pas_PrezzoAtto");
-                letti.Add(prezzo);
+                lista.Add(prezzo);
             }, idRiferimento, anno, mese);
-
-            foreach (WKCdGPrezzoAttoStorico prezzo in letti)
-            {
-                WKPRSSql.Leggi(_conn, "SELECT dps_ID, dps_IDPrezzoStorico, dps_CodCostoASA, dps_DescrCostoASA, dps_Valore, dps_CostoAtto " +
-                                      "FROM cdaDettaglioPrezzoAttoStorico WHERE dps_IDPrezzoStorico = ? ORDER BY dps_ID", delegate (IDataRecord dr)
-                {
-                    WKCdGDettaglioPrezzoAttoStorico dettaglio = new WKCdGDettaglioPrezzoAttoStorico();
-                    dettaglio.ID = WKPRSSql.Intero(dr, "dps_ID");
-                    dettaglio.IDPrezzoStorico = WKPRSSql.Intero(dr, "dps_IDPrezzoStorico");
-                    dettaglio.CodCostoASA = WKPRSSql.Testo(dr, "dps_CodCostoASA");
-                    dettaglio.DescrCostoASA = WKPRSSql.Testo(dr, "dps_DescrCostoASA");
-                    dettaglio.Valore = WKPRSSql.Numero(dr, "dps_Valore");
-                    dettaglio.CostoAtto = WKPRSSql.Numero(dr, "dps_CostoAtto");
-                    prezzo.Dettagli.Add(dettaglio);
-                }, prezzo.ID);
-            }
-            lista.AddRange(letti);
         }
 
         public void DeleteAll(List<WKCdGPrezzoAttoStorico> lista)

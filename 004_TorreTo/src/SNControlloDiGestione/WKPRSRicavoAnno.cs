@@ -18,7 +18,7 @@ namespace SNControlloDiGestione.WKCdGDataModelObjects
         /// <summary>I ricavi di un anno, riferimento, notaio e mese in una sede; la sede "tutte" li prende di ogni sede.</summary>
         public void Load(List<WKCdGRicavoAnno> lista, int anno, int idRiferimento, int idNotaio, int mese, string codSede)
         {
-            string sql = "SELECT cra_ID, cra_Anno, cra_Mese, cra_IDNotaio, cra_IDRiferimento, cra_CodSede, cra_DescrSede, cra_CodASA, cra_DescrASA, cra_NroAtti, cra_Valore, cra_Percentuale " +
+            string sql = "SELECT cra_Anno, cra_Mese, cra_IDNotaio, cra_IDRiferimento, cra_CodSede, cra_DescrSede, cra_CodASA, cra_DescrASA, cra_NroAtti, cra_Valore, cra_Percentuale " +
                          "FROM cdaRicaviAnno WHERE cra_Anno = ? AND cra_IDRiferimento = ? AND cra_IDNotaio = ? AND cra_Mese = ?";
             List<object> valori = new List<object> { anno, idRiferimento, idNotaio, mese };
             if (!string.Equals(codSede, "tutte", StringComparison.OrdinalIgnoreCase))
@@ -29,7 +29,6 @@ namespace SNControlloDiGestione.WKCdGDataModelObjects
             WKPRSSql.Leggi(_conn, sql + " ORDER BY cra_ID", delegate (IDataRecord dr)
             {
                 WKCdGRicavoAnno ricavo = new WKCdGRicavoAnno();
-                ricavo.ID = WKPRSSql.Intero(dr, "cra_ID");
                 ricavo.Anno = WKPRSSql.Intero(dr, "cra_Anno");
                 ricavo.Mese = WKPRSSql.Intero(dr, "cra_Mese");
                 ricavo.IDNotaio = WKPRSSql.Intero(dr, "cra_IDNotaio");
@@ -53,7 +52,7 @@ namespace SNControlloDiGestione.WKCdGDataModelObjects
 
         public void Save(WKCdGRicavoAnno ricavo)
         {
-            ricavo.ID = WKPRSSql.Inserisci(_conn, "INSERT INTO cdaRicaviAnno (cra_Anno, cra_Mese, cra_IDNotaio, cra_IDRiferimento, cra_CodSede, cra_DescrSede, cra_CodASA, cra_DescrASA, " +
+            WKPRSSql.Esegui(_conn, "INSERT INTO cdaRicaviAnno (cra_Anno, cra_Mese, cra_IDNotaio, cra_IDRiferimento, cra_CodSede, cra_DescrSede, cra_CodASA, cra_DescrASA, " +
                                            "cra_NroAtti, cra_Valore, cra_Percentuale) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)",
                                            ricavo.Anno, ricavo.Mese, ricavo.IDNotaio, ricavo.IDRiferimento, ricavo.CodSede ?? "", ricavo.DescrSede ?? "",
                                            ricavo.CodASA ?? "", ricavo.DescrASA ?? "", ricavo.NroAtti, ricavo.Valore, ricavo.Percentuale);

@@ -13,7 +13,6 @@ namespace SuiteNotaro.WKContabilizzazione
         private readonly List<double> _listaImportiMese = new List<double>(new double[12]);
 
         public string Codice { get; set; } = "";
-        public string Descrizione { get; set; } = "";
         public double Valore { get; set; }
         public double Percentuale { get; set; }
 

@@ -3,7 +3,6 @@ namespace SuiteNotaro.WKContabilizzazione
     /// <summary>Una voce di costo ASA (tabella cntCostiASA).</summary>
     public class WKContabCostoASA
     {
-        public int ID { get; set; }
         public string CodASACosto { get; set; } = "";
         public string DescrCosto { get; set; } = "";
     }
@@ -11,7 +10,6 @@ namespace SuiteNotaro.WKContabilizzazione
     /// <summary>Un'area ASA dei ricavi (tabella cntAreeASA).</summary>
     public class WKContabAreaASA
     {
-        public int ID { get; set; }
         public string CodASAArea { get; set; } = "";
         public string DescrArea { get; set; } = "";
     }

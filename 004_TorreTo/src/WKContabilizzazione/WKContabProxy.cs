@@ -47,11 +47,10 @@ namespace SuiteNotaro.WKContabilizzazione
                 WKCRipilogoCollection voci = new WKCRipilogoCollection();
                 using (WKConnection conn = Apri())
                 {
-                    WKPRSSql.Leggi(conn, "SELECT DISTINCT rie_Codice, rie_Descrizione FROM cntRiepiloghi WHERE rie_Riepilogo = ? ORDER BY rie_Codice", delegate (IDataRecord dr)
+                    WKPRSSql.Leggi(conn, "SELECT DISTINCT rie_Codice FROM cntRiepiloghi WHERE rie_Riepilogo = ? ORDER BY rie_Codice", delegate (IDataRecord dr)
                     {
                         WKCRiepilogo voce = new WKCRiepilogo();
                         voce.Codice = WKPRSSql.Testo(dr, "rie_Codice");
-                        voce.Descrizione = WKPRSSql.Testo(dr, "rie_Descrizione");
                         if (voci[voce.Codice] == null)
                             voci.Add(voce);
                     }, riepilogo ?? "");
@@ -93,11 +92,10 @@ namespace SuiteNotaro.WKContabilizzazione
         {
             List<WKContabCostoASA> costi = new List<WKContabCostoASA>();
             using (WKConnection conn = Apri())
-                WKPRSSql.Leggi(conn, "SELECT cas_ID, cas_Codice, cas_Descrizione FROM cntCostiASA WHERE (? = 0 OR cas_ID = ?) AND (? = 0 OR cas_Attivo = 1) ORDER BY cas_Codice",
+                WKPRSSql.Leggi(conn, "SELECT cas_Codice, cas_Descrizione FROM cntCostiASA WHERE (? = 0 OR cas_ID = ?) AND (? = 0 OR cas_Attivo = 1) ORDER BY cas_Codice",
                     delegate (IDataRecord dr)
                     {
                         WKContabCostoASA costo = new WKContabCostoASA();
-                        costo.ID = WKPRSSql.Intero(dr, "cas_ID");
                         costo.CodASACosto = WKPRSSql.Testo(dr, "cas_Codice");
                         costo.DescrCosto = WKPRSSql.Testo(dr, "cas_Descrizione");
                         costi.Add(costo);
@@ -110,11 +108,10 @@ namespace SuiteNotaro.WKContabilizzazione
         {
             List<WKContabAreaASA> aree = new List<WKContabAreaASA>();
             using (WKConnection conn = Apri())
-                WKPRSSql.Leggi(conn, "SELECT aas_ID, aas_Codice, aas_Descrizione FROM cntAreeASA WHERE (? = 0 OR aas_ID = ?) ORDER BY aas_Codice",
+                WKPRSSql.Leggi(conn, "SELECT aas_Codice, aas_Descrizione FROM cntAreeASA WHERE (? = 0 OR aas_ID = ?) ORDER BY aas_Codice",
                     delegate (IDataRecord dr)
                     {
                         WKContabAreaASA area = new WKContabAreaASA();
-                        area.ID = WKPRSSql.Intero(dr, "aas_ID");
                         area.CodASAArea = WKPRSSql.Testo(dr, "aas_Codice");
                         area.DescrArea = WKPRSSql.Testo(dr, "aas_Descrizione");
                         aree.Add(area);

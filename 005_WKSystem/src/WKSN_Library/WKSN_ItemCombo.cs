@@ -3,8 +3,6 @@ namespace WKSN_Library
     /// <summary>An item of the suite's combo lists: an ID and its description.</summary>
     public class WKSN_ItemCombo
     {
-        public WKSN_ItemCombo() { }
-
         public WKSN_ItemCombo(int id, string descrizione)
         {
             ID = id;
@@ -13,8 +11,6 @@ namespace WKSN_Library
 
         public int ID { get; set; }
         public string Descrizione { get; set; } = "";
-
-        public override string ToString() { return Descrizione; }
     }
 
     /// <summary>A riferimento (ID) with one of its notai (IDNotaio, 0 for the riferimento as a whole).</summary>
@@ -43,7 +39,5 @@ namespace WKSN_Library
         public int ID { get; set; }
         public string Codice { get; set; } = "";
         public string Descrizione { get; set; } = "";
-
-        public override string ToString() { return Descrizione; }
     }
 }

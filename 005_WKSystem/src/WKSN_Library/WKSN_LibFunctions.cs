@@ -12,8 +12,6 @@ namespace WKSN_Library
     /// </summary>
     public static class WKSN_LibFunctions
     {
-        public const string ChiaveStoricoNumAnni = "ABACO_STORICO_NUMANNI";
-
         /// <summary>Every riferimento (ID, description), by description.</summary>
         public static ArrayList GetLista_Riferimenti(WKConnection conn)
         {
@@ -76,7 +74,7 @@ namespace WKSN_Library
         public static int GetABACOStoricoNumAnniConfig(WKConnection conn)
         {
             int anni;
-            return int.TryParse(WKSN_LibQuery.GetValoreConfigurazione(conn, 0, 0, 0, ChiaveStoricoNumAnni), out anni) ? anni : 0;
+            return int.TryParse(WKSN_LibQuery.GetValoreConfigurazione(conn, 0, 0, 0, "ABACO_STORICO_NUMANNI"), out anni) ? anni : 0;
         }
 
         private static DataTable Leggi(WKConnection conn, string sql, params object[] valori)

@@ -3,7 +3,7 @@ using WKSystem.WKServicesLibrary;
 namespace WKSN_Library
 {
     /// <summary>The suite's installation settings, from the registry (Notaro98 key, the user's before the machine's).</summary>
-    public static partial class WKSN_Reg
+    public static class WKSN_Reg
     {
         /// <summary>The installation's main folder (PathMain), the user's key before the machine's.</summary>
         public static string sn_PathMain

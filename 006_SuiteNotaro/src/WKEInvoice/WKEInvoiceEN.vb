@@ -89,7 +89,6 @@ Namespace Global.WKEInvoiceEN
 
     Public Class IndirizzoType
         Public Indirizzo As String
-        Public NumeroCivico As String
         Public CAP As String
         Public Comune As String
         Public Provincia As String
@@ -353,25 +352,12 @@ Namespace Global.WKEInvoiceEN
 
     Public Enum TipoDocumentoType
         TD01
-        TD02
-        TD03
-        TD04
-        TD05
-        TD06
         TD08
         TD09
         TD16
         TD17
         TD18
         TD19
-        TD20
-        TD21
-        TD22
-        TD23
-        TD24
-        TD25
-        TD26
-        TD27
         TD28
         <XmlEnum("1")> Item1
         <XmlEnum("7")> Item7

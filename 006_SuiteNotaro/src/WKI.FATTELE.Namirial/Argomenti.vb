@@ -35,11 +35,7 @@ Namespace Global.WKI.FATTELE.Namirial
 	<DataContract(Namespace:=NamirialIntegrationService.NamespaceHub)>
 	Public MustInherit Class InputArgs
 		<DataMember()> Public Property Cliente As Identity
-		Public Property EndpointConfiguration As EndpointConfiguration
-
-		Protected Sub New()
-			EndpointConfiguration = New EndpointConfiguration()
-		End Sub
+		Public Property EndpointConfiguration As New EndpointConfiguration()
 	End Class
 
 	<DataContract(Namespace:=NamirialIntegrationService.NamespaceHub)>

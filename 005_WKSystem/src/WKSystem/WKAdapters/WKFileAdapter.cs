@@ -7,7 +7,7 @@ using UglyToad.PdfPig.Content;
 namespace WKSystem.WKAdapters
 {
     /// <summary>The text of a plain file, of a PDF (through PdfPig) and of a web archive (.mht, a MIME message).</summary>
-    public class WKFileAdapter : IDisposable
+    public class WKFileAdapter
     {
         public WKAdapterProperties Properties { get; } = new WKAdapterProperties();
 
@@ -43,10 +43,6 @@ namespace WKSystem.WKAdapters
             if (archivio.HtmlBody != null)
                 return WKAdapterProperties.TestoDaHtml(archivio.HtmlBody.GetBodyAsText());
             return "";
-        }
-
-        public void Dispose()
-        {
         }
     }
 }

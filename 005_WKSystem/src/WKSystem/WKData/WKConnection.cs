@@ -17,7 +17,6 @@ namespace WKSystem.WKData
         private OleDbConnection _connessione;
         private SqlTransaction _transazione;
 
-        public eWKProduct Product { get; private set; }
         public eWKDataProvider Provider { get; set; } = eWKDataProvider.SQLServer;
         public string Server { get; set; } = "";
         public string DataSource { get; set; } = "";
@@ -29,7 +28,6 @@ namespace WKSystem.WKData
 
         public WKConnection(eWKProduct product)
         {
-            Product = product;
             string chiave, server = "SERVER", database = "DATABASE";
             switch (product)
             {

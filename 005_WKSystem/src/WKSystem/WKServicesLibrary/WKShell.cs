@@ -7,10 +7,6 @@ namespace WKSystem.WKServicesLibrary
     /// <summary>The shell's services the suite uses: a file's network name and the target of a shortcut (.lnk).</summary>
     public class WKShell
     {
-        public WKShell()
-        {
-        }
-
         /// <summary>The UNC name of a file on a mapped drive; a path on no mapped drive (as every path here) is its own name.</summary>
         public string GetUNCNameFromFile(string path)
         {
