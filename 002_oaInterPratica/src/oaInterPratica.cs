@@ -10,27 +10,27 @@ namespace oaInterPratica
 	public class CParamImpVisuraClass : _CParamImpVisura, CParamImpVisura
 	{
 		[global::System.Runtime.InteropServices.DispId(1610809344)]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern void Clear();
 
 		[global::System.Runtime.InteropServices.DispId(1745027074)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern void set_eRichiestaVisuraPlanimetrica([In][Out] ref EnumRichiestaVisuraPlanimetrica p0);
 
 		[global::System.Runtime.InteropServices.DispId(1745027074)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern EnumRichiestaVisuraPlanimetrica get_eRichiestaVisuraPlanimetrica();
 
 		[global::System.Runtime.InteropServices.DispId(1745027073)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern void set_sNomefileXMLCompletoDaModif([In][Out][MarshalAs(UnmanagedType.BStr)] ref string p0);
 
 		[global::System.Runtime.InteropServices.DispId(1745027073)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		[return: MarshalAs(UnmanagedType.BStr)]
 		public virtual extern string get_sNomefileXMLCompletoDaModif();
 	}
@@ -130,79 +130,83 @@ namespace oaInterPratica
 	{
 		[global::System.Runtime.InteropServices.DispId(1745027076)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern void set_ChangeNroOrdine([In][Out] ref bool p0);
 
 		[global::System.Runtime.InteropServices.DispId(1745027076)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern bool get_ChangeNroOrdine();
 
 		[global::System.Runtime.InteropServices.DispId(1745027075)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern void set_ColonnaNroOrdine([In][Out] ref int p0);
 
 		[global::System.Runtime.InteropServices.DispId(1745027075)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern int get_ColonnaNroOrdine();
 
 		[global::System.Runtime.InteropServices.DispId(1745027074)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern void set_ChangeOnlyLview([In][Out] ref bool p0);
 
 		[global::System.Runtime.InteropServices.DispId(1745027074)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern bool get_ChangeOnlyLview();
 
 		[global::System.Runtime.InteropServices.DispId(1745027073)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern void set_itemCollegato([In][Out] ref bool p0);
 
 		[global::System.Runtime.InteropServices.DispId(1745027073)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern bool get_itemCollegato();
 
 		[global::System.Runtime.InteropServices.DispId(1745027072)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern void set_AddWithKey([In][Out] ref bool p0);
 
 		[global::System.Runtime.InteropServices.DispId(1745027072)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern bool get_AddWithKey();
 
 		[global::System.Runtime.InteropServices.DispId(1610809349)]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern void initControlAndGet([In][Out][MarshalAs(UnmanagedType.IDispatch)] ref object myCol, [In][Out][MarshalAs(UnmanagedType.IDispatch)] ref object myLview, [In][Out][MarshalAs(UnmanagedType.IDispatch)] ref object hookedCmdFrecciaSu, [In][Out][MarshalAs(UnmanagedType.IDispatch)] ref object hookedCmdFrecciaGiu);
 
 		[global::System.Runtime.InteropServices.DispId(1610809352)]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern void AbilitaFrecce();
 
 		[global::System.Runtime.InteropServices.DispId(1610809353)]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern void DisabilitaFrecce();
 
 		[global::System.Runtime.InteropServices.DispId(1745027083)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern void set_NroOrdineInOggetto([In][Out] ref bool p0);
 
 		[global::System.Runtime.InteropServices.DispId(1745027083)]
 		[global::System.Runtime.CompilerServices.SpecialName]
-		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+		[global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern bool get_NroOrdineInOggetto();
 
+		[method: global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern event __CVisGestLV_SpostaSuEventHandler SpostaSu;
+		[method: global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern event __CVisGestLV_SpostaGiuEventHandler SpostaGiu;
+		[method: global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern event __CVisGestLV_CanSpostaSuEventHandler CanSpostaSu;
+		[method: global::System.Runtime.CompilerServices.MethodImpl(global::System.Runtime.CompilerServices.MethodImplOptions.InternalCall, MethodCodeType = global::System.Runtime.CompilerServices.MethodCodeType.Runtime)]
 		public virtual extern event __CVisGestLV_CanSpostaGiuEventHandler CanSpostaGiu;
 	}
 }

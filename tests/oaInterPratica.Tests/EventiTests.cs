@@ -79,5 +79,16 @@ namespace oaInterPratica.Tests
             ((IDisposable)eventi).Dispose();
             Assert.Empty(punto.Sink);
         }
+
+        [Theory]
+        [InlineData(typeof(CInterPraticaClass))]
+        [InlineData(typeof(CParamImpVisuraClass))]
+        [InlineData(typeof(CVisGestLVClass))]
+        public void LeChiamateDellaCoclasseVannoAlServerCom(Type coclasse)
+        {
+            // A ComImport class's member reaches the server only as runtime internalcall; else the type doesn't load.
+            foreach (MethodInfo m in coclasse.GetMethods(BindingFlags.Instance | BindingFlags.Public | BindingFlags.DeclaredOnly))
+                Assert.Equal(MethodImplAttributes.Runtime | MethodImplAttributes.InternalCall, m.GetMethodImplementationFlags());
+        }
     }
 }
