@@ -29,6 +29,12 @@ namespace CreaHeaderLight.Tests
         private readonly int _id = new Random().Next(100000, 2000000000);
         private readonly string _pathPratiche = RegistryManager.GetFileSystemValues("Notaro98").PathPratiche;
         private readonly List<Guid> _pratiche = new List<Guid>();
+        // What a run changes outside the test's own rows, put back by Dispose.
+        private readonly Dictionary<string, object> _dateHeader = new[] { "DataHeader_Pratiche", "DataHeader_Persone" }
+            .ToDictionary(c => c, c => Scalare("SELECT cfg_Valore FROM ntrConfigurazioni WHERE cfg_CodConfig = @p0", c));
+        private static readonly string _logVecchio = Path.Combine(RegistryManager.GetOldCreaHeaderValues("Notaro98").PathMain, "EXE", "CreaHeader.log");
+        private readonly string[] _righeLogVecchio = File.Exists(_logVecchio) ? File.ReadAllLines(_logVecchio) : null;
+        private readonly bool _contattiCera = Directory.Exists(Path.Combine(RegistryManager.GetFileSystemValues("Notaro98").PathPratiche, "Contatti"));
 
         private class GancioLog : ILogEventSink
         {
@@ -197,6 +203,13 @@ namespace CreaHeaderLight.Tests
             foreach (string radice in new[] { _pathPratiche, Path.Combine(_pathPratiche, "Contatti") })
                 foreach (string cartella in Directory.Exists(radice) ? Directory.GetDirectories(radice, "*" + _sfx) : new string[0])
                     Directory.Delete(cartella, true);
+            if (!_contattiCera && Directory.Exists(Path.Combine(_pathPratiche, "Contatti")))
+                Directory.Delete(Path.Combine(_pathPratiche, "Contatti"));
+            foreach (var data in _dateHeader)
+                if (data.Value == null) Esegui("DELETE FROM ntrConfigurazioni WHERE cfg_CodConfig = @p0", data.Key);
+                else Esegui("UPDATE ntrConfigurazioni SET cfg_Valore = @p1 WHERE cfg_CodConfig = @p0", data.Key, data.Value);
+            if (_righeLogVecchio == null) File.Delete(_logVecchio);
+            else File.WriteAllLines(_logVecchio, _righeLogVecchio);
         }
 
         [Fact]
@@ -263,12 +276,17 @@ namespace CreaHeaderLight.Tests
         [Fact]
         public void PersoneLanciaIlVecchioCreaHeaderEScriveLaData()
         {
-            string log = Path.Combine(RegistryManager.GetOldCreaHeaderValues("Notaro98").PathMain, "EXE", "CreaHeader.log");
+            string log = _logVecchio;
             int righe = File.Exists(log) ? File.ReadAllLines(log).Length : 0;
             var inizio = DateTime.Now.AddSeconds(-1);
+            MainViewModel finestra = null;
+            Exception errore = null;
 
-            var messaggi = Avvia();
+            // Stop pressed while the old CreaHeader runs, and again once the run is over.
+            var messaggi = Avvia(vm => { finestra = vm; _suLog = riga => { if (riga == "Start CreaHeader per Persone") try { vm.Stop(); } catch (Exception e) { errore = e; } }; });
+            finestra.Stop();
 
+            Assert.Null(errore);
             Assert.Contains(messaggi, m => m.Header == "Persone: operazione avviata");
             Assert.DoesNotContain(messaggi, m => m.IsError && m.Description.Contains("Persone"));
             Assert.EndsWith("CreaHeader /N", File.ReadAllLines(log).Skip(righe).Single());
@@ -309,6 +327,7 @@ namespace CreaHeaderLight.Tests
                 finally
                 {
                     sql.DeleteValue("***GoToHKCU");
+                    sql.Flush();
                 }
             }
 

@@ -192,10 +192,6 @@ namespace CreaHeader_Light.ViewModels
                 _eventAggregator.SendMessage(new TextLoggerMessage { IsError = true, Description = "Error: " + ex.Message, IsDisplayDateTime = true });
                 Serilog.Log.Error(ex.GetCallStackMessages());
             }
-            finally
-            {
-                _cts.Dispose();
-            }
 
 
             Serilog.Log.Information("prima del controllo di esistenza in NTRConfigurazioni");
