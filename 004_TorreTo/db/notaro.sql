@@ -7,6 +7,10 @@ ALTER TABLE ntrConfigurazioni ADD COLUMN IF NOT EXISTS cfg_Valore VARCHAR(4000) 
 ALTER TABLE ntrConfigurazioni ADD COLUMN IF NOT EXISTS cfg_IDRiferimento INT NULL;
 ALTER TABLE ntrConfigurazioni ADD COLUMN IF NOT EXISTS cfg_IDModulo INT NULL;
 ALTER TABLE ntrConfigurazioni ADD COLUMN IF NOT EXISTS cfg_IDSottoModulo INT NULL;
+-- The past years the forms compute (now-2 ... now-ABACO_STORICO_NUMANNI): 3 when setup first runs; a value set since is kept.
+INSERT INTO ntrConfigurazioni (cfg_CodConfig, cfg_IDRiferimento, cfg_IDModulo, cfg_IDSottoModulo, cfg_Valore)
+  SELECT 'ABACO_STORICO_NUMANNI', 0, 0, 0, '3' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM ntrConfigurazioni
+  WHERE cfg_CodConfig = 'ABACO_STORICO_NUMANNI' AND cfg_IDRiferimento = 0 AND cfg_IDModulo = 0 AND cfg_IDSottoModulo = 0);
 
 -- The riferimenti and their notai (WKSN_LibFunctions).
 CREATE TABLE IF NOT EXISTS opRiferimenti (rif_ID INT NOT NULL PRIMARY KEY);

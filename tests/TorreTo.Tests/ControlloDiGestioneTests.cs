@@ -17,12 +17,29 @@ namespace TorreTo.Tests
     /// <summary>
     /// 004 TorreTo's controllo di gestione: the default form's "Avanti", /SCRP, /olap and /prezzi through
     /// the program's own forms on the MariaDB that setup/setup.sh prepares (riferimento 9801 with notaio
-    /// 9811 and accounting code ZZC1, riferimento 9802 without one), and the rules they rest on.
+    /// 9811 and accounting code ZZC1, riferimento 9802 without one), and the rules they rest on. Each test leaves
+    /// rows, the DATA_ABACO_ dates and the install folders as it found them.
     /// </summary>
     [Collection("TorreTo")]
-    public class ControlloDiGestioneTests
+    public class ControlloDiGestioneTests : IDisposable
     {
         private static readonly int Anno = DateTime.Now.Year;
+        private static readonly string[] Riepiloghi = { "RIEPILOGO_9801_0", "RIEPILOGO_9801_9811", "RIEPILOGO_9802_0" };
+        private readonly List<object[]> dateAbaco = Righe(eWKProduct.suite_notaro, "SELECT cfg_CodConfig, cfg_Valore, cfg_IDRiferimento, cfg_IDModulo, cfg_IDSottoModulo " +
+                                                          "FROM ntrConfigurazioni WHERE cfg_CodConfig LIKE ?", "DATA_ABACO_%");
+        private readonly CartelleComeTrovate cartelle = new CartelleComeTrovate();
+
+        public void Dispose()
+        {
+            Pulisci();
+            using (var n = Apri(eWKProduct.suite_notaro))
+            {
+                Esegui(n, "DELETE FROM ntrConfigurazioni WHERE cfg_CodConfig LIKE ?", "DATA_ABACO_%");
+                foreach (object[] riga in dateAbaco)
+                    Esegui(n, "INSERT INTO ntrConfigurazioni (cfg_CodConfig, cfg_Valore, cfg_IDRiferimento, cfg_IDModulo, cfg_IDSottoModulo) VALUES (?, ?, ?, ?, ?)", riga);
+            }
+            cartelle.Dispose();
+        }
 
         private static WKConnection Apri(eWKProduct prodotto)
         {
@@ -61,38 +78,53 @@ namespace TorreTo.Tests
         /// <summary>Two riferimenti, their summary ZZR (1 PL = accounts Z61*, 3 ALSA = Z63*), the entries and the parcelle; nothing computed yet.</summary>
         private static void Prepara()
         {
+            Pulisci();
             using (var n = Apri(eWKProduct.suite_notaro))
             {
-                Esegui(n, "DELETE FROM opNotai WHERE not_ID = 9811");
-                Esegui(n, "DELETE FROM opRiferimenti WHERE rif_ID IN (9801, 9802)");
                 Esegui(n, "INSERT INTO opRiferimenti (rif_ID, rif_Descrizione, rif_Visibile, rif_CodContab) VALUES (9801, 'zz CdG Studio', 1, 'ZZC1'), (9802, 'zz CdG Senza Conto', 1, NULL)");
                 Esegui(n, "INSERT INTO opNotai (not_ID, not_Cognome, not_Nome, not_IDRiferimento) VALUES (9811, 'Neri', 'Paolo', 9801)");
-                foreach (string chiave in new[] { "RIEPILOGO_9801_0", "RIEPILOGO_9801_9811", "RIEPILOGO_9802_0" })
+                foreach (string chiave in Riepiloghi)
                     WKSN_LibQuery.InsertInConfigurazione(n, 0, 0, 0, "ZZR", chiave);
-                WKSN_LibQuery.InsertInConfigurazione(n, 0, 0, 0, "2", "ABACO_STORICO_NUMANNI");
                 Esegui(n, "DELETE FROM ntrConfigurazioni WHERE cfg_CodConfig LIKE 'DATA_ABACO_%'");
-                Esegui(n, "DELETE FROM cntSedi WHERE sed_Codice IN ('ZZMI', 'ZZRM')");
                 Esegui(n, "INSERT INTO cntSedi (sed_Codice, sed_Descrizione) VALUES ('ZZMI', 'zz Milano'), ('ZZRM', 'zz Roma')");
-                Esegui(n, "DELETE FROM cntRiepiloghi WHERE rie_Riepilogo = 'ZZR'");
                 Esegui(n, "INSERT INTO cntRiepiloghi (rie_Riepilogo, rie_Codice, rie_Conto) VALUES ('ZZR', '1 PL', 'Z61'), ('ZZR', '3 ALSA', 'Z63')");
-                Esegui(n, "DELETE FROM cntMovimenti WHERE mov_CodiceContab = 'ZZC1'");
                 string mov = "INSERT INTO cntMovimenti (mov_CodiceContab, mov_Data, mov_Conto, mov_CodSede, mov_Importo) VALUES ('ZZC1', ?, ?, ?, ?)";
                 Esegui(n, mov, new DateTime(Anno - 2, 1, 15), "Z61.01", "ZZMI", 100);
                 Esegui(n, mov, new DateTime(Anno - 2, 3, 10), "Z61.02", "ZZMI", 50);
                 Esegui(n, mov, new DateTime(Anno - 2, 2, 1), "Z63.01", "", 200);
                 Esegui(n, mov, new DateTime(Anno - 1, 6, 1), "Z61.01", "ZZRM", 70);
                 Esegui(n, mov, new DateTime(Anno, 1, 1), "Z61.01", "ZZRM", 30);
+            }
+            using (var c = Apri(eWKProduct.CdG))
+            {
+                foreach (string tabella in new[] { "stsRepParcIncassati", "stsRepParcSospesi" })
+                {
+                    Esegui(c, "INSERT INTO " + tabella + " (pcr_Anno, pcr_Mese, pcr_IDRiferimento, pcr_IDNotaio, pcr_CodSede, pcr_DescrSede, pcr_CodASA, pcr_DescrASA, pcr_Committente, pcr_NroAtti, pcr_Onorari, pcr_Compensi) " +
+                                 "VALUES (?, 1, 9801, 9811, 'ZZMI', 'zz Milano', 'A.1', 'Compravendite', 'Rossi', 2, 600, 1000)", Anno - 2);
+                }
+            }
+        }
+
+        /// <summary>Removes what Prepara writes and what the jobs compute from it.</summary>
+        private static void Pulisci()
+        {
+            using (var n = Apri(eWKProduct.suite_notaro))
+            {
+                Esegui(n, "DELETE FROM opNotai WHERE not_ID = 9811");
+                Esegui(n, "DELETE FROM opRiferimenti WHERE rif_ID IN (9801, 9802)");
+                foreach (string chiave in Riepiloghi)
+                    WKSN_LibQuery.DeleteInConfigurazione(n, 0, 0, 0, "", chiave);
+                Esegui(n, "DELETE FROM cntSedi WHERE sed_Codice IN ('ZZMI', 'ZZRM')");
+                Esegui(n, "DELETE FROM cntRiepiloghi WHERE rie_Riepilogo = 'ZZR'");
+                Esegui(n, "DELETE FROM cntMovimenti WHERE mov_CodiceContab = 'ZZC1'");
+                Esegui(n, "DELETE FROM cdaDettaglioPrezzoAttoStorico WHERE dps_IDPrezzoStorico IN (SELECT pas_ID FROM cdaPrezzoAttoStorico WHERE pas_IDRiferimento IN (?, ?))", 9801, 9802);
                 foreach (string tabella in new[] { "cdaCostiAnno WHERE cca_IDRiferimento", "cdaRicaviAnno WHERE cra_IDRiferimento", "cdaPrezzoAttoStorico WHERE pas_IDRiferimento" })
                     Esegui(n, "DELETE FROM " + tabella + " IN (9801, 9802)");
             }
             using (var c = Apri(eWKProduct.CdG))
             {
                 foreach (string tabella in new[] { "stsRepParcIncassati", "stsRepParcSospesi" })
-                {
                     Esegui(c, "DELETE FROM " + tabella + " WHERE pcr_IDRiferimento = 9801");
-                    Esegui(c, "INSERT INTO " + tabella + " (pcr_Anno, pcr_Mese, pcr_IDRiferimento, pcr_IDNotaio, pcr_CodSede, pcr_DescrSede, pcr_CodASA, pcr_DescrASA, pcr_Committente, pcr_NroAtti, pcr_Onorari, pcr_Compensi) " +
-                                 "VALUES (?, 1, 9801, 9811, 'ZZMI', 'zz Milano', 'A.1', 'Compravendite', 'Rossi', 2, 600, 1000)", Anno - 2);
-                }
                 Esegui(c, "DELETE FROM cdgOlapRicavi WHERE IDRiferimento = 9801");
                 Esegui(c, "DELETE FROM cdgOlapCommittenti WHERE IDRiferimento = 9801");
             }
@@ -127,13 +159,13 @@ namespace TorreTo.Tests
             using (var form = new frmCDGDBAnalisi())
                 Invoca(form, "btnAggiorna_Click", null, EventArgs.Empty);
 
-            // ABACO_STORICO_NUMANNI = 2: the default form does the year before last only
+            // ABACO_STORICO_NUMANNI as setup ships it, 3: the default form does the years now-2 and now-3
             Assert.Equal(new object[] { 150.0, 100.0, "Prestazioni di lavoro" }, Costo(Anno - 2, 9811, "ZZMI", 0, "C.1"));
             Assert.Equal(100.0, Costo(Anno - 2, 9811, "ZZMI", 1, "C.1")[0]);
             Assert.Equal(0.0, Costo(Anno - 2, 9811, "ZZMI", 2, "C.1")[0]);
             Assert.Equal(50.0, Costo(Anno - 2, 0, "ZZMI", 3, "C.1")[0]);
             Assert.Equal(200.0, Costo(Anno - 2, 0, "SEDE_ND", 0, "C.3")[0]);
-            Assert.Equal(0, Conta(eWKProduct.suite_notaro, "SELECT COUNT(*) FROM cdaCostiAnno WHERE cca_IDRiferimento = 9801 AND cca_Anno <> ?", Anno - 2));
+            Assert.Equal(0, Conta(eWKProduct.suite_notaro, "SELECT COUNT(*) FROM cdaCostiAnno WHERE cca_IDRiferimento = 9801 AND cca_Anno NOT IN (?, ?)", Anno - 2, Anno - 3));
 
             Assert.Equal(new object[] { 2, 1000.0 }, Righe(eWKProduct.suite_notaro, "SELECT cra_NroAtti, cra_Valore FROM cdaRicaviAnno WHERE cra_IDRiferimento = 9801 " +
                          "AND cra_Anno = ? AND cra_Mese = 0 AND cra_CodSede = 'ZZMI' AND cra_CodASA = 'A.1'", Anno - 2).Single());
@@ -142,6 +174,7 @@ namespace TorreTo.Tests
             using (var n = Apri(eWKProduct.suite_notaro))
             {
                 Assert.NotEqual("", WKSN_LibQuery.GetValoreConfigurazione(n, 0, 0, 0, "DATA_ABACO_" + (Anno - 2)));
+                Assert.NotEqual("", WKSN_LibQuery.GetValoreConfigurazione(n, 0, 0, 0, "DATA_ABACO_" + (Anno - 3)));
                 Assert.Equal("", WKSN_LibQuery.GetValoreConfigurazione(n, 0, 0, 0, "DATA_ABACO_" + (Anno - 1)));
             }
         }
@@ -174,6 +207,7 @@ namespace TorreTo.Tests
         {
             Prepara();
             string fileLog = Path.Combine(WKSN_Reg.sn_PathMain, "CDG", "Logs", Environment.UserName + "_CDG.log");
+            Directory.CreateDirectory(Path.GetDirectoryName(fileLog));   // as the program's start does
             int inizio = File.Exists(fileLog) ? File.ReadAllText(fileLog).Length : 0;
             using (var form = new frmCDGDBAnalisiCubi())
             using (var n = Apri(eWKProduct.suite_notaro))

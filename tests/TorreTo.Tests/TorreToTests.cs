@@ -17,12 +17,27 @@ namespace TorreTo.Tests
 {
     /// <summary>
     /// 004 TorreTo's jobs /pricing, /xml_mod and /cub, run through the program's own forms on the MariaDB
-    /// and the PathMain that setup/setup.sh prepares (MONO_IOMAP=all, under Xvfb).
+    /// and the PathMain that setup/setup.sh prepares (MONO_IOMAP=all, under Xvfb); each test leaves rows, files and folders as it found them.
     /// </summary>
     [Collection("TorreTo")]
-    public class TorreToTests
+    public class TorreToTests : IDisposable
     {
         private static readonly string PathMain = WKSN_Reg.sn_PathMain;
+        private static readonly string Xls = Path.Combine(Path.GetTempPath(), "Pricing_test.xls");
+        private readonly string radice = Path.Combine(Path.GetTempPath(), "torreto_xml_" + Guid.NewGuid().ToString("N"));
+        private readonly CartelleComeTrovate cartelle = new CartelleComeTrovate();
+
+        public void Dispose()
+        {
+            using (var cdg = new WKConnection(eWKProduct.CdG))
+            {
+                Esegui(cdg, "DELETE FROM cdaPricing WHERE cpc_IDRiferimento IN (?, ?)", 9901, 9902);
+                Esegui(cdg, "DELETE FROM opRiferimenti WHERE rif_ID IN (?, ?)", 9901, 9902);
+            }
+            File.Delete(Xls);
+            if (Directory.Exists(radice)) Directory.Delete(radice, true);
+            cartelle.Dispose();
+        }
 
         private static void Esegui(WKConnection conn, string sql, params object[] valori)
         {
@@ -77,9 +92,8 @@ namespace TorreTo.Tests
                 Assert.Equal("1000-50000", scaglione("Vari"));
                 Assert.Equal("zz Notaio Prova", righe.Single(x => x["Area"].ToString() == "Vari")["Riferimento"]);
 
-                string xls = Path.Combine(Path.GetTempPath(), "Pricing_test.xls");
-                griglia.ExportToXls(xls);
-                ISheet foglio = new HSSFWorkbook(File.OpenRead(xls)).GetSheetAt(0);
+                griglia.ExportToXls(Xls);
+                ISheet foglio = new HSSFWorkbook(File.OpenRead(Xls)).GetSheetAt(0);
                 Assert.Equal("Riferimento", foglio.GetRow(0).GetCell(0).StringCellValue);
                 Assert.Equal("Inizio Scaglione", foglio.GetRow(0).GetCell(4).StringCellValue);
                 Assert.Equal(((DataTable)griglia.DataSource).Rows.Count, foglio.LastRowNum);
@@ -91,7 +105,6 @@ namespace TorreTo.Tests
         [Fact]
         public void XmlModRinominaLeDidascalieEScriveIlLog()
         {
-            string radice = Path.Combine(Path.GetTempPath(), "torreto_xml_" + Guid.NewGuid().ToString("N"));
             string cartella = Path.Combine(radice, "Notaro98", "Suite Notaro", "CDG", "Xml");
             Directory.CreateDirectory(cartella);
             string vecchio = "<x><property name=\"Caption\">Nro Atti</property><property name=\"Name\">Compensi fatturati</property>" +
@@ -109,7 +122,6 @@ namespace TorreTo.Tests
             Assert.Equal(giaFatto, File.ReadAllText(Path.Combine(cartella, "Fatto.xml")));
             string log = Path.Combine(PathMain, "CDG", "Logs", Environment.UserName + "_CDG.log");
             Assert.Contains("INIZIO elaborazione parametro: /xml_mod " + radice, File.ReadAllText(log));
-            Directory.Delete(radice, true);
         }
 
         [Fact]
@@ -130,9 +142,6 @@ namespace TorreTo.Tests
 
             Assert.Equal("cubo", File.ReadAllText(Path.Combine(PathMain, "CDG", "Cubi_bkp", "zzProva.cub")));
             Assert.Equal("cubo", File.ReadAllText(Path.Combine(condivisa, "zzProva.cub")));
-            foreach (string cartella in new[] { cubi, condivisa, Path.Combine(PathMain, "CDG", "Cubi_bkp") })
-                File.Delete(Path.Combine(cartella, "zzProva.cub"));
-            File.Delete(script);
         }
 
         [Fact]
@@ -155,11 +164,6 @@ namespace TorreTo.Tests
             Assert.Equal("bkp", File.ReadAllText(Path.Combine(cubi, "zzMancante.cub")));
             Assert.Equal("bkp", File.ReadAllText(Path.Combine(cubi, "zzVecchio.cub")));
             Assert.Equal("nuovo", File.ReadAllText(Path.Combine(cubi, "zzNuovo.cub")));
-            foreach (string f in new[] { "zzMancante.cub", "zzVecchio.cub", "zzNuovo.cub" })
-            {
-                File.Delete(Path.Combine(cubi, f));
-                File.Delete(Path.Combine(bkp, f));
-            }
         }
     }
 }

@@ -1,3 +1,4 @@
+using System;
 using System.Collections;
 using System.Data;
 using System.Linq;
@@ -8,10 +9,21 @@ using Xunit;
 
 namespace TorreTo.Tests
 {
-    /// <summary>WKSN_Library's configuration values and riferimenti, on the notaro database.</summary>
+    /// <summary>WKSN_Library's configuration values and riferimenti, on the notaro database; each test removes the rows it wrote.</summary>
     [Collection("TorreTo")]
-    public class WKSN_LibraryTests
+    public class WKSN_LibraryTests : IDisposable
     {
+        public void Dispose()
+        {
+            using (var conn = Notaro())
+            {
+                Esegui(conn, "DELETE FROM opNotai WHERE not_ID IN (?, ?)", 9911, 9912);
+                Esegui(conn, "DELETE FROM opRiferimenti WHERE rif_ID IN (?, ?)", 9901, 9902);
+                WKSN_LibQuery.DeleteInConfigurazione(conn, 0, 0, 0, "", "ZZ_PROVA_TORRETO");
+                WKSN_LibQuery.DeleteInConfigurazione(conn, 7, 0, 0, "", "ZZ_PROVA_TORRETO");
+            }
+        }
+
         private static WKConnection Notaro()
         {
             var conn = new WKConnection(eWKProduct.suite_notaro);
@@ -19,9 +31,13 @@ namespace TorreTo.Tests
             return conn;
         }
 
-        private static void Esegui(WKConnection conn, string sql)
+        private static void Esegui(WKConnection conn, string sql, params object[] valori)
         {
-            using (var cmd = new OleDbCommand(sql, conn.OleDbConnection)) cmd.ExecuteNonQuery();
+            using (var cmd = new OleDbCommand(sql, conn.OleDbConnection))
+            {
+                foreach (object v in valori) cmd.Parameters.AddWithValue("?", v);
+                cmd.ExecuteNonQuery();
+            }
         }
 
         [Fact]
