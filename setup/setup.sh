@@ -27,8 +27,8 @@ if [ "$(mariadb -N -e 'SELECT @@lower_case_table_names, @@skip_name_resolve')" !
 fi
 mariadb -e "CREATE USER IF NOT EXISTS 'root'@'127.0.0.1' IDENTIFIED BY ''; GRANT ALL ON *.* TO 'root'@'127.0.0.1' WITH GRANT OPTION;"
 
-# The databases: notaro (Notaro98 and Protesti), cdg (controllo di gestione), docspaweb.
-for db in notaro cdg docspaweb; do
+# The databases: notaro (Notaro98, Protesti and DocsPaWeb), cdg (controllo di gestione).
+for db in notaro cdg; do
     mariadb -e "CREATE DATABASE IF NOT EXISTS $db CHARACTER SET utf8mb4"
 done
 for schema in "$RADICE"/0*/db/*.sql; do
@@ -86,7 +86,7 @@ foreach (var h in new[] { "hubfe.solutiondocondemand.com", "testfe.solutiondocon
 foreach (var k in new[] { "Notaro98", "Protesti", "DocsPaWeb" }) {
     string p = @"HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\" + k + @"\SQL";
     Microsoft.Win32.Registry.SetValue(p, "SERVER", "127.0.0.1");
-    Microsoft.Win32.Registry.SetValue(p, "DATABASE", k == "DocsPaWeb" ? "docspaweb" : "notaro");
+    Microsoft.Win32.Registry.SetValue(p, "DATABASE", "notaro");
     Microsoft.Win32.Registry.SetValue(p, "WSID", "root");
     Microsoft.Win32.Registry.SetValue(p, "PWD", "");
 }
@@ -96,4 +96,4 @@ Microsoft.Win32.Registry.SetValue(cdg, "CDG_DATABASE", "cdg");
 Microsoft.Win32.Registry.SetValue(cdg, "WSID", "root");
 Microsoft.Win32.Registry.SetValue(cdg, "PWD", "");
 '
-echo "setup: MariaDB on 127.0.0.1 with notaro, cdg, docspaweb; registry settings written."
+echo "setup: MariaDB on 127.0.0.1 with notaro, cdg; registry settings written."

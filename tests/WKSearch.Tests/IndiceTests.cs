@@ -17,28 +17,44 @@ namespace WKSearch.Tests
 {
     /// <summary>
     /// The search's jobs on the MariaDB that setup/setup.sh prepares: full re-index, stop, the change queue
-    /// and search. The installation's local folder (LocPathMain) points, for the user, at a folder of the test's own.
+    /// and search. The installation's local folder (LocPathMain) points, for the user, at a folder of the test's own;
+    /// BusinessPortalConfig.xml beside the program is the one 003_LuceneUI ships. Each test puts back the triggers,
+    /// the queue, the registry value and the file as it found them.
     /// </summary>
     public class IndiceTests : IDisposable
     {
         private const string ChiaveUtente = @"SOFTWARE\PelsaFen\Notaro98";
+        private const string CampiCoda = "IDFile, PathFile, PathOld, GuidDoc, Operation, typeDoc, Instance, IDStudio, DBName, DBServer, Description";
         private readonly string _locale = Path.Combine(Path.GetTempPath(), "wksearch-" + System.Guid.NewGuid().ToString("N"));
         private readonly string _documenti;
         private readonly WKConnection _conn = new WKConnection(eWKProduct.SuiteNotaro);
         private readonly string _config = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BusinessPortalConfig.xml");
+        private static readonly string PathPratiche = (string)Registry.GetValue(@"HKEY_LOCAL_MACHINE\" + ChiaveUtente, "PathPratiche", "");
+        private readonly string _pratiche;
+        private readonly byte[] _configTrovato;
+        private readonly object _locPathMainTrovato = Registry.GetValue(@"HKEY_CURRENT_USER\" + ChiaveUtente, "LocPathMain", null);
+        private readonly string[] _chiaviNuove = new[] { ChiaveUtente, @"SOFTWARE\PelsaFen", "SOFTWARE" }.Where(c => Registry.CurrentUser.OpenSubKey(c) == null).ToArray();
+        private readonly List<string> _trigger = new List<string>();
+        private readonly List<object[]> _coda = new List<object[]>();
 
         public IndiceTests()
         {
             _documenti = Path.Combine(_locale, "Pratiche");
+            _pratiche = Path.Combine(PathPratiche, Path.GetFileName(_locale));
             Directory.CreateDirectory(Path.Combine(_locale, "Dati", "Indice"));
             Directory.CreateDirectory(_documenti);
             string temp = Directory.CreateDirectory(Path.Combine(_locale, "Dati", "Temp")).FullName;
             foreach (string script in Directory.GetFiles(Path.Combine(Radice(), "003_LuceneUI", "Dati", "Temp")))
                 File.Copy(script, Path.Combine(temp, Path.GetFileName(script)));
             using (RegistryKey k = Registry.CurrentUser.CreateSubKey(ChiaveUtente)) k.SetValue("LocPathMain", _locale);
-            File.WriteAllText(_config, "<WKExplorer><CustomSearchEngineString value=\"WKNewSearchDocumentManager;WKSystem.WKSearch.Search.SearchFiles\" />" +
-                "<CustomRetrieveSearchEngineString value=\"WKSN_Base;WKSN_Library.InfoIndice\" /></WKExplorer>");
+            _configTrovato = File.Exists(_config) ? File.ReadAllBytes(_config) : null;
+            File.Copy(Path.Combine(Radice(), "003_LuceneUI", "src", "BusinessPortalConfig.xml"), _config, true);
             _conn.Connect();
+            WKDR trigger = _conn.OpenDR("SHOW TRIGGERS WHERE `Trigger` IN ('TestIns', 'TestUpd', 'TestDel')");
+            while (!trigger.eof()) _trigger.Add(_conn.OpenDR("SHOW CREATE TRIGGER " + trigger.Field("Trigger")).Field("SQL Original Statement").ToString());
+            using (OleDbCommand cmd = new OleDbCommand("SELECT " + CampiCoda + " FROM FileToIndex", _conn.OleDbConnection))
+            using (OleDbDataReader dr = cmd.ExecuteReader())
+                while (dr.Read()) { object[] riga = new object[dr.FieldCount]; dr.GetValues(riga); _coda.Add(riga); }
             Esegui("DROP TRIGGER IF EXISTS TestIns"); Esegui("DROP TRIGGER IF EXISTS TestUpd"); Esegui("DROP TRIGGER IF EXISTS TestDel");
             Esegui("DELETE FROM gdoDocumentHeader WHERE doc_ID BETWEEN 99100 AND 99199");
             Esegui("DELETE FROM prPratiche WHERE oasreGUID = 'bbbbbbbb-0000-0000-0000-000000000077'");
@@ -47,12 +63,19 @@ namespace WKSearch.Tests
 
         public void Dispose()
         {
-            Esegui("DROP TRIGGER IF EXISTS TestIns"); Esegui("DROP TRIGGER IF EXISTS TestUpd"); Esegui("DROP TRIGGER IF EXISTS TestDel");
-            Esegui("DELETE FROM gdoDocumentHeader WHERE doc_ID BETWEEN 99100 AND 99199");
-            Esegui("DELETE FROM FileToIndex WHERE GuidDoc LIKE '99100000-%'");
-            _conn.Dispose();
-            using (RegistryKey k = Registry.CurrentUser.OpenSubKey(ChiaveUtente, true)) k.DeleteValue("LocPathMain", false);
+            if (_configTrovato != null) File.WriteAllBytes(_config, _configTrovato); else File.Delete(_config);
+            using (RegistryKey k = Registry.CurrentUser.OpenSubKey(ChiaveUtente, true))
+                if (_locPathMainTrovato != null) k.SetValue("LocPathMain", _locPathMainTrovato); else k.DeleteValue("LocPathMain", false);
+            foreach (string chiave in _chiaviNuove) Registry.CurrentUser.DeleteSubKey(chiave, false);
             try { Directory.Delete(_locale, true); } catch (IOException) { }
+            if (Directory.Exists(_pratiche)) Directory.Delete(_pratiche, true);
+            Esegui("DROP TRIGGER IF EXISTS TestIns"); Esegui("DROP TRIGGER IF EXISTS TestUpd"); Esegui("DROP TRIGGER IF EXISTS TestDel");
+            foreach (string definizione in _trigger) Esegui(definizione);
+            Esegui("DELETE FROM gdoDocumentHeader WHERE doc_ID BETWEEN 99100 AND 99199");
+            Esegui("DELETE FROM prPratiche WHERE oasreGUID = 'bbbbbbbb-0000-0000-0000-000000000077'");
+            Esegui("DELETE FROM FileToIndex");
+            foreach (object[] riga in _coda) Esegui("INSERT INTO FileToIndex (" + CampiCoda + ") VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", riga);
+            _conn.Dispose();
         }
 
         private static string Radice()
@@ -62,9 +85,13 @@ namespace WKSearch.Tests
             return d.FullName;
         }
 
-        private int Esegui(string sql)
+        private int Esegui(string sql, params object[] valori)
         {
-            using (OleDbCommand cmd = new OleDbCommand(sql, _conn.OleDbConnection)) return cmd.ExecuteNonQuery();
+            using (OleDbCommand cmd = new OleDbCommand(sql, _conn.OleDbConnection))
+            {
+                foreach (object v in valori) cmd.Parameters.AddWithValue("?", v);
+                return cmd.ExecuteNonQuery();
+            }
         }
 
         private static string Guid(int id) { return "99100000-0000-0000-0000-" + id.ToString("D12"); }
@@ -107,7 +134,11 @@ namespace WKSearch.Tests
 
         private int InCoda()
         {
-            return Convert.ToInt32(_conn.OpenDR("SELECT COUNT(*) AS n FROM FileToIndex WHERE GuidDoc LIKE '99100000-%'").Field("n"));
+            using (OleDbCommand cmd = new OleDbCommand("SELECT COUNT(*) FROM FileToIndex WHERE GuidDoc LIKE '99100000-%' OR PathFile LIKE ?", _conn.OleDbConnection))
+            {
+                cmd.Parameters.AddWithValue("?", "%" + Path.GetFileName(_locale) + "%");
+                return Convert.ToInt32(cmd.ExecuteScalar());
+            }
         }
 
         private static IndexFiles Indicizzatore()
@@ -119,11 +150,11 @@ namespace WKSearch.Tests
             return indice;
         }
 
-        private static List<WKSearchResult> Cerca(enSearchCriteria criterio, string testo, string filtro = "")
+        private List<WKSearchResult> Cerca(enSearchCriteria criterio, string testo, string filtro = "")
         {
             WKSearchResultCollection coll = new WKSearchResultCollection();
             new SearchFiles { AdvancedFilter = filtro }.StartSearch(criterio, testo, new InfoIndice().getAllWKConfig()[0].GUID, coll);
-            return coll.Where(r => r.GUID.StartsWith("99100000-")).ToList();
+            return coll.Where(r => r.GUID.StartsWith("99100000-") || r.Path.Contains(Path.GetFileName(_locale))).ToList();
         }
 
         private static string[] Nomi(List<WKSearchResult> risultati) { return risultati.Select(r => r.Description).OrderBy(n => n).ToArray(); }
@@ -131,11 +162,11 @@ namespace WKSearch.Tests
         [Fact]
         public void CreaIndiceIndicizzaLaDocumentHeaderSvuotaLaCodaERicreaITrigger()
         {
-            File.WriteAllText(_config, "<WKExplorer></WKExplorer>");
             QuattroDocumenti();
             Documenti.Txt(Path.Combine(_documenti, "altrove.txt"), "Documento ippogrifo di un altro archivio");
             Riga(99105, "altrove.txt", "Altrove", null, "cccccccc-0000-0000-0000-000000000001");
             new GestioneFileToIndex().InserisciFTI("vecchio.txt", "", Guid(99199), "1", "1", "", "", "", "", "Vecchia");
+            File.WriteAllText(_config, "<WKExplorer></WKExplorer>");
 
             Avvia("I");
 
@@ -198,6 +229,32 @@ namespace WKSearch.Tests
             Assert.Equal("Nota", riga.Description);
             Assert.Equal(new System.Guid("bbbbbbbb-0000-0000-0000-000000000077"), riga.Instance);
             Assert.Equal(1, coda.CancellaFTI(riga.IDFile));
+        }
+
+        [Fact]
+        public void LaCodaPortaNellIndiceIDocumentiCheIntesta001()
+        {
+            Avvia("I");
+            string cartella = Directory.CreateDirectory(Path.Combine(_pratiche, "Notaio", "Rossi")).FullName;
+            Documenti.Txt(Path.Combine(cartella, "lettera.txt"), "Lettera al catasto di Bergamo");
+            // As 001 inserts it: no oasreGUID, doc_Path relative to PathPratiche.
+            Esegui("INSERT INTO gdoDocumentHeader (doc_ID, doc_Description, doc_InstanceGUID, doc_IDTypology, doc_Name, doc_Path) VALUES (99110, '', ?, 2, 'lettera.txt', ?)",
+                "bbbbbbbb-0000-0000-0000-000000000077", cartella.Substring(PathPratiche.Length + 1));
+
+            Avvia("R");
+
+            Assert.Equal(0, InCoda());
+            Assert.Equal(99110, Assert.Single(Cerca(enSearchCriteria.AllWords, "catasto Bergamo")).IDInstance);
+        }
+
+        [Fact]
+        public void UnaRigaSenzaGuidNonFermaLaCodaDietroDiLei()
+        {
+            GestioneFileToIndex coda = new GestioneFileToIndex();
+            coda.InserisciFTI(Path.Combine(_documenti, "nota.txt"), "", "", "1", "2", "", "", "", "", "Senza GUID");
+            coda.InserisciFTI(Path.Combine(_documenti, "nota.txt"), "", Guid(99107), "1", "2", "", "", "", "", "Nota");
+
+            Assert.Single(coda.getFTI(), f => f.GuidDoc.ToString() == Guid(99107));
         }
 
         [Fact]

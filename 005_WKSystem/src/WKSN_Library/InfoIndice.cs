@@ -9,7 +9,7 @@ namespace WKSN_Library
 {
     /// <summary>
     /// The installation's studio for the search engine (loaded as "WKSN_Base;WKSN_Library.InfoIndice"):
-    /// its GUID (IDStudio), its index (LocPathMain\Dati\Indice), its documents' root (PathMain) and the
+    /// its GUID (IDStudio), its index (LocPathMain\Dati\Indice), its documents' root (PathPratiche) and the
     /// database of its change queue (Notaro98\SQL), all from the registry; a document's description from gdoDocumentHeader.
     /// </summary>
     public class InfoIndice : IWKGetInfoIndice
@@ -21,7 +21,7 @@ namespace WKSN_Library
             WKSearchConfig config = new WKSearchConfig();
             config.GUID = WKRegistry.GetKeyValue(WKRegistry.HLM_RegBaseN98, "IDStudio");
             config.CartellaIndice = Path.Combine(Path.Combine(WKSN_Reg.sn_LocPathMain, "Dati"), "Indice");
-            config.Path = WKRegistry.GetPathMain();
+            config.Path = WKRegistry.GetKeyValue(WKRegistry.HLM_RegBaseN98, "PathPratiche");
             config.m_Saas = false;
             config.DBServerOIS = WKRegistry.GetKeyValue(ChiaveSQL, "SERVER");
             config.DBDatabaseOIS = WKRegistry.GetKeyValue(ChiaveSQL, "DATABASE");

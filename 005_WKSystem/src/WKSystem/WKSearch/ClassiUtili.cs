@@ -240,7 +240,9 @@ namespace WKSystem.WKSearch
                     {
                         while (dr.Read())
                         {
-                            FileToIndex oFti = Mapper(dr);
+                            FileToIndex oFti;
+                            try { oFti = Mapper(dr); }
+                            catch { continue; } // a row that can't be read (no GuidDoc) stays in the queue; the rows behind it are read
 
                             lstTmp.Add(oFti);
                         }
