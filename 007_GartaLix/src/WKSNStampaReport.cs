@@ -20,12 +20,12 @@ namespace GartaLix
 			int iRestoPagine=iNumPagineDich % Segmento;
 			clsStampa = null;
 			GC.Collect();
-			// Documents over 51 pages, such as 52, go to frmWait, which is shown non-modally, so
+			// Documents over 51 pages, such as 52, go to frmWait with the language; it is shown non-modally, so
 			// this method returns as soon as the form appears. Shorter documents are generated
 			// here, with the template language set, before the method returns.
 			if (iNumPagineDich > 51)
 			{
-				GartaLix.frmWait f = new GartaLix.frmWait(sFileName, Segmento, iNumPagineDich, PathSalvataggioPdf);
+				GartaLix.frmWait f = new GartaLix.frmWait(sFileName, Segmento, iNumPagineDich, PathSalvataggioPdf, pLinguaModello);
 				f.Show();
 			}
 			else

@@ -83,7 +83,7 @@ namespace GartaLix
             this.Name = "frmWait";
             this.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen;
             this.Text = "Successione Telematica - Stampa";
-            this.Load += new System.EventHandler(this.frmWait_Load);
+            this.Shown += new System.EventHandler(this.frmWait_Shown);
             this.FormClosing += new System.Windows.Forms.FormClosingEventHandler(this.frmWait_FormClosing);
             this.ResumeLayout(false);
             this.PerformLayout();

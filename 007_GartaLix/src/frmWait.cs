@@ -1,6 +1,6 @@
 /*
  * Builds a print document in page batches on a background worker while the window shows progress,
- * then joins the batches into one PDF, opens it and deletes the batch files. Load splits the page
+ * then joins the batches into one PDF, opens it and deletes the batch files. Shown splits the page
  * count into full batches plus a remainder, sizes the progress bar to match and starts the worker.
  * The worker runs StampaReportSegmentato, which writes one file per batch, reports one step per
  * file, and merges only when at least one full batch exists. Closing the window requests
@@ -48,8 +48,9 @@ namespace GartaLix
         int PagineEccesso;
         int NumeroCicli;
         int NumeroPagineReport;
+        int m_LinguaModello;
 
-        public frmWait(string sFileName, int Segmento, int NumeroPagine, string PathSalvataggioPdf)
+        public frmWait(string sFileName, int Segmento, int NumeroPagine, string PathSalvataggioPdf, int pLinguaModello)
         {
             InitializeComponent();
 
@@ -62,11 +63,12 @@ namespace GartaLix
             m_Segmento = Segmento;
             NumeroPagineReport = NumeroPagine;
             m_PathFilesStampa = PathSalvataggioPdf;
+            m_LinguaModello = pLinguaModello;
         }
 
 
 
-        private void frmWait_Load(object sender, EventArgs e)
+        private void frmWait_Shown(object sender, EventArgs e)
         {
 
             // The batch counts must be set before SetProgressBar reads them and before the worker
@@ -126,6 +128,7 @@ namespace GartaLix
                 FilesDaStampare.Add(sFilePdf);
 
                 WKSNDichiarazione miaDichiarazione = new WKSNDichiarazione();
+                miaDichiarazione.LinguaModello = m_LinguaModello;
 
                 miaDichiarazione.GeneraPdf(m_sFileName
                     , NumeroPagineReport
@@ -155,9 +158,10 @@ namespace GartaLix
                 // With no full batch this is the only file, and the window is hidden while it is
                 // generated.
                 if (NumeroCicli == 0)
-                    this.Hide();
+                    this.Invoke((MethodInvoker)this.Hide);
 
                 WKSNDichiarazione miaDichiarazione = new WKSNDichiarazione();
+                miaDichiarazione.LinguaModello = m_LinguaModello;
 
                 miaDichiarazione.GeneraPdf(m_sFileName
                     , NumeroPagineReport

@@ -54,9 +54,11 @@ namespace DevExpress.XtraReports.UI
         private Font m_font;
         private Color m_foreColor = Color.Empty;
         private TextAlignment? m_textAlignment;
+        private string m_text = string.Empty;
 
         public XRControl Parent { get; internal set; }
-        public virtual string Text { get; set; } = string.Empty;
+        /// <summary>Never null, as in the engine: null sets "".</summary>
+        public virtual string Text { get { return m_text; } set { m_text = value ?? string.Empty; } }
         public string Name { get; set; }
         public PaddingInfo Padding { get; set; }
         public int Left { get; set; }

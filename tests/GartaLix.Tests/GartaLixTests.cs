@@ -15,16 +15,25 @@ namespace GartaLix.Tests
     /// anteprima di un quadro, stampa a blocchi, lettura e scrittura della fornitura. Servono Xvfb,
     /// MONO_IOMAP=all e i modelli delle pagine che crea setup/setup.sh.
     /// </summary>
-    public class GartaLixTests
+    public class GartaLixTests : IDisposable
     {
         private static readonly string Cartella = AppDomain.CurrentDomain.BaseDirectory;
         private static readonly string Breve = Path.Combine(Cartella, "Dati", "DichiarazioneBreve.xml");
 
-        private static string NuovaCartella()
+        private readonly System.Collections.Generic.List<string> m_cartelle = new System.Collections.Generic.List<string>();
+
+        private string NuovaCartella()
         {
             string cartella = Path.Combine(Path.GetTempPath(), "gartalix-" + Guid.NewGuid().ToString("N"));
             Directory.CreateDirectory(cartella);
+            m_cartelle.Add(cartella);
             return cartella;
+        }
+
+        public void Dispose()
+        {
+            foreach (string cartella in m_cartelle)
+                Directory.Delete(cartella, true);
         }
 
         private static int PaginePdf(string pdf)
@@ -131,11 +140,12 @@ namespace GartaLix.Tests
         }
 
         [Fact]
-        public void StampaReportSegmentato_DichiarazioneLunga_UnisceIBlocchiECancellaIFile()
+        public void StampaReportSegmentato_DichiarazioneLungaInTedesco_UnisceIBlocchiDeuECancellaIFile()
         {
             string cartella = NuovaCartella();
             string lunga = DichiarazioneLunga(cartella);
-            WKSNStampaReport.StampaReportSegmentato(lunga, 20, cartella, 0);
+            int prima = Log().Length;
+            WKSNStampaReport.StampaReportSegmentato(lunga, 20, cartella, 1);
             while (Application.OpenForms.Count > 0)
             {
                 Application.DoEvents();
@@ -143,6 +153,9 @@ namespace GartaLix.Tests
             }
             Assert.Equal(56, PaginePdf(Path.Combine(cartella, "StampaSuccessione.pdf")));
             Assert.Empty(Directory.GetFiles(cartella, "Succ*-*.pdf"));
+            // Oltre 51 pagine la lingua passa alla finestra di attesa: modelli deu, nessuno italiano.
+            Assert.Contains("\\modelli\\DichiarazioneSuccessione\\deu\\ModSucc_deu_Pag0019.jpg", Log().Substring(prima));
+            Assert.DoesNotContain("\\ModSucc_Pag", Log().Substring(prima));
         }
 
         [Fact]
