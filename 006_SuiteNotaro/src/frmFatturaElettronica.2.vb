@@ -106,19 +106,19 @@ Partial Public Class frmFatturaElettronica
     With FatturaBody(0)
 
       'carico il tipo documento
-      If .DatiGenerali.DatiGeneraliDocumento.TipoDocumento = WKEInvoiceEN.TipoDocumentoType.Item1 Then
+      If .DatiGenerali.DatiGeneraliDocumento.TipoDocumento = WKEInvoiceEN.TipoDocumentoType.TD01 Then
         cbTIpoDocumento.Visible = True
         cbTIpoDocumento.SelectedIndex = 0
-      ElseIf .DatiGenerali.DatiGeneraliDocumento.TipoDocumento = WKEInvoiceEN.TipoDocumentoType.Item7 Then
+      ElseIf .DatiGenerali.DatiGeneraliDocumento.TipoDocumento = WKEInvoiceEN.TipoDocumentoType.TD16 Then
         cbTIpoDocumento.Visible = True
         cbTIpoDocumento.SelectedIndex = 1
-      ElseIf .DatiGenerali.DatiGeneraliDocumento.TipoDocumento = WKEInvoiceEN.TipoDocumentoType.TD08 Then
+      ElseIf .DatiGenerali.DatiGeneraliDocumento.TipoDocumento = WKEInvoiceEN.TipoDocumentoType.TD17 Then
         cbTIpoDocumento.Visible = True
         cbTIpoDocumento.SelectedIndex = 2
-      ElseIf .DatiGenerali.DatiGeneraliDocumento.TipoDocumento = WKEInvoiceEN.TipoDocumentoType.TD09 Then
+      ElseIf .DatiGenerali.DatiGeneraliDocumento.TipoDocumento = WKEInvoiceEN.TipoDocumentoType.TD18 Then
         cbTIpoDocumento.Visible = True
         cbTIpoDocumento.SelectedIndex = 3
-      ElseIf .DatiGenerali.DatiGeneraliDocumento.TipoDocumento = WKEInvoiceEN.TipoDocumentoType.TD18 Then
+      ElseIf .DatiGenerali.DatiGeneraliDocumento.TipoDocumento = WKEInvoiceEN.TipoDocumentoType.TD28 Then
         cbTIpoDocumento.Visible = True
         cbTIpoDocumento.SelectedIndex = 5
       ElseIf .DatiGenerali.DatiGeneraliDocumento.TipoDocumento = WKEInvoiceEN.TipoDocumentoType.TD19 Then

@@ -2,6 +2,7 @@
  * Stand-in for the electronic-invoice hub (solutiondoc_hub.asmx) that 006's WKI.FATTELE.Namirial client
  * calls: a small SOAP 1.1 server on HttpListener answering SendInvoice, CheckInvoiceElaborationStatus and
  * CheckConservationStatus as the client's data contracts write and read them (namespace urn:solutiondoc_hub).
+ * A request whose credentials (CodiceCliente, PasswordServizi) are empty is answered Ko, with its message in Log.
  * SendInvoice takes the zipped invoice, gives it the next SDI id and keeps it in the folder as <id>.zip with
  * <id>.txt (client, addresses, state: SdIRicevuto at first). The check operations answer the kept state.
  * What the SDI later says of an invoice reaches the hub as a notification: POST /notifica/<id> with lines
@@ -91,7 +92,9 @@ namespace HubSdi
             string cliente = Testo(input, "h:Cliente/h:CodiceCliente", ns);
 
             string risultato;
-            if (richiesta.LocalName == "SendInvoice")
+            if (cliente == "" || Testo(input, "h:Cliente/h:PasswordServizi", ns) == "")
+                risultato = Esito(null, "Credenziali mancanti: CodiceCliente e PasswordServizi sono obbligatori.");
+            else if (richiesta.LocalName == "SendInvoice")
                 risultato = Invio(input, ns, cliente);
             else
             {

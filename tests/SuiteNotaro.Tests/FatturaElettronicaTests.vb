@@ -63,6 +63,67 @@ Public Class FatturaElettronicaTests
 		Assert.Equal("RF18", oRicaricata.FatturaEN.FatturaElettronicaHeader.CedentePrestatore.DatiAnagrafici.GetDescrizioneRegime())
 		Assert.Equal({"Mario", "Rossi"}, oRicaricata.FatturaEN.FatturaElettronicaHeader.CessionarioCommittente.DatiAnagrafici.Anagrafica.Items)
 		Assert.Contains("<ImponibileImporto>1000.00</ImponibileImporto>", File.ReadAllText(sFile))
+		File.Delete(sFile)
+	End Sub
+
+	''' <summary>/EI as CMain.Main runs it (/CFG1/Server127.0.0.1/Databasenotaro/Utenteroot/PassW): OK in the dialog, No to opening the folder.</summary>
+	Private Shared Function ApriEConferma(id As Integer) As Integer
+		Dim fattura As New CFatturaElettronica With {.NamirialConfigurato = True}
+		For Each p In {({"stServer", "127.0.0.1"}), ({"stDatabase", "notaro"}), ({"stUtente", "root"}), ({"stPassW", ""})}
+			GetType(CFatturaElettronica).GetProperty(p(0), BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(fattura, p(1))
+		Next
+		Dim aperture As Integer = 0
+		Using utente As New System.Windows.Forms.Timer With {.Interval = 300}
+			AddHandler utente.Tick, Sub()
+										For Each f As System.Windows.Forms.Form In System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().ToList()
+											Dim dialogo As frmFatturaElettronica = TryCast(f, frmFatturaElettronica)
+											If dialogo Is Nothing Then
+												f.Close()
+											ElseIf dialogo.Visible Then
+												aperture += 1
+												If aperture = 1 Then CType(dialogo.Controls.Find("bnOk", True)(0), System.Windows.Forms.Button).PerformClick() Else dialogo.OK = False : dialogo.Hide()
+											End If
+										Next
+									End Sub
+			utente.Start()
+			fattura.CreaFattura(id)
+		End Using
+		Return aperture
+	End Function
+
+	<Fact>
+	Public Sub EI_LAutofatturaRiapertaRestaDelSuoTipo()
+		Dim sRadice As String = Path.Combine(WKRegistry.GetKeyValue("HKEY_LOCAL_MACHINE\Software\PelsaFen\Contab98", "PathDati"), "notaro")
+		Dim bRadiceEsisteva As Boolean = Directory.Exists(sRadice)
+		Dim sFile As String = Path.Combine(sRadice, "Parcelle XML/AutoFattureElettroniche/2026_F_V880101/IT01234567890_00001.xml")
+		For Each cfg In {({"AFE_CognomeDenominazione", "Studio Notarile Verdi"}), ({"AFE_Indirizzo", "Via Roma 1"}), ({"AFE_Comune", "Padova"}), ({"AFE_CAP", "35121"}), ({"AFE_Provincia", "PD"}), ({"AFE_PartitaIva", "01234567890"})}
+			InvioFattureTests.Esegui("INSERT INTO Configurazioni (con_codice, con_Valore) VALUES (?, ?)", cfg(0), cfg(1))
+		Next
+		InvioFattureTests.Esegui("INSERT INTO TabIva (iva_Codice) VALUES (?)", "AF22")
+		InvioFattureTests.Esegui("INSERT INTO PrimaNota (pri_ID, pri_DataRegistrazione, pri_NumDocumento, pri_TipoDocumento, pri_TipoRegistro, pri_Descrizione) VALUES (?, ?, ?, ?, ?, ?)", 880101, "2026-12-15", 880101, "F", "V", "Servizi software")
+		InvioFattureTests.Esegui("INSERT INTO PrimaNotaAliquote (pra_IDPrimaNota, pra_CodiceAliquota, pra_Aliquota, pra_Imponibile, pra_Imposta) VALUES (?, ?, ?, ?, ?)", 880101, "AF22", 22, 1000, 220)
+		InvioFattureTests.Esegui("INSERT INTO DatiFatturaXML (dfx_IDPrimaNota, dfx_NomeFileXML, dfx_Progressivo) VALUES (?, ?, ?)", 880101, "IT01234567890_00001.xml", "00001")
+		Try
+			' Salvata prima come TD17, poi come TD18: riaperta e confermata, il programma la riscrive (numero 880101/2026) del suo tipo
+			For Each tipo In {WKEInvoiceEN.TipoDocumentoType.TD17, WKEInvoiceEN.TipoDocumentoType.TD18}
+				Dim oFatt As WKEInvoice.WKEInvoiceManager = Autofattura("10115")
+				oFatt.FatturaEN.GetBody()(0).DatiGenerali.DatiGeneraliDocumento.TipoDocumento = tipo
+				Directory.CreateDirectory(Path.GetDirectoryName(sFile))
+				Assert.True(oFatt.SalvaFattura(sFile, "/EN"))
+
+				Assert.Equal(1, ApriEConferma(880101))
+				Dim sXml As String = File.ReadAllText(sFile)
+				Assert.Contains("<Numero>880101/2026</Numero>", sXml)
+				Assert.Contains("<TipoDocumento>" & tipo.ToString() & "</TipoDocumento>", sXml)
+			Next
+		Finally
+			InvioFattureTests.Esegui("DELETE FROM Configurazioni WHERE con_codice IN ('AFE_CognomeDenominazione', 'AFE_Indirizzo', 'AFE_Comune', 'AFE_CAP', 'AFE_Provincia', 'AFE_PartitaIva')")
+			InvioFattureTests.Esegui("DELETE FROM TabIva WHERE iva_Codice = 'AF22'")
+			For Each tabella In {"PrimaNota WHERE pri_ID", "PrimaNotaAliquote WHERE pra_IDPrimaNota", "DatiFatturaXML WHERE dfx_IDPrimaNota"}
+				InvioFattureTests.Esegui("DELETE FROM " & tabella & " = 880101")
+			Next
+			Directory.Delete(If(bRadiceEsisteva, Path.GetDirectoryName(sFile), sRadice), True)
+		End Try
 	End Sub
 
 	<Fact>
@@ -117,6 +178,9 @@ Public Class FatturaElettronicaTests
 			' nessun programma che apra l'html su questa macchina: l'html è già scritto
 		End Try
 		Dim sHtml As String = File.ReadAllText(sFile & ".html")
+		For Each f In {sFile, sFile & ".html", sXsl}
+			File.Delete(f)
+		Next
 		Assert.Contains("12/2025", sHtml)
 		Assert.Contains("<title></title>", sHtml)
 	End Sub
@@ -126,6 +190,7 @@ Public Class FatturaElettronicaTests
 		Dim sCartella As String = WKRegistry.GetKeyValue("HKEY_LOCAL_MACHINE\Software\PelsaFen\Notaro98", "PathMain") & "\Parcelle XML"
 		Dim sFile As String = sCartella & "\FattureElettroniche.xml"
 		Dim sPrima As String = If(File.Exists(sFile), File.ReadAllText(sFile), Nothing)
+		Dim bCartellaEsisteva As Boolean = Directory.Exists(sCartella)
 		Using conn As New WKConnection(eWKProduct.SuiteNotaro)
 			conn.Connect()
 			conn.OpenDR("DELETE FROM paParcelle WHERE par_ID = 880001")
@@ -138,6 +203,11 @@ Public Class FatturaElettronicaTests
 			Assert.Contains("pal_IDRiferimento=""4321""", File.ReadAllText(sFile))
 		Finally
 			If sPrima Is Nothing Then File.Delete(sFile) Else File.WriteAllText(sFile, sPrima)
+			If Not bCartellaEsisteva Then Directory.Delete(sCartella, True)
+			Using conn As New WKConnection(eWKProduct.SuiteNotaro)
+				conn.Connect()
+				conn.OpenDR("DELETE FROM paParcelle WHERE par_ID = 880001")
+			End Using
 		End Try
 	End Sub
 

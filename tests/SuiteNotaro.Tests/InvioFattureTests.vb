@@ -15,7 +15,7 @@ Imports Xunit
 ''' </summary>
 <Collection("SuiteNotaro")>
 Public Class InvioFattureTests
-	Implements IClassFixture(Of InvioFattureTests.HubInProva)
+	Implements IClassFixture(Of InvioFattureTests.HubInProva), IDisposable
 
 	Public Const CartellaHub As String = "/opt/suite-notaro/HubSdi"
 	Private Shared ReadOnly Parcelle As Integer() = {9201, 9202}
@@ -25,6 +25,7 @@ Public Class InvioFattureTests
 		Implements IDisposable
 		Public ReadOnly Indirizzo As New Uri(WKRegistry.GetKeyValue(NamirialIntegrationService.ChiaveHost, "hubfe.solutiondocondemand.com"))
 		Private ReadOnly _hub As HubSdi.Hub
+		Private ReadOnly _fileHub As String() = If(Directory.Exists(CartellaHub), Directory.GetFiles(CartellaHub), Nothing)
 
 		Public Sub New()
 			Try
@@ -36,16 +37,36 @@ Public Class InvioFattureTests
 			End Try
 		End Sub
 
+		''' <summary>Stops the hub started here and takes away the invoices the tests sent it.</summary>
 		Public Sub Dispose() Implements IDisposable.Dispose
 			If _hub IsNot Nothing Then _hub.Stop()
+			If _fileHub Is Nothing Then
+				Directory.Delete(CartellaHub, True)
+			Else
+				For Each f In Directory.GetFiles(CartellaHub).Except(_fileHub)
+					File.Delete(f)
+				Next
+			End If
 		End Sub
 	End Class
+
+	Private Shared ReadOnly CartellaParcelle As String = Path.Combine(WKRegistry.GetKeyValue("HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\Contab98", "PathDati"), "Parcelle XML")
+	Private ReadOnly _cartellaParcelleEsisteva As Boolean = Directory.Exists(CartellaParcelle)
 
 	Public Sub New(hub As HubInProva)
 		_hub = hub
 	End Sub
 
-	Private Shared Sub Esegui(sql As String, ParamArray valori As Object())
+	''' <summary>Each test leaves the rows and the invoices' folders as it found them.</summary>
+	Public Sub Dispose() Implements IDisposable.Dispose
+		Pulisci()
+		For Each id In Parcelle
+			If Directory.Exists(Path.GetDirectoryName(FileFattura(id))) Then Directory.Delete(Path.GetDirectoryName(FileFattura(id)), True)
+		Next
+		If Not _cartellaParcelleEsisteva AndAlso Directory.Exists(CartellaParcelle) Then Directory.Delete(CartellaParcelle, True)
+	End Sub
+
+	Friend Shared Sub Esegui(sql As String, ParamArray valori As Object())
 		Using conn As New WKConnection(eWKProduct.Protesti)
 			conn.Connect()
 			Using cmd As New OleDbCommand(sql, conn.OleDbConnection)
@@ -78,8 +99,8 @@ Public Class InvioFattureTests
 							"Parcelle XML/AutoFattureElettroniche/2026_F_V" & parcella, "IT09876543210_" & parcella & ".xml")
 	End Function
 
-	''' <summary>Two parcelle of the notary 2, with their invoice's row, file and accounting record; the credentials if asked.</summary>
-	Private Shared Sub Prepara(conCredenziali As Boolean)
+	''' <summary>The rows of the parcelle 9201, 9202, their client and the notary 2's credentials.</summary>
+	Private Shared Sub Pulisci()
 		Esegui("DELETE FROM FattureElettronicheStati WHERE fst_IDFatturaElettronica IN (SELECT fae_ID FROM FattureElettroniche WHERE fae_IDParcella IN (9201, 9202))")
 		For Each tabella In {"FattureElettroniche WHERE fae_IDParcella", "paParcPers WHERE ppe_IDParcella", "paParcelle WHERE par_ID",
 							 "DatiFatturaXML WHERE dfx_IDPrimaNota", "PrimaNota WHERE pri_ID"}
@@ -88,6 +109,11 @@ Public Class InvioFattureTests
 		Esegui("DELETE FROM Anagrafe WHERE ana_ID = 9002")
 		Esegui("DELETE FROM Persone WHERE per_ID = 9002")
 		Esegui("DELETE FROM ntrConfigurazioni WHERE cfg_IDRiferimento = 2 AND cfg_CodConfig IN ('CPARC_INVIO_UTENTE', 'CPARC_INVIO_PWD')")
+	End Sub
+
+	''' <summary>Two parcelle of the notary 2, with their invoice's row, file and accounting record; the credentials if asked.</summary>
+	Private Shared Sub Prepara(conCredenziali As Boolean)
+		Pulisci()
 		Esegui("INSERT INTO Persone (per_ID, per_Cognome, per_Email) VALUES (9002, 'Bianchi', 'bianchi@esempio.it')")
 		Esegui("INSERT INTO Anagrafe (ana_ID, ana_Tipo, ana_IDPersona) VALUES (9002, 'P', 9002)")
 		For Each id In Parcelle
@@ -179,17 +205,21 @@ Public Class InvioFattureTests
 		Assert.Equal(CLng(righeStato), CLng(Valore("SELECT COUNT(*) FROM FattureElettronicheStati JOIN FattureElettroniche ON fae_ID = fst_IDFatturaElettronica WHERE fae_IDParcella = 9201")))
 	End Sub
 
+	''' <summary>The hub answers Ko to a request without credentials; the program logs it and shows it (the message is closed here).</summary>
 	<Fact>
-	Public Sub SenzaCredenzialiNonSiInviaNullaESiScriveNelLog()
+	Public Sub SenzaCredenzialiLHubRispondeKoEIlProgrammaLoScriveNelLog()
 		Prepara(False)
 		Dim log As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, WKLogService.NomeFileLog)
 		Dim righeLog As Integer = If(File.Exists(log), File.ReadAllLines(log).Length, 0)
-
-		FatturaDaInviare().SendInvoices(" 9201")
+		Using chiudi As New System.Windows.Forms.Timer With {.Interval = 300}
+			AddHandler chiudi.Tick, Sub() System.Windows.Forms.Application.OpenForms.Cast(Of System.Windows.Forms.Form)().ToList().ForEach(Sub(f) f.Close())
+			chiudi.Start()
+			FatturaDaInviare().SendInvoices(" 9201")
+		End Using
 
 		Assert.Equal(3, StatoParcella(9201))
 		Assert.Equal("IT09876543210_9201.xml", Valore("SELECT fae_NomeFile FROM FattureElettroniche WHERE fae_IDParcella = 9201"))
-		Assert.Contains(File.ReadAllLines(log).Skip(righeLog), Function(riga) riga.Contains("SendInvoice Errore: Credenziali del cliente"))
+		Assert.Contains(File.ReadAllLines(log).Skip(righeLog), Function(riga) riga.Contains("Sendinvoice: Result KO :Fattura 9201, del ") AndAlso riga.EndsWith(":Credenziali mancanti: CodiceCliente e PasswordServizi sono obbligatori."))
 	End Sub
 
 End Class

@@ -41,12 +41,9 @@ Namespace Global.WKI.FATTELE.Namirial
 		End Function
 
 		''' <summary>
-		''' Apre il canale verso l'hub, esegue l'operazione e lo chiude. Senza credenziali non si invia nulla.
+		''' Apre il canale verso l'hub, esegue l'operazione e lo chiude.
 		''' </summary>
 		Private Function Chiama(Of T)(input As InputArgs, operazione As Func(Of INamirialIntegrationService, T)) As T
-			If input.Cliente Is Nothing OrElse String.IsNullOrEmpty(input.Cliente.CodiceCliente) OrElse String.IsNullOrEmpty(input.Cliente.PasswordServizi) Then
-				Throw New ArgumentException("Credenziali del cliente (CodiceCliente, PasswordServizi) mancanti: richiesta non inviata.")
-			End If
 			Dim config As EndpointConfiguration = input.EndpointConfiguration
 			If config Is Nothing OrElse config.Binding Is Nothing OrElse config.EndpointAddress Is Nothing Then
 				Throw New ArgumentException("EndpointConfiguration senza Binding o EndpointAddress.")
