@@ -35,6 +35,7 @@ namespace CreaHeaderLight.Tests
         private static readonly string _logVecchio = Path.Combine(RegistryManager.GetOldCreaHeaderValues("Notaro98").PathMain, "EXE", "CreaHeader.log");
         private readonly string[] _righeLogVecchio = File.Exists(_logVecchio) ? File.ReadAllLines(_logVecchio) : null;
         private readonly bool _contattiCera = Directory.Exists(Path.Combine(RegistryManager.GetFileSystemValues("Notaro98").PathPratiche, "Contatti"));
+        private readonly object _contatore = Scalare("SELECT Contatore FROM Contatori WHERE Tabella = 'gdoDocumentHeader'");
 
         private class GancioLog : ILogEventSink
         {
@@ -208,6 +209,7 @@ namespace CreaHeaderLight.Tests
             foreach (var data in _dateHeader)
                 if (data.Value == null) Esegui("DELETE FROM ntrConfigurazioni WHERE cfg_CodConfig = @p0", data.Key);
                 else Esegui("UPDATE ntrConfigurazioni SET cfg_Valore = @p1 WHERE cfg_CodConfig = @p0", data.Key, data.Value);
+            Esegui("UPDATE Contatori SET Contatore = @p0 WHERE Tabella = 'gdoDocumentHeader'", _contatore);
             if (_righeLogVecchio == null) File.Delete(_logVecchio);
             else File.WriteAllLines(_logVecchio, _righeLogVecchio);
         }
