@@ -521,7 +521,11 @@ Public Class CFatturaElettronica
 
 									If IO.File.Exists(sPathFile) Then
 										Dim Argomenti As String = "/select, " & sPathFile
-										System.Diagnostics.Process.Start("explorer.exe", Argomenti)
+										Try
+											System.Diagnostics.Process.Start("explorer.exe", Argomenti)
+										Catch ex As Exception
+											WriteLog(Application.ProductName, "CreaFattura - Apertura cartella: " & ex.Message)
+										End Try
 
 									End If
 
@@ -529,7 +533,9 @@ Public Class CFatturaElettronica
 
 							End If
 						Catch ex As Exception
-
+							bSalvaEdInvia = False
+							WriteLog(Application.ProductName, "CreaFattura - Errore salvataggio XML: " & ex.Message)
+							MsgBox("Errore durante il salvataggio della fattura elettronica: " & ex.Message, MsgBoxStyle.Critical, "Fattura elettronica")
 						End Try
 
 						Cursor.Current = tmpCursor
@@ -2147,7 +2153,7 @@ Public Class CFatturaElettronica
 				  & "      ON ppe.ppe_idparcella = fe.fae_idparcella " _
 				  & "LEFT JOIN persone as pe " _
 				  & "      ON ppe.ppe_idpersona = pe.per_id " _
-				  & "WHERE pa.par_id = " & pIDParcella
+				  & "WHERE pa.par_id = " & IIf(pIDParcella = 0, IDParcella, pIDParcella)
 
 			oConn = GetConnectionProtesti()
 		Else
@@ -2463,6 +2469,7 @@ Public Class CFatturaElettronica
 		WriteLog(Application.ProductName, "==> CheckInvoiceElaborazione strSql: " & sStrSql.ToString)
 
 		If m_Protesti Then
+			If oConn IsNot Nothing AndAlso oConn.State <> ConnectionState.Closed Then oConn.Close()
 			oConn = GetConnectionProtesti()
 		End If
 		If oConn.State = ConnectionState.Closed Then oConn.Connect()
@@ -2550,19 +2557,27 @@ Public Class CFatturaElettronica
 						Case StatoElaborazione.ElaborataConvalidazionePreliminareInCorso
 							iIDParcella = 10
 						Case StatoElaborazione.ErroreNormalizzazione
+							iIDParcella = 6
 						Case StatoElaborazione.MancataNormalizzazione
+							iIDParcella = 6
 						Case StatoElaborazione.ElaboratoConvalidaConErrori
+							iIDParcella = 6
 						Case StatoElaborazione.InvioDifferitoProblemaCertificato
+							iIDParcella = 6
 						Case StatoElaborazione.FatturaNonValida
 							iIDParcella = 6
 						Case StatoElaborazione.DuplicatoNelSistema
+							iIDParcella = 5
 						Case StatoElaborazione.SdIRicevuto
+							iIDParcella = 5
 						Case StatoElaborazione.SdIScartato
 							iIDParcella = 5
 						Case StatoElaborazione.SdIMancataConsegnaPA
 							iIDParcella = 7
 						Case StatoElaborazione.SdIConsegnatoPA
+							iIDParcella = 7
 						Case StatoElaborazione.SdITrasmessoPA
+							iIDParcella = 7
 						Case StatoElaborazione.SdIAccettata
 							iIDParcella = 7
 						Case StatoElaborazione.SdIRifiutataPA
@@ -2679,7 +2694,7 @@ Public Class CFatturaElettronica
 			oRs.Close() : oRs.Dispose() : oRs = Nothing
 		Else
 			For Each valore In pParameters.Split("|")
-				listaIDSdi.Add(Convert.ToInt32(valore))
+				listaIDSdi.Add(Convert.ToInt64(valore))
 			Next
 
 		End If
@@ -2779,7 +2794,11 @@ Public Class CFatturaElettronica
 
 				bind.Security.Transport.ProxyCredentialType = HttpProxyCredentialType.Windows
 
-				sFileTest = GetKeyValue("HKEY_LOCAL_MACHINE\Software\PelsaFen\Notaro98", "PathMain") & "\Parcelle XML\Test.txt"
+				If m_Protesti Then
+					sFileTest = GetKeyValue("HKEY_LOCAL_MACHINE\Software\PelsaFen\Protesti", "PathMain") & "\Parcelle XML\Test.txt"
+				Else
+					sFileTest = GetKeyValue("HKEY_LOCAL_MACHINE\Software\PelsaFen\Notaro98", "PathMain") & "\Parcelle XML\Test.txt"
+				End If
 				If File.Exists(sFileTest) Then
 					WriteLog(Application.ProductName, "==> CheckInvoiceConservazione: Ambiente di test")
 					sUrl = "https://testfe.solutiondocondemand.com/solutiondoc_hub.asmx"
@@ -2798,7 +2817,7 @@ Public Class CFatturaElettronica
 					iStatusToUpdate = outputArgs.StatoConservazione
 					sErrore = String.Join(Environment.NewLine, outputArgs.Log.Messages.ToArray())
 					sErrore = sErrore & Environment.NewLine & Environment.NewLine & iStatusToUpdate
-					InsertStatoFattureElettroniche(IDRifInvio, iStatusToUpdate, String.Empty, String.Empty, IDParcella, String.Empty)
+					InsertStatoFattureElettroniche(IDRifInvio, iStatusToUpdate, StatoElaborazione.Nessuno, String.Empty, IDParcella, String.Empty)
 				Else
 					sErrore = outputArgs.Log.Errors.ToString()
 				End If
@@ -2811,6 +2830,7 @@ Public Class CFatturaElettronica
 				sParc = String.Format("Fattura {0}{1}, del {2} :", sNrFattura.ToString(), sLetteraFattura, sDataFattura.Replace("0.00.00", String.Empty))
 
 			Catch ex As Exception
+				WriteLog(Application.ProductName, "==> CheckInvoiceConservazione. Richiesta portale error: " & ex.Message)
 			Finally
 				bind = Nothing
 			End Try
@@ -2842,6 +2862,8 @@ Public Class CFatturaElettronica
 			bContenuto = File.ReadAllBytes(sFileZip)
 		Catch ex As Exception
 			bContenuto = Nothing
+			WriteLog(Application.ProductName, "GetFatturaZippata Errore: " & ex.Message)
+			Throw
 		End Try
 		Return bContenuto
 	End Function
@@ -2929,6 +2951,7 @@ Public Class CFatturaElettronica
 		iStatoFattura = 0
 
 		If m_Protesti Then
+			If oConn IsNot Nothing AndAlso oConn.State <> ConnectionState.Closed Then oConn.Close()
 			oConn = GetConnectionProtesti()
 		End If
 		If oConn.State = ConnectionState.Closed Then oConn.Connect()

@@ -189,10 +189,10 @@ Public Class InvioFattureTests
 		Assert.Equal(Date.Today, CDate(Valore(String.Format(ultimo, "fst_DataScarto"))))
 	End Sub
 
-	''' <summary>A mapped state, one the code leaves unmapped (nothing recorded) and the system error (0).</summary>
+	''' <summary>A mapped state, one that takes the state of the case it is grouped with (SdIConsegnatoPA as SdIAccettata) and the system error (0).</summary>
 	<Theory>
 	<InlineData("ElaborataPreliminareDaConvalidare", 9, 2)>
-	<InlineData("SdIConsegnatoPA", 4, 1)>
+	<InlineData("SdIConsegnatoPA", 7, 2)>
 	<InlineData("ErroreSistema", 0, 2)>
 	Public Sub CheckMappaGliStatiDellHub(stato As String, atteso As Integer, righeStato As Integer)
 		Prepara(True)
