@@ -27,11 +27,11 @@ Public Class CMain
                 End If
 
                 If Database > 0 Then
-                    ofattura.stDatabase = Mid(Command(), Database + 9, Utente - Database - 9)
+                    ofattura.stDatabase = Mid(Command(), Database + 9, If(Utente > 0, Utente - Database - 9, Len(Command())))
                 End If
 
                 If Utente > 0 Then
-                    ofattura.stUtente = Mid(Command(), Utente + 7, PassW - Utente - 7)
+                    ofattura.stUtente = Mid(Command(), Utente + 7, If(PassW > 0, PassW - Utente - 7, Len(Command())))
                 End If
                 If PassW > 0 Then
                     ofattura.stPassW = Mid(Command(), PassW + 6, PassW + 6)
