@@ -39,14 +39,14 @@ Partial Public Class frmAltriDatiDocumento
             Do While lineeTmp <> ""
                 nPosi = InStr(lineeTmp, ",")
                 If nPosi > 0 Then
-                    If nLinee >= CInt(Mid(lineeTmp, 1, nPosi - 1)) Then
+                    If LineaOk(Mid(lineeTmp, 1, nPosi - 1)) Then
                         lineeTmp = Mid(lineeTmp, nPosi + 1)
                     Else
                         MsgBox("Attenzione: nella sezione numero linea esiste un dato non congruente.")
                         Exit Sub
                     End If
                 Else
-                    If nLinee >= CInt(lineeTmp) Then
+                    If LineaOk(lineeTmp) Then
                         lineeTmp = ""
                     Else
                         MsgBox("Attenzione: nella sezione numero linea esiste un dato non congruente.")
@@ -61,14 +61,14 @@ Partial Public Class frmAltriDatiDocumento
             Do While lineeTmp <> ""
                 nPosi = InStr(lineeTmp, ",")
                 If nPosi > 0 Then
-                    If nLinee >= CInt(Mid(lineeTmp, 1, nPosi - 1)) Then
+                    If LineaOk(Mid(lineeTmp, 1, nPosi - 1)) Then
                         lineeTmp = Mid(lineeTmp, nPosi + 1)
                     Else
                         MsgBox("Attenzione: nella sezione numero linea esiste un dato non congruente.")
                         Exit Sub
                     End If
                 Else
-                    If nLinee >= CInt(lineeTmp) Then
+                    If LineaOk(lineeTmp) Then
                         lineeTmp = ""
                     Else
                         MsgBox("Attenzione: nella sezione numero linea esiste un dato non congruente.")
@@ -83,14 +83,14 @@ Partial Public Class frmAltriDatiDocumento
             Do While lineeTmp <> ""
                 nPosi = InStr(lineeTmp, ",")
                 If nPosi > 0 Then
-                    If nLinee >= CInt(Mid(lineeTmp, 1, nPosi - 1)) Then
+                    If LineaOk(Mid(lineeTmp, 1, nPosi - 1)) Then
                         lineeTmp = Mid(lineeTmp, nPosi + 1)
                     Else
                         MsgBox("Attenzione: nella sezione numero linea esiste un dato non congruente.")
                         Exit Sub
                     End If
                 Else
-                    If nLinee >= CInt(lineeTmp) Then
+                    If LineaOk(lineeTmp) Then
                         lineeTmp = ""
                     Else
                         MsgBox("Attenzione: nella sezione numero linea esiste un dato non congruente.")
@@ -105,14 +105,14 @@ Partial Public Class frmAltriDatiDocumento
             Do While lineeTmp <> ""
                 nPosi = InStr(lineeTmp, ",")
                 If nPosi > 0 Then
-                    If nLinee >= CInt(Mid(lineeTmp, 1, nPosi - 1)) Then
+                    If LineaOk(Mid(lineeTmp, 1, nPosi - 1)) Then
                         lineeTmp = Mid(lineeTmp, nPosi + 1)
                     Else
                         MsgBox("Attenzione: nella sezione numero linea esiste un dato non congruente.")
                         Exit Sub
                     End If
                 Else
-                    If nLinee >= CInt(lineeTmp) Then
+                    If LineaOk(lineeTmp) Then
                         lineeTmp = ""
                     Else
                         MsgBox("Attenzione: nella sezione numero linea esiste un dato non congruente.")
@@ -127,14 +127,14 @@ Partial Public Class frmAltriDatiDocumento
             Do While lineeTmp <> ""
                 nPosi = InStr(lineeTmp, ",")
                 If nPosi > 0 Then
-                    If nLinee >= CInt(Mid(lineeTmp, 1, nPosi - 1)) Then
+                    If LineaOk(Mid(lineeTmp, 1, nPosi - 1)) Then
                         lineeTmp = Mid(lineeTmp, nPosi + 1)
                     Else
                         MsgBox("Attenzione: nella sezione numero linea esiste un dato non congruente.")
                         Exit Sub
                     End If
                 Else
-                    If nLinee >= CInt(lineeTmp) Then
+                    If LineaOk(lineeTmp) Then
                         lineeTmp = ""
                     Else
                         MsgBox("Attenzione: nella sezione numero linea esiste un dato non congruente.")
@@ -148,6 +148,16 @@ Partial Public Class frmAltriDatiDocumento
         Me.Hide()
     End Sub
 
+
+    Private Function LineaOk(ByVal valore As String) As Boolean
+        Try
+            Return CInt(valore) >= 1 AndAlso nLinee >= CInt(valore)
+        Catch ex As InvalidCastException
+            Return False
+        Catch ex As OverflowException
+            Return False
+        End Try
+    End Function
 
     Private Sub bnAnnulla_Click(sender As Object, e As EventArgs) Handles bnAnnulla.Click
         ok = False
