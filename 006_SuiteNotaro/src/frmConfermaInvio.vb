@@ -35,10 +35,10 @@ Public Class frmConfermaInvio
             Else 'SE NON ESISTE, ESISTEVA SOLO OLD_NOTARO, SUPPONGO CHE SIA ATTIVO
                 bCPARC_INVIO_INTESTATARIO_FE = True
             End If
+            oDR.Close()
+            oDR.Dispose()
         End If
 
-        oDR.Close()
-        oDR.Dispose()
         oDR = Nothing
 
         lbCodDestinatario.Text = CodiceDestinatario
