@@ -22,14 +22,14 @@ Public Class frmDatiDDT
                     Pos = InStr(strNumeriLinea, ",")
                     If Pos > 0 Then
                         NumLinea = Mid(strNumeriLinea, 1, Pos - 1)
-                        If IsNumeric(NumLinea) AndAlso nLinee >= CInt(NumLinea) Then
+                        If IsNumeric(NumLinea) AndAlso CInt(NumLinea) >= 1 AndAlso nLinee >= CInt(NumLinea) Then
                             strNumeriLinea = Mid(strNumeriLinea, Pos + 1)
                         Else
                             MsgBox("Attenzione: nella sezione numero linea esiste un dato non congruente.")
                             Exit Sub
                         End If
                     Else
-                        If IsNumeric(strNumeriLinea) AndAlso nLinee >= CInt(strNumeriLinea) Then
+                        If IsNumeric(strNumeriLinea) AndAlso CInt(strNumeriLinea) >= 1 AndAlso nLinee >= CInt(strNumeriLinea) Then
                             strNumeriLinea = ""
                         Else
                             MsgBox("Attenzione: nella sezione numero linea esiste un dato non congruente.")
