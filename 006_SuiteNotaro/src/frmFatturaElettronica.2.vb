@@ -427,14 +427,14 @@ Partial Public Class frmFatturaElettronica
     strPathZip = System.IO.Path.GetTempPath()
     strPathUnZip = System.IO.Path.GetTempPath()
     Dim oZip As New WKSystem.WKZipper
-    Dim strResult As String
+    Dim strResult As String = ""
     strPathZip = strPathZip & "tempAllegatoFattElettronica.zip"
     File.WriteAllBytes(strPathZip, Allegato)
     If oZip.UnZip(strPathZip, strPathUnZip) = True Then
       strResult = strPathUnZip & NomeFile
-      If File.Exists(strPathZip) = True Then
-        File.Delete(strPathZip)
-      End If
+    End If
+    If File.Exists(strPathZip) = True Then
+      File.Delete(strPathZip)
     End If
     oZip = Nothing
     Return strResult
