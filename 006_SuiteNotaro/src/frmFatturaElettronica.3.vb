@@ -270,14 +270,18 @@ Partial Public Class frmFatturaElettronica
             Msg = "il progressivo invio."
         ElseIf Me.txCodiceDestinatario.Text = "" And Me.MaskedTxtPEC.Text.Trim = "" Then
             Msg = "Codice destinatario o PEC del cessionario. In assenza di tali informazioni è necessario specificare 0000000 come codice destinatario"
-        ElseIf Me.txCodiceDestinatario.Text = "" Then
+        ElseIf Me.txCodiceDestinatario.Text = "" And Me.MaskedTxtPEC.Text.Trim = "" Then
             Msg = "Codice destinatario"
         ElseIf Me.lbPIvaCessionario.Text = "" And Me.lbCFCessionario.Text = "" And Me.ProvinciaCessionario <> "EE" Then
             Msg = "partita iva o codice fiscale del cessionario"
         End If
 
-        If Me.cbTIpoDocumento.SelectedIndex = 0 Then
-            Msg = "il tipo documento"
+        If Me.cbTIpoDocumento.SelectedIndex <= 0 Then
+            If Msg <> "" Then
+                Msg = Msg & " il tipo documento"
+            Else
+                Msg = "il tipo documento"
+            End If
         End If
 
         'Ordinativo elettronico 77 Gestire STR (STABILE ORGANIZZAZIONE CEDENTE)
@@ -316,7 +320,7 @@ Partial Public Class frmFatturaElettronica
             Me.CodiceDestinatario = Me.txCodiceDestinatario.Text
             Me.CodTipoParcella = Me.cbTIpoDocumento.SelectedIndex
             Me.Titolo = Me.txNominativoCedente.Text
-            If Me.CodiceDestinatario <> "0000000" Then
+            If Me.CodiceDestinatario = "0000000" Then
                 Me.PecDestinatario = Me.MaskedTxtPEC.Text
             End If
 

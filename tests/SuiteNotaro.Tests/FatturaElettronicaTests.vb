@@ -81,7 +81,7 @@ Public Class FatturaElettronicaTests
 												f.Close()
 											ElseIf dialogo.Visible Then
 												aperture += 1
-												If aperture = 1 Then CType(dialogo.Controls.Find("bnOk", True)(0), System.Windows.Forms.Button).PerformClick() Else dialogo.OK = False : dialogo.Hide()
+												If aperture = 1 Then dialogo.BeginInvoke(New Action(AddressOf CType(dialogo.Controls.Find("bnOk", True)(0), System.Windows.Forms.Button).PerformClick)) Else dialogo.OK = False : dialogo.Hide()
 											End If
 										Next
 									End Sub
@@ -108,6 +108,8 @@ Public Class FatturaElettronicaTests
 			For Each tipo In {WKEInvoiceEN.TipoDocumentoType.TD17, WKEInvoiceEN.TipoDocumentoType.TD18}
 				Dim oFatt As WKEInvoice.WKEInvoiceManager = Autofattura("10115")
 				oFatt.FatturaEN.GetBody()(0).DatiGenerali.DatiGeneraliDocumento.TipoDocumento = tipo
+				' La TD18 va a un destinatario che ha la sola PEC: confermata, prende il codice 0000000 e tiene la PEC
+				If tipo = WKEInvoiceEN.TipoDocumentoType.TD18 Then oFatt.FatturaEN.FatturaElettronicaHeader.DatiTrasmissione.CodiceDestinatario = "" : oFatt.FatturaEN.FatturaElettronicaHeader.DatiTrasmissione.PECDestinatario = "studio@pec.it"
 				Directory.CreateDirectory(Path.GetDirectoryName(sFile))
 				Assert.True(oFatt.SalvaFattura(sFile, "/EN"))
 
@@ -115,6 +117,7 @@ Public Class FatturaElettronicaTests
 				Dim sXml As String = File.ReadAllText(sFile)
 				Assert.Contains("<Numero>880101/2026</Numero>", sXml)
 				Assert.Contains("<TipoDocumento>" & tipo.ToString() & "</TipoDocumento>", sXml)
+				If tipo = WKEInvoiceEN.TipoDocumentoType.TD18 Then Assert.Contains("<CodiceDestinatario>0000000</CodiceDestinatario><PECDestinatario>studio@pec.it</PECDestinatario>", sXml.Replace(vbCr, "").Replace(vbLf, "").Replace(" ", ""))
 			Next
 		Finally
 			InvioFattureTests.Esegui("DELETE FROM Configurazioni WHERE con_codice IN ('AFE_CognomeDenominazione', 'AFE_Indirizzo', 'AFE_Comune', 'AFE_CAP', 'AFE_Provincia', 'AFE_PartitaIva')")
