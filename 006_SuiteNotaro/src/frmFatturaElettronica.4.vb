@@ -72,7 +72,7 @@ Partial Public Class frmFatturaElettronica
         Dr1 = Nothing
 
         If strTipo = "G" Then
-            lbNominativoCessionario.Visible = False
+            lbNome.Visible = False
         End If
 
         If lbNominativoCessionario.Width > 160 And lbNominativoCessionario.Width < 300 Then
@@ -277,9 +277,9 @@ Partial Public Class frmFatturaElettronica
                                                & " n." & strNumero & " del " & dataFatturaPrec.ToString("dd-MM-yyyy")
                     iii = Nothing
                     lvAltriDatiVoci.EndUpdate()
-                    .Close()
-                    .Dispose()
                 End If
+                .Close()
+                .Dispose()
             End With
         End If
         Dr = Nothing
