@@ -82,6 +82,7 @@ Partial Public Class frmFatturaElettronica
             End If
 
             lviVoce = Nothing
+            frmV.Dispose()
             frmV = Nothing
             lvVoci.Select()
 
@@ -161,7 +162,7 @@ Partial Public Class frmFatturaElettronica
 
     Private Sub bnModificaAltriDati_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnModificaAltriDati.Click
 
-        If Not lvVoci.SelectedItems Is Nothing AndAlso lvVoci.SelectedItems.Count > 0 Then
+        If Not lvVoci.SelectedItems Is Nothing AndAlso lvVoci.SelectedItems.Count > 0 AndAlso lvAltriDati.SelectedItems.Count > 0 Then
 
             For Each oVoce As CVociFE In Me.ListaVociDaElaborare
 
@@ -212,7 +213,7 @@ andx:
 
     Private Sub bnEliminaAltriDati_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bnEliminaAltriDati.Click
 
-        If Not lvVoci.SelectedItems Is Nothing AndAlso lvVoci.SelectedItems.Count > 0 Then
+        If Not lvVoci.SelectedItems Is Nothing AndAlso lvVoci.SelectedItems.Count > 0 AndAlso lvAltriDati.SelectedItems.Count > 0 Then
 
             For Each oVoce As CVociFE In Me.ListaVociDaElaborare
 
@@ -638,6 +639,13 @@ andx:
                 .SubItems(5).Text = frm.txCodCommessaConv.Text
                 .SubItems(6).Text = frm.txCUP.Text
                 .SubItems(7).Text = frm.txCIG.Text
+                Select Case frm.cbTag.SelectedIndex
+                    Case 0 : .SubItems(8).Text = "DOA"
+                    Case 1 : .SubItems(8).Text = "DCO"
+                    Case 2 : .SubItems(8).Text = "DCN"
+                    Case 3 : .SubItems(8).Text = "DR"
+                    Case 4 : .SubItems(8).Text = "DFC"
+                End Select
             End With
         End If
         frm.Dispose()
