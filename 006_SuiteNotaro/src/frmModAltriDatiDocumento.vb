@@ -29,14 +29,14 @@ Public Class frmModAltriDatiDocumento
                 If lPosDelim > 0 Then
                     Dim strNumLinea As String
                     strNumLinea = Mid(strNumLinee, 1, lPosDelim - 1)
-                    If nLinee >= CInt(strNumLinea) Then
+                    If IsNumeric(strNumLinea) AndAlso CInt(strNumLinea) >= 1 AndAlso nLinee >= CInt(strNumLinea) Then
                         strNumLinee = Mid(strNumLinee, lPosDelim + 1)
                     Else
                         MsgBox("Attenzione: nella sezione numero linea esiste un dato non congruente.")
                         Exit Sub
                     End If
                 Else
-                    If nLinee >= CInt(strNumLinee) Then
+                    If IsNumeric(strNumLinee) AndAlso CInt(strNumLinee) >= 1 AndAlso nLinee >= CInt(strNumLinee) Then
                         strNumLinee = ""
                     Else
                         MsgBox("Attenzione: nella sezione numero linea esiste un dato non congruente.")
