@@ -145,7 +145,7 @@ namespace CreaHeader_Light.Tools
                 var sb = new StringBuilder();
                 sb.AppendLine("SET DATEFORMAT dmy");
                 sb.AppendLine("UPDATE gdoDocumentHeader");
-                //online-518 l'update della data non si puo' fare a cane!
+                //l'update della data non si puo' fare a cane!
                 sb.AppendLine("SET doc_LastChangeDate='" + newDate.ToString("dd-MM-yyyy HH:mm:ss", CultureInfo.InvariantCulture) + "', doc_size=" + fileSize);
                 sb.AppendLine(string.Format("WHERE doc_ID = {0}", docId));
                 string sql = sb.ToString();
