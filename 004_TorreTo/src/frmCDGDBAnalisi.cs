@@ -608,7 +608,7 @@ namespace TorreTo
                 olap.DeleteTabelle(iAnno);
             }
 
-            int Violet = 0;
+            int idRiferimento = 0;
        
             WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi->_RigeneraRevenuesAnno()", "ANNO: " + iAnno.ToString());
             WKLogService.WriteLog("frmCDGDBAnalisi", "_RigeneraRevenuesAnno ANNO: " + iAnno.ToString());
@@ -616,12 +616,12 @@ namespace TorreTo
             for (int i = 0; i < riferimenti.Count; i++)
             {
                 WKSN_ItemCombo Rifer = riferimenti[i] as WKSN_ItemCombo;
-                if (Rifer.ID != Violet)
+                if (Rifer.ID != idRiferimento)
                 {
-                    Violet = Rifer.ID;
+                    idRiferimento = Rifer.ID;
                     
                     WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi->_RigeneraRevenuesAnno()", "INIZIO CreaCosti()");
-                    this.CreaCosti(Violet, Violet, myConnMan, iAnno, false);
+                    this.CreaCosti(idRiferimento, idRiferimento, myConnMan, iAnno, false);
                     WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi->_RigeneraRevenuesAnno()", "FINE CreaCosti()");
 
                     WKLogService.WriteLog("frmCDGDBAnalisi", "_RigeneraRevenues RIFERIMENTO: " + Rifer.Descrizione);
@@ -630,7 +630,7 @@ namespace TorreTo
                     if (this.SoloRiepiloghi == false)
                     {
                         WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi->_RigeneraRevenues()", "INIZIO  olap.CreateRevenues()");
-                        olap.CreateRevenues(Violet, Violet, iAnno);
+                        olap.CreateRevenues(idRiferimento, idRiferimento, iAnno);
                         WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi->_RigeneraRevenues()", "FINE  olap.CreateRevenues()");
 
                     }
@@ -783,19 +783,19 @@ namespace TorreTo
                         olap.DeleteTabelle(DateTime.Now.Year - i);
                     }
                     
-                    int Violet = 0;
+                    int idRiferimento = 0;
                     WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi->_RigeneraRevenues()", "ANNO: " + (DateTime.Now.Year - i).ToString());
                     WKLogService.WriteLog("frmCDGDBAnalisi", "_RigeneraRevenues ANNO: " + (DateTime.Now.Year - i).ToString());
 
                     for (int j = 0; j < riferimenti.Count; j++)
                     {
                         WKSN_ItemCombo Rifer = riferimenti[j] as WKSN_ItemCombo;
-                        if (Rifer.ID != Violet)
+                        if (Rifer.ID != idRiferimento)
                         {
-                            Violet = Rifer.ID;
+                            idRiferimento = Rifer.ID;
                             
                             WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi->_RigeneraRevenues()", "INIZIO CreaCosti()");
-                            this.CreaCosti(Violet, Violet, myConnMan, (DateTime.Now.Year - i), false);
+                            this.CreaCosti(idRiferimento, idRiferimento, myConnMan, (DateTime.Now.Year - i), false);
                             WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi->_RigeneraRevenues()", "FINE CreaCosti()");
                             
                             WKLogService.WriteLog("frmCDGDBAnalisi", "_RigeneraRevenues RIFERIMENTO: " + Rifer.Descrizione);
@@ -804,7 +804,7 @@ namespace TorreTo
                             if (this.SoloRiepiloghi == false)
                             {
                                 WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi->_RigeneraRevenues()", "INIZIO  olap.CreateRevenues()");
-                                olap.CreateRevenues(Violet, Violet, (DateTime.Now.Year - i));
+                                olap.CreateRevenues(idRiferimento, idRiferimento, (DateTime.Now.Year - i));
                                 WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi->_RigeneraRevenues()", "FINE  olap.CreateRevenues()");
                             }
                         }
