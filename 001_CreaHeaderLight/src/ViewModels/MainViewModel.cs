@@ -36,7 +36,7 @@ namespace CreaHeader_Light.ViewModels
 
         private string _myProperty = "my property";
         private string _dBServer = "inserisci nome sqlserver";
-        private object _obj = new object();
+        private object _progressLock = new object();
         private int _progMax = 100;
         private int _progValue;
         private string _progStringValue = string.Empty;
@@ -47,7 +47,7 @@ namespace CreaHeader_Light.ViewModels
         private string _pathReportFileName;
         private ReportManager _reportMgrSingleton;
         private CancellationTokenSource _cts;
-        private object _objNext = new object();
+        private object _docIdLock = new object();
         private int _lastDocID;
         private DateTime? _lastHeader;
 
@@ -175,7 +175,7 @@ namespace CreaHeader_Light.ViewModels
                         }
                     }
 
-                    lock (_obj)
+                    lock (_progressLock)
                     {
                         ProgValue++;
                     }
@@ -661,7 +661,7 @@ namespace CreaHeader_Light.ViewModels
 
         private int GetNextDocId()
         {
-            lock (_objNext)
+            lock (_docIdLock)
             {
                 _lastDocID++;
                 return _lastDocID;
