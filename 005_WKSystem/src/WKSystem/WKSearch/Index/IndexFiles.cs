@@ -190,11 +190,11 @@ namespace WKSystem.WKSearch.Index
         /// Aggiunta documento all ' indice
         /// </summary>
         /// <param name="newDocument"></param>
-        /// <param name="doc_InstanceGuid"></param>
+        /// <param name="guidDoc"></param>
         /// <param name="typeDoc"></param>
         /// <returns></returns>
         /// 
-        public bool addDocument(String newDocument, Guid doc_InstanceGuid, int typeDoc, System.Guid oasReGuid, string IdStudio, string path, int iddoc, string Descrizione, Boolean updatelist)
+        public bool addDocument(String newDocument, Guid guidDoc, int typeDoc, System.Guid instanceGuid, string IdStudio, string path, int iddoc, string Descrizione, Boolean updatelist)
         {
             bool bOk = false;
 
@@ -209,7 +209,7 @@ namespace WKSystem.WKSearch.Index
             if (System.IO.Directory.Exists(indice))
             {
 
-                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiunto un file", "NomeFile:" + newDocument + " .Guid:" + doc_InstanceGuid);
+                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiunto un file", "NomeFile:" + newDocument + " .Guid:" + guidDoc);
                 Lucene.Net.Store.Directory directory = Lucene.Net.Store.FSDirectory.Open(new DirectoryInfo(indice));
                 IndexWriter writer = null;
                 try
@@ -217,18 +217,18 @@ namespace WKSystem.WKSearch.Index
                     WKAnalizer analizer = new WKAnalizer(Lucene.Net.Util.LuceneVersion.LUCENE_30);
                     writer = new IndexWriter(directory, new IndexWriterConfig(Lucene.Net.Util.LuceneVersion.LUCENE_48, analizer) { OpenMode = OpenMode.APPEND });
                     System.IO.FileInfo file = new System.IO.FileInfo(newDocument);
-                    writer.AddDocument(WKSystem.WKSearch.MakeFileDoc.FileDocument.Document(file, doc_InstanceGuid, typeDoc, oasReGuid, IdStudio, path, iddoc, Descrizione, false, InfoIndice), analizer);
+                    writer.AddDocument(WKSystem.WKSearch.MakeFileDoc.FileDocument.Document(file, guidDoc, typeDoc, instanceGuid, IdStudio, path, iddoc, Descrizione, false, InfoIndice), analizer);
                     bOk = true;
                 }
                 catch (LockObtainFailedException ex)
                 {
 
-                    WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiunto un file--Errore", "NomeFile:" + newDocument + " .Guid:" + doc_InstanceGuid + " . Indice in uso");
+                    WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiunto un file--Errore", "NomeFile:" + newDocument + " .Guid:" + guidDoc + " . Indice in uso");
                     bOk = false;
                 }
                 catch (System.IO.FileNotFoundException ex1)
                 {
-                    WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiunto un file--Errore", "NomeFile:" + newDocument + " .Guid:" + doc_InstanceGuid + " . File non trovato");
+                    WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiunto un file--Errore", "NomeFile:" + newDocument + " .Guid:" + guidDoc + " . File non trovato");
 
                     bOk = false;
 
@@ -245,7 +245,7 @@ namespace WKSystem.WKSearch.Index
             }
             else
             {
-                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiunto un file--Errore", "NomeFile:" + newDocument + " .Guid:" + doc_InstanceGuid + " . Indice non trovato");
+                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiunto un file--Errore", "NomeFile:" + newDocument + " .Guid:" + guidDoc + " . Indice non trovato");
                 bOk = false;
             }
 
@@ -332,7 +332,7 @@ namespace WKSystem.WKSearch.Index
         }
 
 
-        public bool updateDocument(String oldname, String newname, Guid doc_InstanceGuid, int typeDoc, System.Guid oasReGuid, string IdStudio, string path, int iddoc, string Description, Boolean updatelist)
+        public bool updateDocument(String oldname, String newname, Guid guidDoc, int typeDoc, System.Guid instanceGuid, string IdStudio, string path, int iddoc, string Description, Boolean updatelist)
         {
 
             if (updatelist)
@@ -342,7 +342,7 @@ namespace WKSystem.WKSearch.Index
             bool bOk = false;
             if (System.IO.Directory.Exists(indice))
             {
-                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiorno un file", "NomeFile: " + newname + " .Guid:" + doc_InstanceGuid);
+                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiorno un file", "NomeFile: " + newname + " .Guid:" + guidDoc);
                 Lucene.Net.Store.Directory directory = Lucene.Net.Store.FSDirectory.Open(new DirectoryInfo(indice));
                 IndexWriter writer = null;
                 try
@@ -350,10 +350,10 @@ namespace WKSystem.WKSearch.Index
 
                     WKAnalizer analizer = new WKAnalizer(Lucene.Net.Util.LuceneVersion.LUCENE_30);
                     writer = new IndexWriter(directory, new IndexWriterConfig(Lucene.Net.Util.LuceneVersion.LUCENE_48, analizer) { OpenMode = OpenMode.APPEND });
-                    Lucene.Net.Index.Term delTerm = new Lucene.Net.Index.Term("GuidDoc", doc_InstanceGuid.ToString());
+                    Lucene.Net.Index.Term delTerm = new Lucene.Net.Index.Term("GuidDoc", guidDoc.ToString());
                     writer.DeleteDocuments(delTerm);
                     System.IO.FileInfo file = new System.IO.FileInfo(newname);
-                    writer.AddDocument(WKSystem.WKSearch.MakeFileDoc.FileDocument.Document(file, doc_InstanceGuid, typeDoc, oasReGuid, IdStudio, path, iddoc, Description, false, InfoIndice), analizer);
+                    writer.AddDocument(WKSystem.WKSearch.MakeFileDoc.FileDocument.Document(file, guidDoc, typeDoc, instanceGuid, IdStudio, path, iddoc, Description, false, InfoIndice), analizer);
                     bOk = true;
 
 
@@ -361,12 +361,12 @@ namespace WKSystem.WKSearch.Index
                 catch (LockObtainFailedException ex)
                 {
 
-                    WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiorno un file--Errore", "NomeFile: " + newname + " .Guid:" + doc_InstanceGuid + ". Indice bloccato");
+                    WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiorno un file--Errore", "NomeFile: " + newname + " .Guid:" + guidDoc + ". Indice bloccato");
                     bOk = false;
                 }
                 catch (System.IO.FileNotFoundException ex1)
                 {
-                    WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiorno un file--Errore", "NomeFile: " + newname + " .Guid:" + doc_InstanceGuid + ". File non trovato");
+                    WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiorno un file--Errore", "NomeFile: " + newname + " .Guid:" + guidDoc + ". File non trovato");
                     bOk = false;
 
                 }
@@ -385,7 +385,7 @@ namespace WKSystem.WKSearch.Index
             }
             else
             {
-                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiorno un file--Errore", "NomeFile: " + newname + " .Guid:" + doc_InstanceGuid + ". Indice non trovato");
+                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Aggiorno un file--Errore", "NomeFile: " + newname + " .Guid:" + guidDoc + ". Indice non trovato");
                 bOk = false;
             }
             return bOk;
