@@ -1534,10 +1534,10 @@ namespace TorreTo
 
             List<SNControlloDiGestione.WKCdGDataModelObjects.WKCdGCostoAnno> ElCosti = new List<SNControlloDiGestione.WKCdGDataModelObjects.WKCdGCostoAnno>();
 
-            using (SuiteNotaro.WKContabilizzazione.WKContabProxy COffice2008 = new SuiteNotaro.WKContabilizzazione.WKContabProxy())
+            using (SuiteNotaro.WKContabilizzazione.WKContabProxy contab = new SuiteNotaro.WKContabilizzazione.WKContabProxy())
             {
                 List<SuiteNotaro.WKContabilizzazione.WKContabCostoASA> ocostiasa = new List<SuiteNotaro.WKContabilizzazione.WKContabCostoASA>();
-                ocostiasa = COffice2008.GetCostiASA(0, true);
+                ocostiasa = contab.GetCostiASA(0, true);
                 SNControlloDiGestione.WKCdGDataModelObjects.WKCdGCostoAnno oCostoAnno = null;
 
                 foreach (SuiteNotaro.WKContabilizzazione.WKContabCostoASA s in ocostiasa)
@@ -1567,10 +1567,10 @@ namespace TorreTo
         {
 
             List<SNControlloDiGestione.WKCdGDataModelObjects.WKCdGRicavoAnno> ElRicavi = new List<SNControlloDiGestione.WKCdGDataModelObjects.WKCdGRicavoAnno>();
-            using (SuiteNotaro.WKContabilizzazione.WKContabProxy COffice2008 = new SuiteNotaro.WKContabilizzazione.WKContabProxy())
+            using (SuiteNotaro.WKContabilizzazione.WKContabProxy contab = new SuiteNotaro.WKContabilizzazione.WKContabProxy())
             {
                 List<SuiteNotaro.WKContabilizzazione.WKContabAreaASA> oareeasa = new List<SuiteNotaro.WKContabilizzazione.WKContabAreaASA>();
-                oareeasa = COffice2008.GetAreeASA(0);
+                oareeasa = contab.GetAreeASA(0);
                 SNControlloDiGestione.WKCdGDataModelObjects.WKCdGRicavoAnno areaasa = null;
 
                 foreach (SuiteNotaro.WKContabilizzazione.WKContabAreaASA area in oareeasa)
