@@ -503,7 +503,7 @@ namespace CreaHeader_Light.ViewModels
 
         private List<FileInfo> FilterFilesFromFilesystemANDOrderAscending(List<FileInfo> listFileInfo)
         {
-            return listFileInfo.Where(f1 => f1.Extension != ".BU").Where(f2 => !f2.Attributes.HasFlag(FileAttributes.Hidden)).Select(f3 => f3).OrderBy(f4 => f4.Name).ToList();
+            return listFileInfo.Where(f1 => f1.Extension != ".BU").Where(f2 => !f2.Attributes.HasFlag(FileAttributes.Hidden)).OrderBy(f4 => f4.Name).ToList();
         }
 
         private IEnumerable<PraticaModel> GetPraticheFromDB()
@@ -675,8 +675,7 @@ namespace CreaHeader_Light.ViewModels
 
         private void DeleteDoc(int docId)
         {
-            var instaceGuid = Guid.Empty;
-            _dbManager.UpdateDocumento_DocInstanceGuid(docId, instaceGuid);
+            _dbManager.UpdateDocumento_DocInstanceGuid(docId, Guid.Empty);
         }
     }
 }
