@@ -2438,7 +2438,7 @@ Public Class CFatturaElettronica
 		Dim sStrSql As String
 		Dim IDRifInvio As Integer
 		Dim IDRiferimento As Integer
-		Dim iIDParcella As Integer
+		Dim iStatoFattura As Integer
 		Dim msgErrore As String = ""
 		Dim MotivoScarto As String
 		Dim DataAccettazione As String
@@ -2457,7 +2457,7 @@ Public Class CFatturaElettronica
 
 		IDRifInvio = 0
 		IDRiferimento = 0
-		iIDParcella = -1
+		iStatoFattura = -1
 
 		WriteLog(Application.ProductName, "==> CheckInvoiceElaborazione INIZIO. Codice SDI: " & pIDSdi.ToString)
 
@@ -2551,46 +2551,46 @@ Public Class CFatturaElettronica
 					WriteLog(Application.ProductName, "==> CheckInvoiceElaborazione: Status:" & statoParcella.ToString())
 					Select Case statoParcella
 						Case StatoElaborazione.Nessuno
-							iIDParcella = -1
+							iStatoFattura = -1
 						Case StatoElaborazione.ElaborataPreliminareDaConvalidare
-							iIDParcella = 9
+							iStatoFattura = 9
 						Case StatoElaborazione.ElaborataConvalidazionePreliminareInCorso
-							iIDParcella = 10
+							iStatoFattura = 10
 						Case StatoElaborazione.ErroreNormalizzazione
-							iIDParcella = 6
+							iStatoFattura = 6
 						Case StatoElaborazione.MancataNormalizzazione
-							iIDParcella = 6
+							iStatoFattura = 6
 						Case StatoElaborazione.ElaboratoConvalidaConErrori
-							iIDParcella = 6
+							iStatoFattura = 6
 						Case StatoElaborazione.InvioDifferitoProblemaCertificato
-							iIDParcella = 6
+							iStatoFattura = 6
 						Case StatoElaborazione.FatturaNonValida
-							iIDParcella = 6
+							iStatoFattura = 6
 						Case StatoElaborazione.DuplicatoNelSistema
-							iIDParcella = 5
+							iStatoFattura = 5
 						Case StatoElaborazione.SdIRicevuto
-							iIDParcella = 5
+							iStatoFattura = 5
 						Case StatoElaborazione.SdIScartato
-							iIDParcella = 5
+							iStatoFattura = 5
 						Case StatoElaborazione.SdIMancataConsegnaPA
-							iIDParcella = 7
+							iStatoFattura = 7
 						Case StatoElaborazione.SdIConsegnatoPA
-							iIDParcella = 7
+							iStatoFattura = 7
 						Case StatoElaborazione.SdITrasmessoPA
-							iIDParcella = 7
+							iStatoFattura = 7
 						Case StatoElaborazione.SdIAccettata
-							iIDParcella = 7
+							iStatoFattura = 7
 						Case StatoElaborazione.SdIRifiutataPA
-							iIDParcella = 5
+							iStatoFattura = 5
 						Case StatoElaborazione.SdITerminePeriodoMancataConsegnaPA
-							iIDParcella = 11
+							iStatoFattura = 11
 						Case StatoElaborazione.SdIDecorrenzaTerminiPA
-							iIDParcella = 12
+							iStatoFattura = 12
 						Case StatoElaborazione.ErroreSistema
-							iIDParcella = 0
+							iStatoFattura = 0
 					End Select
 
-					If iIDParcella > -1 Then
+					If iStatoFattura > -1 Then
 						MotivoScarto = String.Empty
 						If output IsNot Nothing Then
 							If output.Messaggio IsNot Nothing Then
@@ -2606,7 +2606,7 @@ Public Class CFatturaElettronica
 						Else
 							sErrore = "Aggiornamento status effettuato correttamente."
 						End If
-						InsertStatoFattureElettroniche(IDRifInvio, iIDParcella, statoParcella, msgErrore, IDParcella, sDataEsito)
+						InsertStatoFattureElettroniche(IDRifInvio, iStatoFattura, statoParcella, msgErrore, IDParcella, sDataEsito)
 					End If
 				Else
 					sErrore = GetResultMessage(output.Log.Errors.ToString())
@@ -2620,7 +2620,7 @@ Public Class CFatturaElettronica
 
 				End If
 
-				If iIDParcella > -1 Then
+				If iStatoFattura > -1 Then
 
 					If Not String.IsNullOrEmpty(sLetteraFattura) Then
 						sLetteraFattura = "/" & sLetteraFattura
