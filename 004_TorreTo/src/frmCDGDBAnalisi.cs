@@ -879,7 +879,7 @@ namespace TorreTo
                 if (infoRiep.Riepilogo.ToLower() != null)
                 {
                     WKContabProxy oContab = new WKContabProxy();
-                    WKCRipilogoCollection oash = null;
+                    WKCRipilogoCollection vociRiepilogo = null;
                     string strAreaContabile = "";
 
                     WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi--> CreaCosti", " INIZIO Elaborazione riepilogo con ID: " + infoRiep.ID + "; IDAssociazione: " + infoRiep.IDAssociazione + "; IDNotaio: " + infoRiep.IDNotaio);
@@ -950,33 +950,33 @@ namespace TorreTo
                             }
                             if (haSediRiep)
                             {
-                                oash = oContab.ValorizzaRiepilogo(strAreaContabile, infoRiep.Riepilogo, new DateTime(ianno, 1, 1), ora ? DateTime.Now : new DateTime(ianno, 12, 31), codiceSedeItem, true);
+                                vociRiepilogo = oContab.ValorizzaRiepilogo(strAreaContabile, infoRiep.Riepilogo, new DateTime(ianno, 1, 1), ora ? DateTime.Now : new DateTime(ianno, 12, 31), codiceSedeItem, true);
                             }
                             else
                             {
                                 codiceSedeItem = "SEDE_ND";
-                                oash = oContab.ValorizzaRiepilogo(strAreaContabile, infoRiep.Riepilogo, new DateTime(ianno, 1, 1), ora ? DateTime.Now : new DateTime(ianno, 12, 31), "", false);
+                                vociRiepilogo = oContab.ValorizzaRiepilogo(strAreaContabile, infoRiep.Riepilogo, new DateTime(ianno, 1, 1), ora ? DateTime.Now : new DateTime(ianno, 12, 31), "", false);
                             }
-                            if (oash != null)
+                            if (vociRiepilogo != null)
                             {
-                                WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi  --> CreaCosti", " FINE oContab.ValorizzaRiepilogo() con periodo Tutto l'anno e sede:" + codiceSedeItem + ". Count Result: " + oash.Count);
+                                WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi  --> CreaCosti", " FINE oContab.ValorizzaRiepilogo() con periodo Tutto l'anno e sede:" + codiceSedeItem + ". Count Result: " + vociRiepilogo.Count);
                             }
                             else
                             {
                                 WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi  --> CreaCosti", " FINE oContab.ValorizzaRiepilogo() con periodo Tutto l'anno e sede:" + codiceSedeItem + ". Count Result: non ci sono risultati (oash nullo!)");
                             }
-                            if (oash != null)
+                            if (vociRiepilogo != null)
                             {
                                 myObj = new WKPRSCostoAnno(oconn);
 
                                 // Se ci sono risultati senza codice sede, imposto per forza SEDE_ND
-                                if (oash.Count > 0 && codiceSedeItem == "")
+                                if (vociRiepilogo.Count > 0 && codiceSedeItem == "")
                                 {
                                     codiceSedeItem = "SEDE_ND";
                                 }
 
                                 WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi --> CreaCosti", " INIZIO elaborazione risultati di oContab.ValorizzaRiepilogo  e salvataggio dati in cdaCostiAnno ");
-                                foreach (WKCRiepilogo Voce in oash)
+                                foreach (WKCRiepilogo Voce in vociRiepilogo)
                                 {
                                     #region creazione voci e salvataggio dati costi
                                     WKCdGCostoAnno tempCosti = new WKCdGCostoAnno();

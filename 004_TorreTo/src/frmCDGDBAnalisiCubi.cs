@@ -883,7 +883,7 @@ namespace TorreTo
                 if (riepiloghi.Riepilogo.ToLower() != null)
                 {
                     SuiteNotaro.WKContabilizzazione.WKContabProxy oContab = new SuiteNotaro.WKContabilizzazione.WKContabProxy();
-                    SuiteNotaro.WKContabilizzazione.WKCRipilogoCollection oash = null;
+                    SuiteNotaro.WKContabilizzazione.WKCRipilogoCollection vociRiepilogo = null;
                     string strDCAreaContabile = "";
 
                     //carico i "prezzi storici" in base al tipo di riepilogo e relativo notaio
@@ -955,16 +955,16 @@ namespace TorreTo
 
                             WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " INIZIO oContab.ValorizzaRiepilogo() con periodo Tutto l'anno");
                             if (toInsert)
-                                oash = oContab.ValorizzaRiepilogo(strDCAreaContabile, riepiloghi.Riepilogo, new DateTime(ianno, 1, 1), (ora == true) ? System.DateTime.Now : new DateTime(ianno, 12, 31), CurSede, true);
+                                vociRiepilogo = oContab.ValorizzaRiepilogo(strDCAreaContabile, riepiloghi.Riepilogo, new DateTime(ianno, 1, 1), (ora == true) ? System.DateTime.Now : new DateTime(ianno, 12, 31), CurSede, true);
                             else
                             {
                                 CurSede = "SEDE_ND";
-                                oash = oContab.ValorizzaRiepilogo(strDCAreaContabile, riepiloghi.Riepilogo, new DateTime(ianno, 1, 1), (ora == true) ? System.DateTime.Now : new DateTime(ianno, 12, 31), "", false);
+                                vociRiepilogo = oContab.ValorizzaRiepilogo(strDCAreaContabile, riepiloghi.Riepilogo, new DateTime(ianno, 1, 1), (ora == true) ? System.DateTime.Now : new DateTime(ianno, 12, 31), "", false);
                             }
 
-                            if (oash != null)
+                            if (vociRiepilogo != null)
                             {
-                                WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " FINE oContab.ValorizzaRiepilogo() con periodo Tutto l'anno e sede:" + CurSede + ". Count Result: " + ((System.Collections.Specialized.NameObjectCollectionBase)oash).Count);
+                                WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " FINE oContab.ValorizzaRiepilogo() con periodo Tutto l'anno e sede:" + CurSede + ". Count Result: " + ((System.Collections.Specialized.NameObjectCollectionBase)vociRiepilogo).Count);
                             }
                             else
                                 WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " FINE oContab.ValorizzaRiepilogo() con periodo Tutto l'anno e sede:" + CurSede + ". Count Result: non ci sono risultati (oash nullo!)");
@@ -972,9 +972,9 @@ namespace TorreTo
 
 
 
-                            if (oash != null)
+                            if (vociRiepilogo != null)
                             {
-                                if (((System.Collections.Specialized.NameObjectCollectionBase)oash).Count > 0) // se non ci sono risultati non ricrea pcr
+                                if (((System.Collections.Specialized.NameObjectCollectionBase)vociRiepilogo).Count > 0) // se non ci sono risultati non ricrea pcr
                                 {
                                     oPrs = new SNControlloDiGestione.WKCdGDataModelObjects.WKPRSCostoAnno(oconn);
 
@@ -984,7 +984,7 @@ namespace TorreTo
 
                                 WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " INIZIO elaborazione risultati di oContab.ValorizzaRiepilogo  e salvataggio dati in cdaCostiAnno ");
 
-                                foreach (SuiteNotaro.WKContabilizzazione.WKCRiepilogo rp in oash) // se non ci sono risultati di oash l'iterazione non viene mai eseguita
+                                foreach (SuiteNotaro.WKContabilizzazione.WKCRiepilogo rp in vociRiepilogo) // se non ci sono risultati di vociRiepilogo l'iterazione non viene mai eseguita
                                 {
                                     // salvataggio per mesi
                                     SNControlloDiGestione.WKCdGDataModelObjects.WKCdGCostoAnno oCostoAnno = new SNControlloDiGestione.WKCdGDataModelObjects.WKCdGCostoAnno();
