@@ -240,8 +240,8 @@ namespace WKSystem.WKSearch.Search
                         }
                         break;
                     case enSearchCriteria.NO_WORDS:         //SearchNone
-                        QueryParser queryParserContent = new QueryParser(Lucene.Net.Util.LuceneVersion.LUCENE_30, "name", analyzer);
-                        QueryParser queryParserName2 = new QueryParser(Lucene.Net.Util.LuceneVersion.LUCENE_30, "contents", analyzer);
+                        QueryParser queryParserNameNo = new QueryParser(Lucene.Net.Util.LuceneVersion.LUCENE_30, "name", analyzer);
+                        QueryParser queryParserContentNo = new QueryParser(Lucene.Net.Util.LuceneVersion.LUCENE_30, "contents", analyzer);
 
                         // For NO_WORDS, this wildcard on name supplies the positive clause,
                         // matching any document that has a name term, because a Lucene query made
@@ -255,8 +255,8 @@ namespace WKSystem.WKSearch.Search
                         {
                             // Each word is excluded from both name and contents, so "bozza"
                             // removes every document containing it in either field.
-                            bQueryMain.Add(queryParserContent.Parse(str), Occur.MUST_NOT);
-                            bQueryMain.Add(queryParserName2.Parse(str), Occur.MUST_NOT);
+                            bQueryMain.Add(queryParserNameNo.Parse(str), Occur.MUST_NOT);
+                            bQueryMain.Add(queryParserContentNo.Parse(str), Occur.MUST_NOT);
                         }
                         break;
                 }
@@ -485,19 +485,19 @@ namespace WKSystem.WKSearch.Search
         private void _StartSearch(enSearchCriteria crSearch, string strSearch, string strID, WKSearchResultCollection res)
         {
             string customRetrieveSearchEngine = WKGlobalInfo.GetApplicationParameterValue("CustomRetrieveSearchEngineString");
-            string guidtipo = "";
+            string pathIndice = "";
             if (customRetrieveSearchEngine != "")
             {
                 object obj = WKSharedTools.CreateInstanceObject(customRetrieveSearchEngine);
                 if (obj is IWKGetInfoIndice)
                 {
-                    guidtipo = (obj as IWKGetInfoIndice).GetPathIndice();
+                    pathIndice = (obj as IWKGetInfoIndice).GetPathIndice();
 
                 }
             }
             
 
-            if (guidtipo != "" && System.IO.Directory.Exists(guidtipo))
+            if (pathIndice != "" && System.IO.Directory.Exists(pathIndice))
             {
                 // State is written to instance fields before the private StartSearch reads them,
                 // so searches on one instance must not overlap.
@@ -509,7 +509,7 @@ namespace WKSystem.WKSearch.Search
 
 
 
-                IndexLocation = guidtipo;
+                IndexLocation = pathIndice;
                
 
                 // Riempie ds
