@@ -58,7 +58,7 @@ namespace oaInterPratica {
             IConnectionPoint tmpConnectionPoint = null;
             Guid tmpIID = new Guid(0xd8a058a0, 0xa584, 0x11e1, 0xb6, 0xda, 0x0, 0xc, 0x29, 0xff, 0xa5, 0x56);
             m_ConnectionPointContainer.FindConnectionPoint(ref tmpIID, out tmpConnectionPoint);
-            m_ConnectionPoint = (IConnectionPoint) tmpConnectionPoint;
+            m_ConnectionPoint = tmpConnectionPoint;
             m_aEventSinkHelpers = new ArrayList();
         }
 
@@ -336,7 +336,7 @@ namespace oaInterPratica {
             IConnectionPoint tmpConnectionPoint = null;
             Guid tmpIID = new Guid(0x769cefd6, 0x0fbe, 0x4dc7, 0xa6, 0xa9, 0xa1, 0x3c, 0x45, 0x7e, 0x5b, 0x92);
             m_ConnectionPointContainer.FindConnectionPoint(ref tmpIID, out tmpConnectionPoint);
-            m_ConnectionPoint = (IConnectionPoint) tmpConnectionPoint;
+            m_ConnectionPoint = tmpConnectionPoint;
             m_aEventSinkHelpers = new ArrayList();
         }
 
