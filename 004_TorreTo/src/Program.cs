@@ -21,23 +21,23 @@ namespace TorreTo
             bool isWK = true;
             string localLogFile = "";
 
-            string pathEsportazione = WKSN_Reg.sn_PathMain;
+            string pathMain = WKSN_Reg.sn_PathMain;
 
-            if (!Directory.Exists(pathEsportazione + @"\CDG\Logs"))
+            if (!Directory.Exists(pathMain + @"\CDG\Logs"))
             {
-                if (!System.IO.Directory.Exists(pathEsportazione + @"\CDG"))
+                if (!System.IO.Directory.Exists(pathMain + @"\CDG"))
                 {
-                    System.IO.Directory.CreateDirectory(pathEsportazione + @"\CDG");
-                    System.IO.Directory.CreateDirectory(Path.Combine(Path.Combine(pathEsportazione, "CDG"), "Logs"));
+                    System.IO.Directory.CreateDirectory(pathMain + @"\CDG");
+                    System.IO.Directory.CreateDirectory(Path.Combine(Path.Combine(pathMain, "CDG"), "Logs"));
 
                 }
                 else
                 {
-                    System.IO.Directory.CreateDirectory(Path.Combine(Path.Combine(pathEsportazione, "CDG"), "Logs"));
+                    System.IO.Directory.CreateDirectory(Path.Combine(Path.Combine(pathMain, "CDG"), "Logs"));
                 }
             }
 
-            localLogFile = Path.Combine(Path.Combine(pathEsportazione, "CDG"), "Logs") + @"\" + System.Environment.UserName + @"_CDG.log";
+            localLogFile = Path.Combine(Path.Combine(pathMain, "CDG"), "Logs") + @"\" + System.Environment.UserName + @"_CDG.log";
 
             if (args.Length > 0)
             {
