@@ -10,7 +10,7 @@ namespace oaInterPratica {
     
     
     /// <summary>
-    /// COM interface oaInterPratica.CInterPratica_v1.
+    /// COM interface oaInterPratica.CInterPratica___v1.
     /// </summary>
     [ComImport()]
     [Guid("89D250F5-B66C-11D5-AA77-006097835031")]
