@@ -1972,11 +1972,11 @@ Public Class CFatturaElettronica
 
 	End Sub
 
-	Private Sub GetConfCredenzialiCliente(ByVal IDRiferimento As Long, ByRef CodiceCliente As String, ByRef pKey As String)
+	Private Sub GetConfCredenzialiCliente(ByVal IDRiferimento As Long, ByRef CodiceCliente As String, ByRef pPassword As String)
 		Dim oRs As WKDR
 
 		CodiceCliente = String.Empty
-		pKey = String.Empty
+		pPassword = String.Empty
 
 		If m_Protesti Then
 			If IDRiferimento > 0 Then
@@ -1984,7 +1984,7 @@ Public Class CFatturaElettronica
 				If Not oRs Is Nothing Then
 					Do While Not oRs.eof
 						CodiceCliente = oRs.Field("not_CPARC_INVIO_UTENTE")
-						pKey = oRs.Field("not_CPARC_INVIO_PWD")
+						pPassword = oRs.Field("not_CPARC_INVIO_PWD")
 					Loop
 					oRs.Close() : oRs.Dispose()
 				End If
@@ -1997,7 +1997,7 @@ Public Class CFatturaElettronica
 						If oRs.Field("opz_Codice") = "CPARC_INVIO_UTENTE" Then
 							CodiceCliente = oRs.Field("opz_Valore")
 						Else
-							pKey = oRs.Field("opz_Valore")
+							pPassword = oRs.Field("opz_Valore")
 						End If
 					Loop
 					oRs.Close() : oRs.Dispose()
@@ -2012,7 +2012,7 @@ Public Class CFatturaElettronica
 					If oRs.Field("cfg_codConfig") = "CPARC_INVIO_UTENTE" Then
 						CodiceCliente = oRs.Field("cfg_valore")
 					Else
-						pKey = oRs.Field("cfg_valore")
+						pPassword = oRs.Field("cfg_valore")
 					End If
 				Loop
 				oRs.Close() : oRs.Dispose()
@@ -2023,7 +2023,7 @@ Public Class CFatturaElettronica
 		Dim sTrovato As String = IIf(Not String.IsNullOrEmpty(CodiceCliente), "*** trovato ***", "*** non trovato ***")
 		WriteLog(Application.ProductName, "GetConfCredenzialiCliente : sTrovatoCliente = " & sTrovato)
 
-		sTrovato = IIf(Not String.IsNullOrEmpty(pKey), "*** trovato ***", "*** non trovato ***")
+		sTrovato = IIf(Not String.IsNullOrEmpty(pPassword), "*** trovato ***", "*** non trovato ***")
 		WriteLog(Application.ProductName, "GetConfCredenzialiCliente : sTrovatoPWD = " & sTrovato)
 
 	End Sub
@@ -2443,8 +2443,8 @@ Public Class CFatturaElettronica
 		Dim MotivoScarto As String
 		Dim DataAccettazione As String
 		Dim sDataEsito As String
-		Dim sCliente As String
-		Dim sCodCliente As String
+		Dim sCodiceCliente As String
+		Dim sPassWordCliente As String
 		Dim sUrl As String
 		Dim statoParcella As StatoElaborazione
 		Dim oRs As WKDR
@@ -2491,7 +2491,7 @@ Public Class CFatturaElettronica
 
 			WriteLog(Application.ProductName, "==> CheckInvoiceElaborazione. Preparazione richiesta portale.")
 
-			GetConfCredenzialiCliente(IDRiferimento, sCliente, sCodCliente)
+			GetConfCredenzialiCliente(IDRiferimento, sCodiceCliente, sPassWordCliente)
 			Try
 
 				' ###################################################
@@ -2502,8 +2502,8 @@ Public Class CFatturaElettronica
 				input.Cliente = New Identity()
 
 				' ######## DATI DA PRENDERE DALLE CONFIGURAZIONI
-				input.Cliente.CodiceCliente = sCliente
-				input.Cliente.PasswordServizi = sCodCliente
+				input.Cliente.CodiceCliente = sCodiceCliente
+				input.Cliente.PasswordServizi = sPassWordCliente
 				' #######
 				input.IdSdi = pIDSdi
 
@@ -2719,8 +2719,8 @@ Public Class CFatturaElettronica
 		Dim IDRiferimento As Integer
 		Dim iStatusToUpdate As StatoConservazione? = Nothing
 		Dim oRs As WKDR
-		Dim stCliente As String
-		Dim stCodCliente As String
+		Dim stCodiceCliente As String
+		Dim stPassWordCliente As String
 		Dim sDataFattura As String
 		Dim sLetteraFattura As String
 		Dim sNrFattura As Integer
@@ -2757,7 +2757,7 @@ Public Class CFatturaElettronica
 
 		If IDRifInvio > 0 Then
 			' Recupero le credenziali
-			GetConfCredenzialiCliente(IDRiferimento, stCliente, stCodCliente)
+			GetConfCredenzialiCliente(IDRiferimento, stCodiceCliente, stPassWordCliente)
 
 			Dim bind As BasicHttpBinding
 			Try
@@ -2772,8 +2772,8 @@ Public Class CFatturaElettronica
 				input = New CheckConservationStatusInputArgs
 				input.Cliente = New Identity()
 				' ######## DATI DA PRENDERE DALLE CONFIGURAZIONI
-				input.Cliente.CodiceCliente = stCliente
-				input.Cliente.PasswordServizi = stCodCliente
+				input.Cliente.CodiceCliente = stCodiceCliente
+				input.Cliente.PasswordServizi = stPassWordCliente
 				' #######
 				input.IdSdi = pIDSdi
 
