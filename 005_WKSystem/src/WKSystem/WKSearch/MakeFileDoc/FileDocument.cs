@@ -233,10 +233,10 @@ namespace WKSystem.WKSearch.MakeFileDoc
             doc.Add(fieldIDInstance);
 		
             // Add the full path of the file as an analyzed field named "filename".
-            Field pathField = new Field("filename", f.FullName,
+            Field filenameField = new Field("filename", f.FullName,
                 /* Store */      Field.Store.YES,
                 /* Index */      Field.Index.ANALYZED);
-            doc.Add(pathField);
+            doc.Add(filenameField);
 
             // Add the Guid of the file to a field named "GuidDoc". 
             Field guidDocField = new Field("GuidDoc", GuidDoc.ToString(),
@@ -253,9 +253,9 @@ namespace WKSystem.WKSearch.MakeFileDoc
                 /* Store */      Field.Store.YES,
                 /* Index */      Field.Index.ANALYZED);
             doc.Add(tipologiaDoc);
-            Field pathfield = new Field("path", f.DirectoryName,
+            Field directoryField = new Field("path", f.DirectoryName,
                 Field.Store.YES, Field.Index.ANALYZED);
-            doc.Add(pathfield);
+            doc.Add(directoryField);
 
             Field namefield = new Field("name", f.Name,
                 Field.Store.YES, Field.Index.ANALYZED);
@@ -310,8 +310,8 @@ namespace WKSystem.WKSearch.MakeFileDoc
 
             DateTime created = f.CreationTime;
 
-			long unixTime = created.ToFileTimeUtc();
-            Field createtime = new Field("creation_time", unixTime.ToString(),
+			long fileTimeUtc = created.ToFileTimeUtc();
+            Field createtime = new Field("creation_time", fileTimeUtc.ToString(),
                 Field.Store.YES, Field.Index.NOT_ANALYZED);
             doc.Add(createtime);
 			
