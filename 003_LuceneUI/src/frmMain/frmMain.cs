@@ -42,7 +42,7 @@ namespace LuceneUI.frmMain
         private System.Windows.Forms.ComboBox cbCriteri;
         private System.ComponentModel.IContainer components;
         private BindingSource wKSearchResultCollectionBindingSource;
-        private TextBox dgResults;
+        private TextBox txtResults;
         private Button btnattivaMonitor;
         private GroupBox grpErrors;
         private IndexFiles mobjIndexer;
@@ -159,7 +159,7 @@ namespace LuceneUI.frmMain
             this.lblTotalTime = new System.Windows.Forms.Label();
             this.lstErrors = new System.Windows.Forms.ListBox();
             this.grpSearch = new System.Windows.Forms.GroupBox();
-            this.dgResults = new System.Windows.Forms.TextBox();
+            this.txtResults = new System.Windows.Forms.TextBox();
             this.cbCriteri = new System.Windows.Forms.ComboBox();
             this.txtSearchFor = new System.Windows.Forms.TextBox();
             this.lblSearchFor = new System.Windows.Forms.Label();
@@ -238,7 +238,7 @@ namespace LuceneUI.frmMain
             // 
             // grpSearch
             // 
-            this.grpSearch.Controls.Add(this.dgResults);
+            this.grpSearch.Controls.Add(this.txtResults);
             this.grpSearch.Controls.Add(this.cbCriteri);
             this.grpSearch.Controls.Add(this.txtSearchFor);
             this.grpSearch.Controls.Add(this.lblSearchFor);
@@ -251,14 +251,14 @@ namespace LuceneUI.frmMain
             this.grpSearch.Text = "Search";
             this.grpSearch.Visible = false;
             // 
-            // dgResults
+            // txtResults
             // 
-            this.dgResults.Location = new System.Drawing.Point(12, 39);
-            this.dgResults.Multiline = true;
-            this.dgResults.Name = "dgResults";
-            this.dgResults.Size = new System.Drawing.Size(656, 208);
-            this.dgResults.TabIndex = 14;
-            this.dgResults.Visible = false;
+            this.txtResults.Location = new System.Drawing.Point(12, 39);
+            this.txtResults.Multiline = true;
+            this.txtResults.Name = "txtResults";
+            this.txtResults.Size = new System.Drawing.Size(656, 208);
+            this.txtResults.TabIndex = 14;
+            this.txtResults.Visible = false;
             // 
             // cbCriteri
             // 
@@ -715,7 +715,7 @@ namespace LuceneUI.frmMain
             grpSearch.Enabled = false;
             grpErrors.Enabled = false;
             lstErrors.Items.Clear();
-            dgResults.Visible = false;
+            txtResults.Visible = false;
 
             txtSearchFor.Text = txtSearchFor.Text.Trim();
             if (txtSearchFor.Text.Length == 0)
@@ -748,8 +748,8 @@ namespace LuceneUI.frmMain
                             sb.AppendLine("---");
                         
                         }
-                        dgResults.Text = sb.ToString();
-                        dgResults.Visible = true;
+                        txtResults.Text = sb.ToString();
+                        txtResults.Visible = true;
                         
                     
 
