@@ -450,7 +450,7 @@ namespace LuceneUI.frmMain
 			lblTotalTime.Text = "";
 			statAll.Text  = "Starting up...";
 			statAll.Refresh();
-            bool esciesci=false;
+            bool indicizzazioneFermata=false;
 			
             foreach (WKSearchConfig wk in col)
             {
@@ -489,14 +489,14 @@ namespace LuceneUI.frmMain
                 this.Cursor = Cursors.Default;
             }
 
-            esciesci =mobjIndexer.StopProcessing;
+            indicizzazioneFermata =mobjIndexer.StopProcessing;
 
             if (!mobjIndexer.StopProcessing)
             {
                 mobjIndexer.GestisciLista();
             }
             mobjIndexer = null;
-            if (esciesci)
+            if (indicizzazioneFermata)
             {
                 return;
             }
