@@ -438,8 +438,7 @@ namespace LuceneUI.frmMain
              
              List<WKSearchConfig> col = info.getAllWKConfig();
 
-             GestioneFileToIndex gfti = new GestioneFileToIndex();
-             gfti.CancellaTuttoFTI();
+             new GestioneFileToIndex().CancellaTuttoFTI();
 
             this.Cursor = Cursors.WaitCursor;
 			cmdStart.Enabled = false;
