@@ -400,12 +400,12 @@ namespace WKSystem.WKSearch.Index
 
             GestioneFileToIndex objGestisci = new GestioneFileToIndex();
             List<FileToIndex> objListaFTI = objGestisci.getFTI();
-            string Path1;
+            string cartellaFile;
             string nomefile;
             foreach (FileToIndex objFTI in objListaFTI)
             {
 
-                Path1 = objFTI.PathFile;
+                cartellaFile = objFTI.PathFile;
                 try
                 {
                     if (!System.IO.File.Exists(objFTI.PathFile))
@@ -426,8 +426,8 @@ namespace WKSystem.WKSearch.Index
                     continue;
                 }
                 nomefile = System.IO.Path.GetFileName(objFTI.PathFile);
-                Path1 = Path1.Replace(nomefile, String.Empty);
-                Path1 = Path1.Substring(0, Path1.Length - 1);
+                cartellaFile = cartellaFile.Replace(nomefile, String.Empty);
+                cartellaFile = cartellaFile.Substring(0, cartellaFile.Length - 1);
                 try
                 {
 
@@ -435,10 +435,10 @@ namespace WKSystem.WKSearch.Index
                     {
 
                         case TipoOperazione.Inserimento:
-                            this.addDocument(objFTI.PathFile, objFTI.GuidDoc, objFTI.typeDoc, objFTI.Instance, objFTI.IdStudio, Path1, objFTI.iddoc, objFTI.Description, false);
+                            this.addDocument(objFTI.PathFile, objFTI.GuidDoc, objFTI.typeDoc, objFTI.Instance, objFTI.IdStudio, cartellaFile, objFTI.iddoc, objFTI.Description, false);
                             break;
                         case TipoOperazione.Modifica:
-                            this.updateDocument(objFTI.PathOld, objFTI.PathFile, objFTI.GuidDoc, objFTI.typeDoc, objFTI.Instance, objFTI.IdStudio, Path1, objFTI.iddoc, objFTI.Description, false);
+                            this.updateDocument(objFTI.PathOld, objFTI.PathFile, objFTI.GuidDoc, objFTI.typeDoc, objFTI.Instance, objFTI.IdStudio, cartellaFile, objFTI.iddoc, objFTI.Description, false);
                             break;
                         case TipoOperazione.Cancella:
                             this.removeDocument(objFTI.GuidDoc.ToString(), objFTI.IdStudio, false);
@@ -493,11 +493,11 @@ namespace WKSystem.WKSearch.Index
                 oCnn.Connect();
                 WKDR dr = oCnn.OpenDR("Select doc_ID, doc_InstanceGuid,oasreGuid,doc_IDTypology,doc_Path,doc_Name,doc_Description from gdoDocumentHeader where doc_DBDOCGUID is null");
 
-                int numcartelle = dr.Count();
-                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Crea Indice", "Trovati " + numcartelle + " nella document header", true);
+                int numDocumenti = dr.Count();
+                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Crea Indice", "Trovati " + numDocumenti + " nella document header", true);
 
                 int intPC = 0;
-                int currDir = 0;
+                int docCorrente = 0;
                 if (dr != null)
                 {
                     while (!dr.eof())
@@ -539,15 +539,15 @@ namespace WKSystem.WKSearch.Index
                         this.OnPercentCompleteChangedEvent(this, args, intPC, mlngNumDocsIndexed, "Indexing " + DatabasePath);
 
                         int intTmpPC = 0;
-                        if (numcartelle > 0)
+                        if (numDocumenti > 0)
                         {
-                            intTmpPC = System.Convert.ToInt32(((double)currDir / (double)numcartelle) * 100);
+                            intTmpPC = System.Convert.ToInt32(((double)docCorrente / (double)numDocumenti) * 100);
                         }
                         if (intPC != intTmpPC)
                         {
                             intPC = intTmpPC;
                         }
-                        currDir += 1;
+                        docCorrente += 1;
                     }
                     dr.Close();
                     dr.Dispose();
@@ -596,13 +596,13 @@ namespace WKSystem.WKSearch.Index
                 OleDbDataAdapter objDataAdapter = new OleDbDataAdapter(ocmdGDODocum);
                 DataSet objDataSet = new DataSet();
                 objDataAdapter.Fill(objDataSet);
-                int numcartelle = objDataSet.Tables[0].Rows.Count;
+                int numDocumenti = objDataSet.Tables[0].Rows.Count;
 
-                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Crea Indice", "Trovati " + numcartelle + " nella document header", true);
+                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Crea Indice", "Trovati " + numDocumenti + " nella document header", true);
                 int intPC = 0;
                 try
                 {
-                    int currDir = 0;
+                    int docCorrente = 0;
                     foreach (DataRow prow in objDataSet.Tables[0].Rows)
                     {
 
@@ -643,11 +643,11 @@ namespace WKSystem.WKSearch.Index
                             this.OnPercentCompleteChangedEvent(this, args, intPC, mlngNumDocsIndexed, "Indexing " + DatabasePath);
                         }
                         int intTmpPC = 0;
-                        if (numcartelle > 0)
-                            intTmpPC = System.Convert.ToInt32(((double)currDir / (double)numcartelle) * 100);
+                        if (numDocumenti > 0)
+                            intTmpPC = System.Convert.ToInt32(((double)docCorrente / (double)numDocumenti) * 100);
                         if (intPC != intTmpPC)
                             intPC = intTmpPC;
-                        currDir += 1;
+                        docCorrente += 1;
 
                     }
                 }
@@ -738,10 +738,10 @@ namespace WKSystem.WKSearch.Index
             {
                 WKDR dr = oCnn.OpenDR("Select doc_ID, doc_InstanceGuid,oasreGuid,doc_IDTypology,doc_Path,doc_Name,doc_Description from gdoDocumentHeader where doc_DBDOCGUID is null");
 
-                int numcartelle = dr.Count();
-                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Crea Indice", "Trovati " + numcartelle + " nella document header", true);
+                int numDocumenti = dr.Count();
+                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Crea Indice", "Trovati " + numDocumenti + " nella document header", true);
                 int intPC = 0;
-                int currDir = 0;
+                int docCorrente = 0;
                 if (dr != null)
                 {
                     while (!dr.eof())
@@ -781,15 +781,15 @@ namespace WKSystem.WKSearch.Index
                             this.OnPercentCompleteChangedEvent(this, args, intPC, mlngNumDocsIndexed, "Indexing " + DatabasePath);
 
                         int intTmpPC = 0;
-                        if (numcartelle > 0)
+                        if (numDocumenti > 0)
                         {
-                            intTmpPC = System.Convert.ToInt32(((double)currDir / (double)numcartelle) * 100);
+                            intTmpPC = System.Convert.ToInt32(((double)docCorrente / (double)numDocumenti) * 100);
                         }
                         if (intPC != intTmpPC)
                         {
                             intPC = intTmpPC;
                         }
-                        currDir += 1;
+                        docCorrente += 1;
                     }
                     dr.Close();
                     dr.Dispose();
@@ -873,11 +873,11 @@ namespace WKSystem.WKSearch.Index
                 OleDbDataAdapter objDataAdapter = new OleDbDataAdapter(ocmdGDODocum);
                 DataSet objDataSet = new DataSet();
                 objDataAdapter.Fill(objDataSet);
-                int numcartelle = objDataSet.Tables[0].Rows.Count;
+                int numDocumenti = objDataSet.Tables[0].Rows.Count;
 
-                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Crea Indice", "Trovati " + numcartelle + " nella document header",false);
+                WKLogService.WriteLog(Application.StartupPath + "\\logIndex.txt", "Crea Indice", "Trovati " + numDocumenti + " nella document header",false);
                 int intPC = 0;
-                int currDir = 0;
+                int docCorrente = 0;
                 foreach (DataRow prow in objDataSet.Tables[0].Rows)
                 {
 
@@ -913,11 +913,11 @@ namespace WKSystem.WKSearch.Index
                         this.OnPercentCompleteChangedEvent(this, args, intPC, mlngNumDocsIndexed, "Indexing " + DatabasePath);
 
                     int intTmpPC = 0;
-                    if (numcartelle > 0)
-                        intTmpPC = System.Convert.ToInt32(((double)currDir / (double)numcartelle) * 100);
+                    if (numDocumenti > 0)
+                        intTmpPC = System.Convert.ToInt32(((double)docCorrente / (double)numDocumenti) * 100);
                     if (intPC != intTmpPC)
                         intPC = intTmpPC;
-                    currDir += 1;
+                    docCorrente += 1;
 
                 }
                 objDataAdapter.Dispose();
