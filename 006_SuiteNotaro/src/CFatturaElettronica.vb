@@ -2337,7 +2337,7 @@ Public Class CFatturaElettronica
 	''' <param name="pParameters"></param>
 	''' <remarks></remarks>
 	Public Sub CheckInvoicesElaborazione(pParameters As String)
-		Dim saIDSDIs As Array, sIDSDI As String, sListaIDSDI As String
+		Dim saIDParcelle As Array, sIDParcella As String, sListaIDParcelle As String
 		Dim listaIDSDI As New List(Of Long)
 		Dim oLocalRS As WKDR
 		Dim stSQL As String
@@ -2353,17 +2353,17 @@ Public Class CFatturaElettronica
 		Else
 			WriteLog(Application.ProductName, "==> CheckInvoicesElaborazione Elenco ID.")
 
-			saIDSDIs = pParameters.Split("|")
+			saIDParcelle = pParameters.Split("|")
 
-			For Each sIDSDI In saIDSDIs
-				sListaIDSDI = sListaIDSDI & "," & CLng(Val(sIDSDI))
+			For Each sIDParcella In saIDParcelle
+				sListaIDParcelle = sListaIDParcelle & "," & CLng(Val(sIDParcella))
 			Next
-			WriteLog(Application.ProductName, "==> CheckInvoicesElaborazione Where= " & sListaIDSDI)
-			If sListaIDSDI <> "" Then
+			WriteLog(Application.ProductName, "==> CheckInvoicesElaborazione Where= " & sListaIDParcelle)
+			If sListaIDParcelle <> "" Then
 				WriteLog(Application.ProductName, "==> CheckInvoicesElaborazione passo1 ")
-				sListaIDSDI = Mid(sListaIDSDI, 2)
+				sListaIDParcelle = Mid(sListaIDParcelle, 2)
 				WriteLog(Application.ProductName, "==> CheckInvoicesElaborazione passo2 ")
-				sListaIDSDI = " AND par_ID IN (" & sListaIDSDI & ")"
+				sListaIDParcelle = " AND par_ID IN (" & sListaIDParcelle & ")"
 				WriteLog(Application.ProductName, "==> CheckInvoicesElaborazione passo3 ")
 			End If
 		End If
@@ -2372,7 +2372,7 @@ Public Class CFatturaElettronica
 			  & " FROM paParcelle inner join FattureElettroniche" _
 			  & " on par_ID = fae_IDParcella inner join fattureelettronichestati ON fae_id = fst_idfatturaelettronica " _
 			  & " where par_StatoFatturaElettronica=4 and fst_stato = 4 " _
-			  & sListaIDSDI _
+			  & sListaIDParcelle _
 			  & " order by fst_Data desc, fst_Ora desc "
 
 		WriteLog(Application.ProductName, "==> CheckInvoicesElaborazione strsql = " & stSQL)
