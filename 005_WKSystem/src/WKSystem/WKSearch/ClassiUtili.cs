@@ -119,7 +119,7 @@ namespace WKSystem.WKSearch
 
                 if (xmlNode != null)
                 {
-                    strCustomRetrieveString = ((XmlElement)xmlNode).Attributes["value"].InnerText;
+                    strCustomRetrieveString = xmlNode.Attributes["value"].InnerText;
 
                     if (strCustomRetrieveString != "")
                     {

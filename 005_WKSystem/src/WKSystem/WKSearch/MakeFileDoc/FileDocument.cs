@@ -214,7 +214,7 @@ namespace WKSystem.WKSearch.MakeFileDoc
 
             if (xmlNode != null)
             {
-                strCustomRetrieveString = ((XmlElement)xmlNode).Attributes["value"].InnerText;
+                strCustomRetrieveString = xmlNode.Attributes["value"].InnerText;
             }
             WKSystem.WKServicesLibrary.WKLogService.WriteLog(System.Windows.Forms.Application.StartupPath, "getstrCustomRetrieveString", strCustomRetrieveString, true);
             return strCustomRetrieveString;
