@@ -87,7 +87,7 @@ namespace TorreTo
                     cube.InitializeContent();
                     cube.CreaCubi();
 
-                    ((Form)cube).Dispose();   // liberiamo la form al termine parseggio
+                    cube.Dispose();   // liberiamo la form al termine parseggio
                     cube = null;
 
                     return;
@@ -106,7 +106,7 @@ namespace TorreTo
                     xml_mod.InitializeContent();
                     xml_mod.RimodellaXMLCubi(path);
 
-                    ((Form)xml_mod).Dispose();   // liberiamo la form al termine parseggio
+                    xml_mod.Dispose();   // liberiamo la form al termine parseggio
                     xml_mod = null;
 
                     return;
@@ -120,7 +120,7 @@ namespace TorreTo
                     frmlocal.InitializeContent();
                     frmlocal.RiempiCdgOlap();
 
-                    ((Form)frmlocal).Dispose();   // liberiamo la form al termine parseggio
+                    frmlocal.Dispose();   // liberiamo la form al termine parseggio
                     frmlocal = null;
 
                     return;
@@ -134,7 +134,7 @@ namespace TorreTo
                     content.InitializeContent();
                     content.RicalcolaCostoAtto();
 
-                    ((Form)content).Dispose();   // liberiamo la form al termine parseggio
+                    content.Dispose();   // liberiamo la form al termine parseggio
                     content = null;
 
                     return;

@@ -127,7 +127,7 @@ namespace TorreTo
 
                 if (!result)
                 {
-                    ((WKBaseClass)this.Conn).Dispose();
+                    this.Conn.Dispose();
                     Conn = null;
                 }
                 else
@@ -151,7 +151,7 @@ namespace TorreTo
 
                         if (!result)
                         {
-                            ((WKBaseClass)this.ManagedConnection).Dispose();
+                            this.ManagedConnection.Dispose();
                             ManagedConnection = null;
                         }
                     }
@@ -170,10 +170,10 @@ namespace TorreTo
                 {
                     WKRegistryEntry item = this.RegistryEntries[i];
                     this.RegistryEntries.RemoveAt(i);
-                    ((WKBaseClass)item).Dispose();
+                    item.Dispose();
                     item = null;
                 }
-                ((WKBaseCollection)this.RegistryEntries).Dispose();
+                this.RegistryEntries.Dispose();
             }
             this.RegistryEntries = null;
         }
@@ -651,11 +651,11 @@ namespace TorreTo
             WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi->_RigeneraRevenues()", "FINE elaborazione");
 
             myConnMan.Close();
-            ((WKBaseClass)myConnMan).Dispose();
+            myConnMan.Dispose();
             myConnMan = null;
 
             myConn.Close();
-            ((WKBaseClass)myConn).Dispose();
+            myConn.Dispose();
             myConn = null;
         }
 
@@ -824,11 +824,11 @@ namespace TorreTo
             WKLogService.WriteLog(this.pathLog, "frmCDGDBAnalisi->_RigeneraRevenues()", "FINE elaborazione");
 
             myConnMan.Close();
-            ((WKBaseClass)myConnMan).Dispose();
+            myConnMan.Dispose();
             myConnMan = null;
 
             myConn.Close();
-            ((WKBaseClass)myConn).Dispose();
+            myConn.Dispose();
             myConn = null;
         }
         

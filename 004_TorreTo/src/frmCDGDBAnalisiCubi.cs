@@ -851,7 +851,7 @@ namespace TorreTo
                 int tipo_contatore = 0;
                 string tipocontab = "A";
 
-                if (int.TryParse(WKSN_Library.WKSN_LibQuery.GetValoreConfigurazione(oconn, 0, 0, 0, "ABACO_TIPOCONT_" + ((WKSN_Library.WKSN_ItemCombo)temp).ID.ToString()), out tipo_contatore)) // controlla se il contatore non e' nullo
+                if (int.TryParse(WKSN_Library.WKSN_LibQuery.GetValoreConfigurazione(oconn, 0, 0, 0, "ABACO_TIPOCONT_" + temp.ID.ToString()), out tipo_contatore)) // controlla se il contatore non e' nullo
                 {
                     switch (tipo_contatore)
                     {
@@ -867,14 +867,14 @@ namespace TorreTo
 
                 if (tipocontab == "A") // prende solo i riepiloghi automatici
                 {
-                    string riepilogo = WKSN_Library.WKSN_LibQuery.GetValoreConfigurazione(oconn, 0, 0, 0, "RIEPILOGO_" + ((WKSN_Library.WKSN_ItemCombo)temp).ID.ToString() + "_" + temp.IDNotaio.ToString());
-                    oOpzioni_ABACO.Riepiloghi.Add(new SNControlloDiGestione.WKCdGDataModelObjects.WKCDARiepiloghiOpzioniABACO(((WKSN_Library.WKSN_ItemCombo)temp).Descrizione, riepilogo, ((WKSN_Library.WKSN_ItemCombo)temp).ID, temp.IDNotaio));
-                    WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " aggiunto ai riepiloghi (mod Auto): " + ((WKSN_Library.WKSN_ItemCombo)temp).Descrizione.ToString());
+                    string riepilogo = WKSN_Library.WKSN_LibQuery.GetValoreConfigurazione(oconn, 0, 0, 0, "RIEPILOGO_" + temp.ID.ToString() + "_" + temp.IDNotaio.ToString());
+                    oOpzioni_ABACO.Riepiloghi.Add(new SNControlloDiGestione.WKCdGDataModelObjects.WKCDARiepiloghiOpzioniABACO(temp.Descrizione, riepilogo, temp.ID, temp.IDNotaio));
+                    WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " aggiunto ai riepiloghi (mod Auto): " + temp.Descrizione.ToString());
 
                 }
             }
 
-            WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", "FINE valorizzazione riepiloghi. Count Result: " + ((System.Collections.CollectionBase)oOpzioni_ABACO.Riepiloghi).Count);
+            WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", "FINE valorizzazione riepiloghi. Count Result: " + oOpzioni_ABACO.Riepiloghi.Count);
             WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", "INIZIO elaborazione riepiloghi (ciclo su ogni riepilogo ottenuto)");
 
             foreach (SNControlloDiGestione.WKCdGDataModelObjects.WKCDARiepiloghiOpzioniABACO riepiloghi in
@@ -964,7 +964,7 @@ namespace TorreTo
 
                             if (vociRiepilogo != null)
                             {
-                                WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " FINE oContab.ValorizzaRiepilogo() con periodo Tutto l'anno e sede:" + CurSede + ". Count Result: " + ((System.Collections.Specialized.NameObjectCollectionBase)vociRiepilogo).Count);
+                                WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " FINE oContab.ValorizzaRiepilogo() con periodo Tutto l'anno e sede:" + CurSede + ". Count Result: " + vociRiepilogo.Count);
                             }
                             else
                                 WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " FINE oContab.ValorizzaRiepilogo() con periodo Tutto l'anno e sede:" + CurSede + ". Count Result: non ci sono risultati (oash nullo!)");
@@ -974,7 +974,7 @@ namespace TorreTo
 
                             if (vociRiepilogo != null)
                             {
-                                if (((System.Collections.Specialized.NameObjectCollectionBase)vociRiepilogo).Count > 0) // se non ci sono risultati non ricrea pcr
+                                if (vociRiepilogo.Count > 0) // se non ci sono risultati non ricrea pcr
                                 {
                                     oPrs = new SNControlloDiGestione.WKCdGDataModelObjects.WKPRSCostoAnno(oconn);
 
@@ -1293,7 +1293,7 @@ namespace TorreTo
                 for (int i = 0; i < ordinriferimenti.Count; i++)
                 {
                     WKSN_Library.WKSN_ItemComboEx temp = ordinriferimenti[i] as WKSN_Library.WKSN_ItemComboEx;
-                    int idRiferimento = ((WKSN_Library.WKSN_ItemCombo)temp).ID;
+                    int idRiferimento = temp.ID;
                     int idnotaio = temp.IDNotaio;
 
                     SNControlloDiGestione.WKCdGDataModelObjects.WKPRSPrezzoAttoStorico oPrSt = new SNControlloDiGestione.WKCdGDataModelObjects.WKPRSPrezzoAttoStorico(oconn);
