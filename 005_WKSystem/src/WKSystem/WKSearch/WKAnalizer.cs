@@ -72,10 +72,7 @@ namespace WKSystem.WKSearch
         {
             string lista = "b c d f g h j k l m n p q r s t u v w x y z";
 
-            string myString = lista;
-            string[] parts = myString.Split(' ');
-
-            return parts;
+            return lista.Split(' ');
         }
     }
 

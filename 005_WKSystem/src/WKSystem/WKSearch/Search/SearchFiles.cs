@@ -158,8 +158,7 @@ namespace WKSystem.WKSearch.Search
         {
             // A run of carriage returns and line feeds counts as one separator, so "a\r\n\r\nb"
             // gives ["a","b"] and blank lines produce no empty entries.
-            string[] newLineSplitter = Regex.Split(inpString, @"[\r\n]+");
-            return newLineSplitter;
+            return Regex.Split(inpString, @"[\r\n]+");
         }
 
         /// <summary>
