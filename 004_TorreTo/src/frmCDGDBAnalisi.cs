@@ -1022,7 +1022,6 @@ namespace TorreTo
                                     int mese = 1;
                                     foreach (Double importoDelMese in Voce.ListaImportiMese)
                                     {
-                                        Double valoreMensile = (double)importoDelMese;
                                         tempCosti = new WKCdGCostoAnno();
                                         tempCosti.Anno = ianno;
                                         tempCosti.CodiceContab = strAreaContabile;
@@ -1032,7 +1031,7 @@ namespace TorreTo
                                         tempCosti.DescrVoceCosto = "";
                                         tempCosti.IDNotaio = infoRiep.IDNotaio;
                                         tempCosti.IDRiferimento = infoRiep.IDAssociazione;
-                                        tempCosti.Valore = valoreMensile;
+                                        tempCosti.Valore = importoDelMese;
                                         tempCosti.Mese = mese;
                                         switch (Voce.Codice)
                                         {

@@ -1029,8 +1029,6 @@ namespace TorreTo
 
                                     foreach (double Valoremensile in rp.ListaImportiMese) // se rp.ListImportiMese è vuoto l'iterazione non viene effettuata
                                     {
-                                        double Val = Valoremensile;
-
                                         oCostoAnno = new SNControlloDiGestione.WKCdGDataModelObjects.WKCdGCostoAnno();
 
                                         oCostoAnno.Anno = ianno;
@@ -1041,7 +1039,7 @@ namespace TorreTo
                                         oCostoAnno.DescrVoceCosto = "";
                                         oCostoAnno.IDNotaio = riepiloghi.IDNotaio;
                                         oCostoAnno.IDRiferimento = riepiloghi.IDAssociazione;
-                                        oCostoAnno.Valore = Val;
+                                        oCostoAnno.Valore = Valoremensile;
                                         oCostoAnno.Mese = mese;
                                         switch (rp.Codice)
                                         {
