@@ -598,12 +598,12 @@ Public Class CFatturaElettronica
 #Region "Gestione parcelle elettroniche"
 
 	Private Function InsertFatturaElettronica(ByVal IDPrimaNota As Integer, ByVal stProgressivo As String, ByVal stNomeFile As String) As Boolean
-		Dim InsertFatt, bRet As Boolean
+		Dim bRigaEsiste, bRet As Boolean
 		Dim stSQL As String
 		Dim ID As Integer
 		Dim oRs As WKDR
 
-		InsertFatt = False
+		bRigaEsiste = False
 
 		ID = 0
 
@@ -615,14 +615,14 @@ Public Class CFatturaElettronica
 		oRs = oConn.OpenDR(stSQL)
 		If Not oRs Is Nothing Then
 			If Not oRs.eof() Then
-				InsertFatt = True
+				bRigaEsiste = True
 				WriteLog(Application.ProductName, "==> InsertFatturaElettronica: StrSql di  " + oRs.Field("dfx_NomeFileXML"))
 			End If
 		End If
 		oRs.Close() : oRs.Dispose()
 		oRs = Nothing
 
-		If Not InsertFatt Then
+		If Not bRigaEsiste Then
 
 			' Inserisco lo stato iniziale della parcella.
 			oConn.BeginDataReaderTransaction()
