@@ -86,18 +86,18 @@ namespace GartaLix
                 return 0;
             }
             Fornitura objFornitura = new Fornitura();
-            XmlDocument xSDIDoc = new XmlDocument();
+            XmlDocument docDichiarazione = new XmlDocument();
             try
             {
                 WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->NumPagine", "INIZIO Lettura XML");
-                xSDIDoc.Load(pPathXml);
+                docDichiarazione.Load(pPathXml);
                 WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->NumPagine", "FINE Lettura XML");
                 try
                 {
 
                     WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->NumPagine", "INIZIO Serializzazione oggetto Fornitura.");
                     XmlSerializer fileSer = new XmlSerializer(typeof(Fornitura));
-                    XmlNode fileNode = xSDIDoc.ChildNodes[1].ChildNodes[1].ChildNodes[0];
+                    XmlNode fileNode = docDichiarazione.ChildNodes[1].ChildNodes[1].ChildNodes[0];
 
                     objFornitura = (Fornitura)fileSer.Deserialize(new XmlNodeReader(fileNode));
                     WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->NumPagine", "FINE Serializzazione oggetto Fornitura. Ok.");
@@ -138,7 +138,7 @@ namespace GartaLix
                 WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->NumPagine", "FINE NumPagine");
             }
               objFornitura = null;
-              xSDIDoc = null;
+              docDichiarazione = null;
               return nPagesByXml;  
         }
 
@@ -152,18 +152,18 @@ namespace GartaLix
             }
             //2)— Import del file xml (web service fatto dal sistema informativo)
             Fornitura objFornitura = new Fornitura();
-            XmlDocument xSDIDoc = new XmlDocument();
+            XmlDocument docDichiarazione = new XmlDocument();
             try
             {
                 WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "INIZIO Lettura XML");
-                xSDIDoc.Load(pPathXml);
+                docDichiarazione.Load(pPathXml);
                 WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "FINE Lettura XML");
                 try
                 {
 
                     WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "INIZIO Serializzazione oggetto Fornitura.");
                     XmlSerializer fileSer = new XmlSerializer(typeof(Fornitura));
-                    XmlNode fileNode = xSDIDoc.ChildNodes[1].ChildNodes[1].ChildNodes[0];
+                    XmlNode fileNode = docDichiarazione.ChildNodes[1].ChildNodes[1].ChildNodes[0];
 
                     objFornitura = (Fornitura)fileSer.Deserialize(new XmlNodeReader(fileNode));
                     WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "FINE Serializzazione oggetto Fornitura. Ok.");
@@ -232,7 +232,7 @@ namespace GartaLix
                 WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "FINE genera report");
             }
             objFornitura = null;
-            xSDIDoc = null;            
+            docDichiarazione = null;            
             return true;
             
         }
@@ -247,18 +247,18 @@ namespace GartaLix
             }
             //2)— Import del file xml (web service fatto dal sistema informativo)
             Fornitura objFornitura = new Fornitura();
-            XmlDocument xSDIDoc = new XmlDocument();
+            XmlDocument docDichiarazione = new XmlDocument();
             try
             {
                 WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "INIZIO Lettura XML");
-                xSDIDoc.Load(pPathXml);
+                docDichiarazione.Load(pPathXml);
                 WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "FINE Lettura XML");
                 try
                 {
 
                     WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "INIZIO Serializzazione oggetto Fornitura.");
                     XmlSerializer fileSer = new XmlSerializer(typeof(Fornitura));
-                    XmlNode fileNode = xSDIDoc.ChildNodes[1].ChildNodes[1].ChildNodes[0];
+                    XmlNode fileNode = docDichiarazione.ChildNodes[1].ChildNodes[1].ChildNodes[0];
 
                     objFornitura = (Fornitura)fileSer.Deserialize(new XmlNodeReader(fileNode));
                     WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "FINE Serializzazione oggetto Fornitura. Ok.");
@@ -315,7 +315,7 @@ namespace GartaLix
                 WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "FINE genera report");
             }
             objFornitura = null;
-            xSDIDoc = null;            
+            docDichiarazione = null;            
             return true;
         }
 
