@@ -1135,28 +1135,28 @@ namespace GartaLix
                         {
                             if (luogo.Item.GetType() == typeof(Luogo_TypeEstero))
                             {
-                                Luogo_TypeEstero esteroAbCUIUS2 = new Luogo_TypeEstero();
-                                esteroAbCUIUS2 = (Luogo_TypeEstero)luogo.Item;
+                                Luogo_TypeEstero luogoEstero = new Luogo_TypeEstero();
+                                luogoEstero = (Luogo_TypeEstero)luogo.Item;
 
-                                txtEsteroStato.Text = esteroAbCUIUS2.StatoEstero;
-                                txtEsteroConfedProv.Text = esteroAbCUIUS2.StatoFederato;
-                                txtEsteroIndirizzo.Text = esteroAbCUIUS2.IndirizzoEstero;
-                                txtEsteroLocalita.Text = esteroAbCUIUS2.LocalitaEstero;
-                                txtEsteroCodStato.Text = esteroAbCUIUS2.CodiceStatoEstero;
+                                txtEsteroStato.Text = luogoEstero.StatoEstero;
+                                txtEsteroConfedProv.Text = luogoEstero.StatoFederato;
+                                txtEsteroIndirizzo.Text = luogoEstero.IndirizzoEstero;
+                                txtEsteroLocalita.Text = luogoEstero.LocalitaEstero;
+                                txtEsteroCodStato.Text = luogoEstero.CodiceStatoEstero;
                                 
-                                esteroAbCUIUS2 = null;
+                                luogoEstero = null;
                             }
 
                             if (luogo.Item.GetType() == typeof(ItaliaType))
                             {
-                                ItaliaType italiaCUIUS2 = new ItaliaType();
-                                italiaCUIUS2 = (ItaliaType)luogo.Item;
+                                ItaliaType luogoItalia = new ItaliaType();
+                                luogoItalia = (ItaliaType)luogo.Item;
 
-                                txtComuneAmmin.Text = italiaCUIUS2.ComuneAmministrativo;
-                                txtComuneCodice.Text = italiaCUIUS2.CodiceComune;
-                                txtComuneVia.Text = italiaCUIUS2.Indirizzo;
+                                txtComuneAmmin.Text = luogoItalia.ComuneAmministrativo;
+                                txtComuneCodice.Text = luogoItalia.CodiceComune;
+                                txtComuneVia.Text = luogoItalia.Indirizzo;
 
-                                italiaCUIUS2 = null;
+                                luogoItalia = null;
                             }
                         }
                     }
