@@ -311,7 +311,7 @@ andx:
 
     Private Function SelezionaCodiceStatoEstero(ByVal ValueName As String) As String
 
-        Dim Miao As String
+        Dim sCodice As String
         If System.IO.File.Exists(PathTabella) Then
             Dim MyNode As XmlNode = Nothing
             Dim MyXmlDoc As New XmlDocument
@@ -325,7 +325,7 @@ andx:
                 Dim idcode As String = MyItem.Attributes("Codice").Value
                 Dim description As String = MyItem.Attributes("Descrizione").Value
                 If ValueName.ToLower = description.ToLower Then
-                    Miao = idcode
+                    sCodice = idcode
                     MyNode = Nothing
                     MyItem = Nothing
                     Exit While
@@ -335,13 +335,13 @@ andx:
 
         End If
 
-        Return Miao
+        Return sCodice
 
     End Function
 
     Private Function SelezionaRegimeFiscale(ByVal ValueName As String) As String
 
-        Dim Miao As String
+        Dim sCodice As String
         If System.IO.File.Exists(PathTabella) Then
             Dim MyNode As XmlNode = Nothing
             Dim MyXmlDoc As New XmlDocument
@@ -355,7 +355,7 @@ andx:
                 Dim idcode As String = MyItem.Attributes("Codice").Value
                 Dim description As String = MyItem.Attributes("Descrizione").Value
                 If ValueName.ToLower = description.ToLower Then
-                    Miao = idcode
+                    sCodice = idcode
                     MyNode = Nothing
                     MyItem = Nothing
                     Exit While
@@ -365,7 +365,7 @@ andx:
 
         End If
 
-        Return Miao
+        Return sCodice
 
     End Function
 
@@ -652,8 +652,8 @@ andx:
         frm = Nothing
     End Sub
 
-    Private Function GetDatiFromCodice(ByVal tt As Integer) As String
-        Select Case tt
+    Private Function GetDatiFromCodice(ByVal indiceTag As Integer) As String
+        Select Case indiceTag
             Case 0
                 Return "Dati ordine acquisto"
             Case 1
