@@ -197,49 +197,49 @@ namespace GartaLix
                     }
                     else
                     {
-                        Dichiarazione_SUC_TypeQuadroEHModuloSezioneIII_CreditoImposta ModificaImposta = new Dichiarazione_SUC_TypeQuadroEHModuloSezioneIII_CreditoImposta();
-                        ModificaImposta = MyEH.Modulo[pIndexModulo].SezioneIII_CreditoImposta;
+                        Dichiarazione_SUC_TypeQuadroEHModuloSezioneIII_CreditoImposta creditoImposta = new Dichiarazione_SUC_TypeQuadroEHModuloSezioneIII_CreditoImposta();
+                        creditoImposta = MyEH.Modulo[pIndexModulo].SezioneIII_CreditoImposta;
 
                         #region Quadro EH - Sezione 3 - Credito Imposta
                         //Sezione III
-                        if (ModificaImposta.ImpostaSpecified == true)
+                        if (creditoImposta.ImpostaSpecified == true)
                         {
-                            txtSezIIIImposta.Text = ModificaImposta.Imposta;
+                            txtSezIIIImposta.Text = creditoImposta.Imposta;
                         }
 
-                        if (ModificaImposta.TipologiaImpostaSpecified == true)
+                        if (creditoImposta.TipologiaImpostaSpecified == true)
                         {
-                            txtSezIIITipoImposta.Text = typeof(TipoImposta_Type).GetMember(ModificaImposta.TipologiaImposta.ToString())[0].GetCustomAttribute<XmlEnumAttribute>().Name;
+                            txtSezIIITipoImposta.Text = typeof(TipoImposta_Type).GetMember(creditoImposta.TipologiaImposta.ToString())[0].GetCustomAttribute<XmlEnumAttribute>().Name;
 
                         }
 
-                        if (ModificaImposta.RegistrazioneAcquistoSpecified == true)
+                        if (creditoImposta.RegistrazioneAcquistoSpecified == true)
                         {
-                            if (ModificaImposta.RegistrazioneAcquisto.DataRegistrazione != null)
+                            if (creditoImposta.RegistrazioneAcquisto.DataRegistrazione != null)
                             {
-                                txtSezIIIImpGG.Text = ModificaImposta.RegistrazioneAcquisto.DataRegistrazione.Substring(0, 2);
-                                txtSezIIIImpMM.Text = ModificaImposta.RegistrazioneAcquisto.DataRegistrazione.Substring(2, 2);
-                                txtSezIIIImpAA.Text = ModificaImposta.RegistrazioneAcquisto.DataRegistrazione.Substring(4);
+                                txtSezIIIImpGG.Text = creditoImposta.RegistrazioneAcquisto.DataRegistrazione.Substring(0, 2);
+                                txtSezIIIImpMM.Text = creditoImposta.RegistrazioneAcquisto.DataRegistrazione.Substring(2, 2);
+                                txtSezIIIImpAA.Text = creditoImposta.RegistrazioneAcquisto.DataRegistrazione.Substring(4);
                             }
-                            txtSezIIIImpNumero.Text = ModificaImposta.RegistrazioneAcquisto.NumeroRegistrazione;
-                            txtSezIIIImpSerie.Text = ModificaImposta.RegistrazioneAcquisto.Serie;
-                            txtSezIIIImpSottonumero.Text = ModificaImposta.RegistrazioneAcquisto.SottonumeroRegistrazione;
-                            txtSezIIIImpUfficio.Text = ModificaImposta.RegistrazioneAcquisto.UfficioDiRegistrazione;
+                            txtSezIIIImpNumero.Text = creditoImposta.RegistrazioneAcquisto.NumeroRegistrazione;
+                            txtSezIIIImpSerie.Text = creditoImposta.RegistrazioneAcquisto.Serie;
+                            txtSezIIIImpSottonumero.Text = creditoImposta.RegistrazioneAcquisto.SottonumeroRegistrazione;
+                            txtSezIIIImpUfficio.Text = creditoImposta.RegistrazioneAcquisto.UfficioDiRegistrazione;
                             ret = true;
                         }
 
-                        if (ModificaImposta.RegistrazioneVenditaSpecified == true)
+                        if (creditoImposta.RegistrazioneVenditaSpecified == true)
                         {
-                            if (ModificaImposta.RegistrazioneVendita.DataRegistrazione != null)
+                            if (creditoImposta.RegistrazioneVendita.DataRegistrazione != null)
                             {
-                                txtSezIIIVenditaGG.Text = ModificaImposta.RegistrazioneVendita.DataRegistrazione.Substring(0, 2);
-                                txtSezIIIVenditaMM.Text = ModificaImposta.RegistrazioneVendita.DataRegistrazione.Substring(2, 2);
-                                txtSezIIIVenditaAA.Text = ModificaImposta.RegistrazioneVendita.DataRegistrazione.Substring(4);
+                                txtSezIIIVenditaGG.Text = creditoImposta.RegistrazioneVendita.DataRegistrazione.Substring(0, 2);
+                                txtSezIIIVenditaMM.Text = creditoImposta.RegistrazioneVendita.DataRegistrazione.Substring(2, 2);
+                                txtSezIIIVenditaAA.Text = creditoImposta.RegistrazioneVendita.DataRegistrazione.Substring(4);
                             }
-                            txtSezIIIVenditaNumero.Text = ModificaImposta.RegistrazioneVendita.NumeroRegistrazione;
-                            txtSezIIIVenditaSerie.Text = ModificaImposta.RegistrazioneVendita.Serie;
-                            txtSezIIIVenditaSottonumero.Text = ModificaImposta.RegistrazioneVendita.SottonumeroRegistrazione;
-                            txtSezIIIVenditaUfficio.Text = ModificaImposta.RegistrazioneVendita.UfficioDiRegistrazione;
+                            txtSezIIIVenditaNumero.Text = creditoImposta.RegistrazioneVendita.NumeroRegistrazione;
+                            txtSezIIIVenditaSerie.Text = creditoImposta.RegistrazioneVendita.Serie;
+                            txtSezIIIVenditaSottonumero.Text = creditoImposta.RegistrazioneVendita.SottonumeroRegistrazione;
+                            txtSezIIIVenditaUfficio.Text = creditoImposta.RegistrazioneVendita.UfficioDiRegistrazione;
                             ret = true;
                         }
 
