@@ -56,7 +56,7 @@ namespace GartaLix {
 		private DevExpress.XtraReports.UI.XRLabel txtRegistrazDataAA;
 		private DevExpress.XtraReports.UI.XRLabel txtRegistrazDataMM;
 		private DevExpress.XtraReports.UI.XRLabel txtRegistrazDataGG;
-		private DevExpress.XtraReports.UI.XRLabel txtModulo; //Jira id #14331
+		private DevExpress.XtraReports.UI.XRLabel txtModulo;
         private System.Drawing.FontStyle m_FontStyleText;
 		
 		
@@ -114,7 +114,7 @@ namespace GartaLix {
 			this.txtDescrizione = new DevExpress.XtraReports.UI.XRLabel();
 			this.txtOggettoDonazione = new DevExpress.XtraReports.UI.XRLabel();
 			this.PageHeader = new DevExpress.XtraReports.UI.PageHeaderBand();
-			this.txtModulo = new DevExpress.XtraReports.UI.XRLabel(); //Jira id #14331
+			this.txtModulo = new DevExpress.XtraReports.UI.XRLabel();
 			this.txtCodiceFiscaleDeCuius = new DevExpress.XtraReports.UI.XRLabel();
 			this.xrControlStyle1 = new DevExpress.XtraReports.UI.XRControlStyle();
 			((System.ComponentModel.ISupportInitialize)(this)).BeginInit();
@@ -831,7 +831,7 @@ namespace GartaLix {
 			// PageHeader
 			// 
 			this.PageHeader.Controls.AddRange(new DevExpress.XtraReports.UI.XRControl[] {
-            this.txtModulo, //Jira id #14331
+            this.txtModulo,
             this.txtCodiceFiscaleDeCuius});
 			this.PageHeader.Height = 191;
 			this.PageHeader.Name = "PageHeader";
@@ -917,11 +917,9 @@ namespace GartaLix {
 
 
 
-			//inizio modifica Jira id #14331
             this.txtModulo.Font = new System.Drawing.Font(txtModulo.Font, m_FontStyleText);
 			this.txtModulo.Text = string.Format("{0:000}", (pIndexModulo+1));
             Utils.LabelSpaced(Bands, BandKind.PageHeader, this.txtModulo, "mod", 21);
-			//fine modifica Jira id #14331
 
 
 
