@@ -4,7 +4,6 @@ Option Compare Text
 
 Imports System.Xml
 Imports System.IO
-Imports WKOggeto = WKEInvoice
 
 #End Region
 
@@ -13,7 +12,7 @@ Partial Public Class frmFatturaElettronica
 
 #Region " Properties "
 
-    Public oFatt As WKOggeto.WKEInvoiceManager
+    Public oFatt As WKEInvoice.WKEInvoiceManager
 
     Public PathTabella As String
     Public OggettoParcella As String
