@@ -28,11 +28,11 @@ namespace GartaLix
         public void SetFields(Fornitura pFornitura,int pIndexAerei)
         {
             this.txtCodiceFiscaleDeCuius.Text = pFornitura.Dichiarazione.Frontespizio.CodiceFiscaleDefunto;
-            ((XRLabel)this.txtCodiceFiscaleDeCuius).Font = new Font((((XRLabel)this.txtCodiceFiscaleDeCuius)).Font, this.m_FontStyleText);
+            this.txtCodiceFiscaleDeCuius.Font = new Font(this.txtCodiceFiscaleDeCuius.Font, this.m_FontStyleText);
             Utils.LabelSpaced(this.Bands, BandKind.PageHeader, this.txtCodiceFiscaleDeCuius,"CodFisDeCuius", 21);
 
-            ((XRLabel)this.txtModulo).Font = new Font((((XRLabel)this.txtModulo)).Font, this.m_FontStyleText);
-            ((XRLabel)this.txtModulo).Text = $"{pIndexAerei + 1:000}";
+            this.txtModulo.Font = new Font(this.txtModulo.Font, this.m_FontStyleText);
+            this.txtModulo.Text = $"{pIndexAerei + 1:000}";
             Utils.LabelSpaced(this.Bands, BandKind.PageHeader, this.txtModulo, "mod", 21);
 
             if (pFornitura.DichiarazioneSpecified)

@@ -191,7 +191,7 @@ namespace GartaLix
 
                 WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "File Xml letto: " + pPathXml);
                 //5)— Assegnazione del datasource vuoto alla report
-                (rep as XtraReport).DataSource = emptySourceDS;
+                rep.DataSource = emptySourceDS;
 
                 //6)— Estrazione del CodiceFiscale del defunto dalla fornitura letta                
                 rep.txtCodiceFiscaleDeCuius.Text = objFornitura.Dichiarazione.Frontespizio.CodiceFiscaleDefunto;
@@ -286,7 +286,7 @@ namespace GartaLix
 
                 WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "File Xml letto: " + pPathXml);
                 //5)— Assegnazione del datasource vuoto alla report
-                (rep as XtraReport).DataSource = emptySourceDS;
+                rep.DataSource = emptySourceDS;
 
                 //6)— Estrazione del CodiceFiscale del defunto dalla fornitura letta                
                 rep.txtCodiceFiscaleDeCuius.Text = objFornitura.Dichiarazione.Frontespizio.CodiceFiscaleDefunto;
