@@ -3015,7 +3015,7 @@ Public Class CFatturaElettronica
 
 			If bRetSave Then
 				WriteLog(Application.ProductName, "==> InsertStatoFattureElettroniche: UPDATE paParcelle Start.")
-				'# BSO3213 GESTIONE STATO dentro la tabella FattureElettroniche e FattureElettronicheStati.
+				'# GESTIONE STATO dentro la tabella FattureElettroniche e FattureElettronicheStati.
 				' Lo stato della parcella viene settato mediante l'ID dello stato ricevuto.
 
 				oCmd = New OleDb.OleDbCommand("UPDATE paParcelle SET par_StatoFatturaElettronica = " & pIDStato & " WHERE par_ID =" & pIDParcella, oConn.OleDbConnection)

@@ -350,7 +350,7 @@ Partial Public Class frmFatturaElettronica
 
                 strAnno = Year(Dr1.Field("pri_DataRegistrazione"))
 
-                '06/11/2019 - ticket 0009043: modifica numdoc per doppia numerazione
+                '06/11/2019: modifica numdoc per doppia numerazione
                 If Dr1.Field("pri_NumDocumento") > 0 Then
                     strNumDocXML = Dr1.Field("pri_NumDocumento") & Dr1.Field("pri_LettDocumento") & strAnno
                 ElseIf Dr1.Field("pri_NumDocAlfaNum") <> "" Then
