@@ -354,7 +354,7 @@ Partial Public Class frmFatturaElettronica
         Me.Hide()
     End Sub
 
-    Private Sub frmFatturaElettronicaOrdV2_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmFatturaElettronica_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Me.Focus()
     End Sub
 
@@ -425,7 +425,7 @@ Partial Public Class frmFatturaElettronica
     End Sub
 
 
-    Private Sub MaskedTxtPIVATrasmittente_Leave_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles MaskedTxtPIVATrasmittente.Leave
+    Private Sub MaskedTxtPIVATrasmittente_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MaskedTxtPIVATrasmittente.Leave
         Me.ErrorProvider1.SetError(Me.MaskedTxtPIVATrasmittente, "")
 
         Dim check As New System.Text.RegularExpressions.Regex("^[a-zA-Z]{6}[0-9]{2}[a-zA-Z][0-9]{2}[a-zA-Z][0-9]{3}[a-zA-Z]$")
