@@ -314,7 +314,6 @@ Partial Public Class frmFatturaElettronica
 
         If ControllaParametri() Then
 
-            Dim bAutofattura As Boolean = Me.chkVoci.Checked
             Me.IDPaeseTrasmittente = Me.cbCodPaese.Text
             Me.IdentificativoTrasmittente = Me.MaskedTxtPIVATrasmittente.Text
             Me.CodiceDestinatario = Me.txCodiceDestinatario.Text
