@@ -847,11 +847,11 @@ namespace TorreTo
 
             for (int i = 0; i < ordinriferimenti.Count; i++)
             {
-                WKSN_Library.WKSN_ItemComboEx temp = ordinriferimenti[i] as WKSN_Library.WKSN_ItemComboEx;
+                WKSN_Library.WKSN_ItemComboEx rifNotaio = ordinriferimenti[i] as WKSN_Library.WKSN_ItemComboEx;
                 int tipo_contatore = 0;
                 string tipocontab = "A";
 
-                if (int.TryParse(WKSN_Library.WKSN_LibQuery.GetValoreConfigurazione(oconn, 0, 0, 0, "ABACO_TIPOCONT_" + temp.ID.ToString()), out tipo_contatore)) // controlla se il contatore non e' nullo
+                if (int.TryParse(WKSN_Library.WKSN_LibQuery.GetValoreConfigurazione(oconn, 0, 0, 0, "ABACO_TIPOCONT_" + rifNotaio.ID.ToString()), out tipo_contatore)) // controlla se il contatore non e' nullo
                 {
                     switch (tipo_contatore)
                     {
@@ -867,9 +867,9 @@ namespace TorreTo
 
                 if (tipocontab == "A") // prende solo i riepiloghi automatici
                 {
-                    string riepilogo = WKSN_Library.WKSN_LibQuery.GetValoreConfigurazione(oconn, 0, 0, 0, "RIEPILOGO_" + temp.ID.ToString() + "_" + temp.IDNotaio.ToString());
-                    oOpzioni_ABACO.Riepiloghi.Add(new SNControlloDiGestione.WKCdGDataModelObjects.WKCDARiepiloghiOpzioniABACO(temp.Descrizione, riepilogo, temp.ID, temp.IDNotaio));
-                    WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " aggiunto ai riepiloghi (mod Auto): " + temp.Descrizione.ToString());
+                    string riepilogo = WKSN_Library.WKSN_LibQuery.GetValoreConfigurazione(oconn, 0, 0, 0, "RIEPILOGO_" + rifNotaio.ID.ToString() + "_" + rifNotaio.IDNotaio.ToString());
+                    oOpzioni_ABACO.Riepiloghi.Add(new SNControlloDiGestione.WKCdGDataModelObjects.WKCDARiepiloghiOpzioniABACO(rifNotaio.Descrizione, riepilogo, rifNotaio.ID, rifNotaio.IDNotaio));
+                    WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " aggiunto ai riepiloghi (mod Auto): " + rifNotaio.Descrizione.ToString());
 
                 }
             }
@@ -877,10 +877,10 @@ namespace TorreTo
             WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", "FINE valorizzazione riepiloghi. Count Result: " + oOpzioni_ABACO.Riepiloghi.Count);
             WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", "INIZIO elaborazione riepiloghi (ciclo su ogni riepilogo ottenuto)");
 
-            foreach (SNControlloDiGestione.WKCdGDataModelObjects.WKCDARiepiloghiOpzioniABACO riepiloghi in
+            foreach (SNControlloDiGestione.WKCdGDataModelObjects.WKCDARiepiloghiOpzioniABACO infoRiep in
                                   oOpzioni_ABACO.Riepiloghi)
             {
-                if (riepiloghi.Riepilogo.ToLower() != null)
+                if (infoRiep.Riepilogo.ToLower() != null)
                 {
                     SuiteNotaro.WKContabilizzazione.WKContabProxy oContab = new SuiteNotaro.WKContabilizzazione.WKContabProxy();
                     SuiteNotaro.WKContabilizzazione.WKCRipilogoCollection vociRiepilogo = null;
@@ -888,13 +888,13 @@ namespace TorreTo
 
                     //carico i "prezzi storici" in base al tipo di riepilogo e relativo notaio
 
-                    WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " INIZIO Elaborazione riepilogo con ID: " + riepiloghi.ID.ToString() + "; IDAssociazione: " + riepiloghi.IDAssociazione.ToString() + "; IDNotaio: " + riepiloghi.IDNotaio.ToString());
+                    WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " INIZIO Elaborazione riepilogo con ID: " + infoRiep.ID.ToString() + "; IDAssociazione: " + infoRiep.IDAssociazione.ToString() + "; IDNotaio: " + infoRiep.IDNotaio.ToString());
 
                     //se calcoli su notaio = riferimento --> deve calcolare il riferimento
-                    if (riepiloghi.IDNotaio == riepiloghi.IDAssociazione && riepiloghi.IDNotaio > 0) //a: solo notaio ; b: riferimento+notaio; bisogna inserirne solo uno nel caso a
-                        strDCAreaContabile = WKSN_Library.WKSN_LibFunctions.GetCodiceContab(oconn, riepiloghi.IDNotaio, 0);
+                    if (infoRiep.IDNotaio == infoRiep.IDAssociazione && infoRiep.IDNotaio > 0) //a: solo notaio ; b: riferimento+notaio; bisogna inserirne solo uno nel caso a
+                        strDCAreaContabile = WKSN_Library.WKSN_LibFunctions.GetCodiceContab(oconn, infoRiep.IDNotaio, 0);
                     else
-                        strDCAreaContabile = WKSN_Library.WKSN_LibFunctions.GetCodiceContab(oconn, 0, riepiloghi.IDAssociazione);
+                        strDCAreaContabile = WKSN_Library.WKSN_LibFunctions.GetCodiceContab(oconn, 0, infoRiep.IDAssociazione);
 
                     WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " strDCAreaContabile etratta per  riepilogo elaborato: " + strDCAreaContabile);
 
@@ -908,8 +908,8 @@ namespace TorreTo
                         List<SNControlloDiGestione.WKCdGDataModelObjects.WKCdGCostoAnno> oListaDaCancellare =
                                 new List<SNControlloDiGestione.WKCdGDataModelObjects.WKCdGCostoAnno>();
 
-                        WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " INIZIO carica dati da cdaCostiAnno con parametri: Anno =" + ianno.ToString() + "; IDAssociazione =" + riepiloghi.IDAssociazione.ToString() + "; IDNotaio =" + riepiloghi.IDNotaio.ToString());
-                        oPrs.Load(oListaDaCancellare, ianno, riepiloghi.IDAssociazione, riepiloghi.IDNotaio);
+                        WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " INIZIO carica dati da cdaCostiAnno con parametri: Anno =" + ianno.ToString() + "; IDAssociazione =" + infoRiep.IDAssociazione.ToString() + "; IDNotaio =" + infoRiep.IDNotaio.ToString());
+                        oPrs.Load(oListaDaCancellare, ianno, infoRiep.IDAssociazione, infoRiep.IDNotaio);
                         WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " FINE carica dati da cdaCostiAnno. Count Result: " + oListaDaCancellare.Count);
 
                         WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " INIZIO DeleteAll risultati caricati ");
@@ -955,11 +955,11 @@ namespace TorreTo
 
                             WKLogService.WriteLog(PathLog, "frmCDGDBAnalisiCubi --> CreaCosti", " INIZIO oContab.ValorizzaRiepilogo() con periodo Tutto l'anno");
                             if (toInsert)
-                                vociRiepilogo = oContab.ValorizzaRiepilogo(strDCAreaContabile, riepiloghi.Riepilogo, new DateTime(ianno, 1, 1), (ora == true) ? System.DateTime.Now : new DateTime(ianno, 12, 31), CurSede, true);
+                                vociRiepilogo = oContab.ValorizzaRiepilogo(strDCAreaContabile, infoRiep.Riepilogo, new DateTime(ianno, 1, 1), (ora == true) ? System.DateTime.Now : new DateTime(ianno, 12, 31), CurSede, true);
                             else
                             {
                                 CurSede = "SEDE_ND";
-                                vociRiepilogo = oContab.ValorizzaRiepilogo(strDCAreaContabile, riepiloghi.Riepilogo, new DateTime(ianno, 1, 1), (ora == true) ? System.DateTime.Now : new DateTime(ianno, 12, 31), "", false);
+                                vociRiepilogo = oContab.ValorizzaRiepilogo(strDCAreaContabile, infoRiep.Riepilogo, new DateTime(ianno, 1, 1), (ora == true) ? System.DateTime.Now : new DateTime(ianno, 12, 31), "", false);
                             }
 
                             if (vociRiepilogo != null)
@@ -995,8 +995,8 @@ namespace TorreTo
                                     oCostoAnno.CodVoceCosto = "";
                                     oCostoAnno.DescrSede = itm_sede.Descrizione.ToString();
                                     oCostoAnno.DescrVoceCosto = "";
-                                    oCostoAnno.IDNotaio = riepiloghi.IDNotaio;
-                                    oCostoAnno.IDRiferimento = riepiloghi.IDAssociazione;
+                                    oCostoAnno.IDNotaio = infoRiep.IDNotaio;
+                                    oCostoAnno.IDRiferimento = infoRiep.IDAssociazione;
                                     oCostoAnno.Percentuale = rp.Percentuale;
                                     oCostoAnno.Valore = rp.Valore;
                                     oCostoAnno.Mese = 0; // salvo i valori nei mesi da 1 a 12, 0 sta x anno intero
@@ -1037,8 +1037,8 @@ namespace TorreTo
                                         oCostoAnno.CodVoceCosto = "";
                                         oCostoAnno.DescrSede = itm_sede.Descrizione.ToString();
                                         oCostoAnno.DescrVoceCosto = "";
-                                        oCostoAnno.IDNotaio = riepiloghi.IDNotaio;
-                                        oCostoAnno.IDRiferimento = riepiloghi.IDAssociazione;
+                                        oCostoAnno.IDNotaio = infoRiep.IDNotaio;
+                                        oCostoAnno.IDRiferimento = infoRiep.IDAssociazione;
                                         oCostoAnno.Valore = Valoremensile;
                                         oCostoAnno.Mese = mese;
                                         switch (rp.Codice)
@@ -1290,9 +1290,9 @@ namespace TorreTo
 
                 for (int i = 0; i < ordinriferimenti.Count; i++)
                 {
-                    WKSN_Library.WKSN_ItemComboEx temp = ordinriferimenti[i] as WKSN_Library.WKSN_ItemComboEx;
-                    int idRiferimento = temp.ID;
-                    int idnotaio = temp.IDNotaio;
+                    WKSN_Library.WKSN_ItemComboEx rifNotaio = ordinriferimenti[i] as WKSN_Library.WKSN_ItemComboEx;
+                    int idRiferimento = rifNotaio.ID;
+                    int idnotaio = rifNotaio.IDNotaio;
 
                     SNControlloDiGestione.WKCdGDataModelObjects.WKPRSPrezzoAttoStorico oPrSt = new SNControlloDiGestione.WKCdGDataModelObjects.WKPRSPrezzoAttoStorico(oconn);
                     for (int j = 0; j <= 12; j++)
@@ -1466,15 +1466,15 @@ namespace TorreTo
                             {
                                 try
                                 {
-                                    bool appe = false;
+                                    bool giaPresente = false;
 
                                     string anno = dr.Field("pcr_Anno").ToString();
                                     foreach (string item in anni)
                                     {
                                         if (anno == item)
-                                            appe = true;
+                                            giaPresente = true;
                                     }
-                                    if (!appe)
+                                    if (!giaPresente)
                                     {
                                         annidaaggiungere.Add(anno);
                                     }
