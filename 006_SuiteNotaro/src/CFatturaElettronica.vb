@@ -196,7 +196,7 @@ Public Class CFatturaElettronica
 		Dim stNomeFile As String
 		Dim Pec As String
 		Dim sPathFile As String
-		Dim sTemp As String
+		Dim sTrasmittenteFile As String
 		Dim bConnect As Boolean
 		Dim oFatRic As Object = Nothing
 		Dim oFormFile As frmFatturaElettronica
@@ -423,7 +423,7 @@ Public Class CFatturaElettronica
 					WriteLog(Application.ProductName, "command passo9: " & command)
 					'********* controllo se la parcella sta nel formato fattura ordinaria o immediata .**
 					Dim sVersioneXsd As String
-					Dim sUltimaModificaXsdDate, sUltimaModificaXsdData, sPathDati, sPathUtility As String
+					Dim sUltimaModificaXsdDate, sCartellaSchemi, sValoreRegistroDati, sChiaveRegistroDati As String
 					sVersioneXsd = ""
 					sUltimaModificaXsdDate = "01/10/2022"
 					If command = "/EI" Then
@@ -443,32 +443,32 @@ Public Class CFatturaElettronica
 					End If
 
 					If File.Exists(GetKeyValue("HKEY_LOCAL_MACHINE\Software\PelsaFen\Notaro98", "PathDati") & sVersioneXsd) Then
-						sPathUtility = "HKEY_LOCAL_MACHINE\Software\PelsaFen\Notaro98"
-						sPathDati = "PathDati"
-						sUltimaModificaXsdData = ""
+						sChiaveRegistroDati = "HKEY_LOCAL_MACHINE\Software\PelsaFen\Notaro98"
+						sValoreRegistroDati = "PathDati"
+						sCartellaSchemi = ""
 
 					Else
 						' <==== versione 2021
-						sPathUtility = "HKEY_LOCAL_MACHINE\Software\PelsaFen\sWinLeg\Path"
-						sPathDati = "Locale"
-						sUltimaModificaXsdData = "\Schemi"
+						sChiaveRegistroDati = "HKEY_LOCAL_MACHINE\Software\PelsaFen\sWinLeg\Path"
+						sValoreRegistroDati = "Locale"
+						sCartellaSchemi = "\Schemi"
 					End If
 
-					If oFatt.ValidaFattura(GetKeyValue(sPathUtility, sPathDati) & sUltimaModificaXsdData & sVersioneXsd) Then
+					If oFatt.ValidaFattura(GetKeyValue(sChiaveRegistroDati, sValoreRegistroDati) & sCartellaSchemi & sVersioneXsd) Then
 
 						bChiudi = False
 
 						Dim pos As Integer
 
 						If stNomeFile <> "" Then
-							' estraggo il progressivo invio
+							' estraggo il trasmittente dal nome file
 							pos = InStr(stNomeFile, "_", CompareMethod.Text)
-							sTemp = Mid(stNomeFile, 1, pos - 1)
+							sTrasmittenteFile = Mid(stNomeFile, 1, pos - 1)
 						End If
 
 						' ATTENZIONE: Versione suite legale. Non avendo 2 versioni di xml per lo stesso anno, controllo se
 						' il CUT del trasmittente è differente.
-						If bCaricato And oFatRic.IDPaeseTrasmittente & oFatRic.IdentificativoTrasmittente <> sTemp Then
+						If bCaricato And oFatRic.IDPaeseTrasmittente & oFatRic.IdentificativoTrasmittente <> sTrasmittenteFile Then
 							sPathFile = ""
 						End If
 
