@@ -236,35 +236,35 @@ namespace TorreTo
 
         public static void ConfrontaCubi() {
 
-            string[] fileDiri1 = System.IO.Directory.GetFiles(System.IO.Path.Combine(WKSN_Reg.sn_PathMain, "CDG") + @"\Cubi", "*.cub");
-            string[] fileDiri2 = System.IO.Directory.GetFiles(System.IO.Path.Combine(WKSN_Reg.sn_PathMain, "CDG") + @"\Cubi_bkp", "*.cub");
+            string[] cubi = System.IO.Directory.GetFiles(System.IO.Path.Combine(WKSN_Reg.sn_PathMain, "CDG") + @"\Cubi", "*.cub");
+            string[] cubiBackup = System.IO.Directory.GetFiles(System.IO.Path.Combine(WKSN_Reg.sn_PathMain, "CDG") + @"\Cubi_bkp", "*.cub");
 
-            foreach (string file2 in fileDiri2) {
-                FileInfo info2 = new FileInfo(file2);
+            foreach (string cuboBackup in cubiBackup) {
+                FileInfo infoBackup = new FileInfo(cuboBackup);
 
                 bool copia = false;
                 bool trovatocubo = false;
-                foreach (string file1 in fileDiri1) {
-                    FileInfo info1 = new FileInfo(file1);
-                    if (info2.Name.ToLower() == info1.Name.ToLower()) {
+                foreach (string cubo in cubi) {
+                    FileInfo infoCubo = new FileInfo(cubo);
+                    if (infoBackup.Name.ToLower() == infoCubo.Name.ToLower()) {
                         trovatocubo = true;
-                        if (info2.LastWriteTime > info1.LastWriteTime) {
+                        if (infoBackup.LastWriteTime > infoCubo.LastWriteTime) {
                             copia = true;
                             WKLogService.WriteLog(
                                "frmCDGDBAnalisiCubi->CREA CUBI",
-                               "Confronta nuovi Cubi OLAP con copia bkp --> La data del file " + info2.Name + " (" + info1.LastWriteTime.ToString() + ") è antecedente a quella del file di backup (" + info2.LastWriteTime.ToString() + "). Sostituito dalla copia in Cubi_bkp");
+                               "Confronta nuovi Cubi OLAP con copia bkp --> La data del file " + infoBackup.Name + " (" + infoCubo.LastWriteTime.ToString() + ") è antecedente a quella del file di backup (" + infoBackup.LastWriteTime.ToString() + "). Sostituito dalla copia in Cubi_bkp");
                         }
                     }
                 }
 
                 if (!trovatocubo || copia) {
-                    File.Copy(file2, System.IO.Path.Combine(WKSN_Reg.sn_PathMain, "CDG") + @"\Cubi\" + info2.Name, true);
+                    File.Copy(cuboBackup, System.IO.Path.Combine(WKSN_Reg.sn_PathMain, "CDG") + @"\Cubi\" + infoBackup.Name, true);
                 }
 
                 if (!trovatocubo) {
                     WKLogService.WriteLog(
                                "frmCDGDBAnalisiCubi->CREA CUBI",
-                               "Confronta nuovi Cubi OLAP con copia bkp --> Il file " + info2.Name + " è mancante. Recuperato dalla copia in Cubi_bkp");
+                               "Confronta nuovi Cubi OLAP con copia bkp --> Il file " + infoBackup.Name + " è mancante. Recuperato dalla copia in Cubi_bkp");
                 }
             }
         }
