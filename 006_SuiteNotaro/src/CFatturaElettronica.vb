@@ -2093,7 +2093,7 @@ Public Class CFatturaElettronica
 		Dim sCodiceCliente, sPassWordCliente, stSql As String
 		Dim sNomeFile, sNomeFileCompleto, sNomeFileP7MCompleto As String
 		Dim sNomeFileParcella As String
-		Dim sProgFatt, sTipoProd As String
+		Dim sProgFatt, sProgressivo As String
 		Dim sDataFattura, sLetteraFattura As String
 		Dim sNrFattura As Integer
 		Dim IDRifInvio As Long
@@ -2199,7 +2199,7 @@ Public Class CFatturaElettronica
 
 		GetConfCredenzialiCliente(IDRiferimento, sCodiceCliente, sPassWordCliente)
 
-		sPathCartellaFatture = GetPathFile(IIf(pIDParcella = 0, IDParcella, pIDParcella), sProgFatt, sTipoProd, sNomeFileCompleto)
+		sPathCartellaFatture = GetPathFile(IIf(pIDParcella = 0, IDParcella, pIDParcella), sProgFatt, sProgressivo, sNomeFileCompleto)
 
 		WriteLog(Application.ProductName, "Sendinvoice : nInvioPDF = " & nInvioPDF)
 		WriteLog(Application.ProductName, "Sendinvoice : sPathFile = " & sPathCartellaFatture)
@@ -2300,7 +2300,7 @@ Public Class CFatturaElettronica
 				WriteLog(Application.ProductName, "Sendinvoice: idSdi di ritorno = " & idSDI.ToString)
 				If idSDI > 0 Then
 					WriteLog(Application.ProductName, "Sendinvoice: Pre SalvaXML.")
-					SalvaXML(IIf(pIDParcella = 0, IDParcella, pIDParcella), sNomeFile, IDRifInvio, 4, sTipoProd, idSDI, CInt(idStatoFattura))
+					SalvaXML(IIf(pIDParcella = 0, IDParcella, pIDParcella), sNomeFile, IDRifInvio, 4, sProgressivo, idSDI, CInt(idStatoFattura))
 					WriteLog(Application.ProductName, "Sendinvoice: Post SalvaXML.")
 				Else
 					WriteLog(Application.ProductName, "Sendinvoice: idSdi = 0.")
