@@ -237,7 +237,6 @@ Public Class CFatturaElettronica
 
 			Dim bChiudi As Boolean
 			Dim dataFormatoPA2017 As String = "01/01/2017"
-			Dim sTipoProd As String = ""
 
 			b2021 = True
 			WriteLog(Application.ProductName, "b2021: " & Convert.ToString(b2021))
