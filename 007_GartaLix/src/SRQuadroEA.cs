@@ -633,8 +633,8 @@ namespace GartaLix
 					lbl.AnchorVertical = VerticalAnchorStyles.Top;
 					Graphics grf;
 					grf = Graphics.FromHwnd(IntPtr.Zero);
-					double maxWidth = grf.MeasureString(lbl.Text, lbl.Font).Width;
-					if ((maxWidth > System.Convert.ToDouble(lbl.Width)))
+					double textWidth = grf.MeasureString(lbl.Text, lbl.Font).Width;
+					if ((textWidth > System.Convert.ToDouble(lbl.Width)))
 					{
 						lbl.WordWrap = true;
 						lbl.Multiline = true;

@@ -538,8 +538,8 @@ namespace GartaLix
                     txt.ForeColor = System.Drawing.Color.Black;
                     txt.Font = new Font(txt.Font, this.m_FontStyleText);
                     txt.AnchorVertical = DevExpress.XtraReports.UI.VerticalAnchorStyles.Top;
-                    int controlSize = TextRenderer.MeasureText(txt.Text, txt.Font).Width;
-                    if (controlSize > txt.Width)
+                    int textWidth = TextRenderer.MeasureText(txt.Text, txt.Font).Width;
+                    if (textWidth > txt.Width)
                     {
                         txt.WordWrap = true;
                         txt.Multiline = true;

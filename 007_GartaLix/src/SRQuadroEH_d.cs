@@ -266,8 +266,8 @@ namespace GartaLix
                     campo.ForeColor = Color.Black;
                     campo.Font = new Font(campo.Font, m_FontStyleText);
                     campo.AnchorVertical = VerticalAnchorStyles.Top;
-                    int testlenght = TextRenderer.MeasureText(campo.Text, campo.Font).Width;
-                    if (testlenght > campo.Width)
+                    int textWidth = TextRenderer.MeasureText(campo.Text, campo.Font).Width;
+                    if (textWidth > campo.Width)
                     {
                         campo.WordWrap = true;
                         campo.Multiline = true;

@@ -209,8 +209,8 @@ namespace GartaLix
 					Lbl.ForeColor = Color.Black;
 					Lbl.Font = new Font(Lbl.Font, this.m_FontStyleText);
 					Lbl.AnchorVertical = VerticalAnchorStyles.Top;
-                    int largtxt = TextRenderer.MeasureText(Lbl.Text, Lbl.Font).Width;
-					if (largtxt > Lbl.Width)
+                    int textWidth = TextRenderer.MeasureText(Lbl.Text, Lbl.Font).Width;
+					if (textWidth > Lbl.Width)
 					{
 						Lbl.Left += 3;
 						Lbl.WordWrap = true;
@@ -230,18 +230,18 @@ namespace GartaLix
 
 		private int NrLines(XRLabel pLbl)
 		{
-			int largtxt = 0;
+			int textWidth = 0;
             int nrlines = 1;
-			string[] arrPot = pLbl.Text.Split(new char[] { ' ' });
+			string[] words = pLbl.Text.Split(new char[] { ' ' });
             string buffer = string.Empty;
-            foreach (string elem in arrPot)
+            foreach (string elem in words)
             {
                 buffer = buffer + elem + " ";              
-                largtxt = TextRenderer.MeasureText(buffer, pLbl.Font).Width;
-                if (largtxt >= pLbl.Width-50)
+                textWidth = TextRenderer.MeasureText(buffer, pLbl.Font).Width;
+                if (textWidth >= pLbl.Width-50)
                 {
                     nrlines++;
-                    if (largtxt > pLbl.Width-50)
+                    if (textWidth > pLbl.Width-50)
                     {
                         buffer = elem;
                     }

@@ -911,8 +911,8 @@ namespace GartaLix
                     lbl.Font = new Font(lbl.Font, m_FontStyleText);
                     lbl.AnchorVertical = VerticalAnchorStyles.Top;
 
-                    int Width = TextRenderer.MeasureText(lbl.Text, lbl.Font).Width;
-                    if (Width > lbl.Width)
+                    int textWidth = TextRenderer.MeasureText(lbl.Text, lbl.Font).Width;
+                    if (textWidth > lbl.Width)
                     {
                         lbl.WordWrap = true;
                         lbl.Multiline = true;
@@ -934,7 +934,7 @@ namespace GartaLix
 
         private int NrLines(XRLabel pLbl)
         {
-            int Width = 0;
+            int textWidth = 0;
             int Lines = 1;
             string[] words = pLbl.Text.Split(' ');
             string txt = string.Empty;
@@ -942,12 +942,12 @@ namespace GartaLix
             {
                 txt += word + " ";
 
-                Width = TextRenderer.MeasureText(txt, pLbl.Font).Width;
+                textWidth = TextRenderer.MeasureText(txt, pLbl.Font).Width;
 
-                if (Width >= pLbl.Width - 50)
+                if (textWidth >= pLbl.Width - 50)
                 {
                     Lines++;
-                    if (Width > pLbl.Width - 50)
+                    if (textWidth > pLbl.Width - 50)
                         txt = word;
                     else
                         txt = string.Empty;

@@ -1079,21 +1079,21 @@ namespace GartaLix {
             int width = 0;
             int line = 1;
             string[] words = pLbl.Text.Split(new char[] { ' ' });
-            string TmpWord = string.Empty;
+            string lineText = string.Empty;
             foreach (string word in words)
             {
-                TmpWord = TmpWord + word + " ";
-                width = TextRenderer.MeasureText(TmpWord, pLbl.Font).Width;
+                lineText = lineText + word + " ";
+                width = TextRenderer.MeasureText(lineText, pLbl.Font).Width;
                 if (width >= pLbl.Width - 50)
                 {
                     line++;
                     if (width > pLbl.Width - 50)
                     {
-                        TmpWord = word;
+                        lineText = word;
                     }
                     else
                     {
-                        TmpWord = string.Empty;
+                        lineText = string.Empty;
                     }
                 }
             }
