@@ -1179,10 +1179,10 @@ Public Class CFatturaElettronica
 		Dim Voci As New List(Of CVociFE)
 		Dim VociRiepilogo As List(Of CVociFE)
 		Dim numVoci As Integer
-		Dim nRecord As Integer
-		Dim nVoci As Double
+		Dim nCaratteriCausale As Integer
+		Dim nCausali As Double
 
-		Dim Aliquote As WKEInvoiceEN.AllegatiType
+		Dim oAllegato As WKEInvoiceEN.AllegatiType
 		Dim fattureBody As WKEInvoiceEN.FatturaElettronicaBodyType
 
 		Dim Dettaglio As WKEInvoiceEN.DettaglioLineeType
@@ -1610,22 +1610,22 @@ Public Class CFatturaElettronica
 
 			If Not fattureBody.DatiGenerali.DatiGeneraliDocumento Is Nothing Then
 				' Una causale ogni 200 caratteri
-				nRecord = ff.txCausaleDocumento.Text.Length
-				If nRecord <= 200 Then
-					nVoci = 1
+				nCaratteriCausale = ff.txCausaleDocumento.Text.Length
+				If nCaratteriCausale <= 200 Then
+					nCausali = 1
 				Else
-					nVoci = nRecord / 200
+					nCausali = nCaratteriCausale / 200
 				End If
-				If nVoci > CInt(nVoci) Then
-					nVoci = nVoci + 1
-				ElseIf nVoci < CInt(nVoci) Then
-					nVoci = CInt(nVoci)
+				If nCausali > CInt(nCausali) Then
+					nCausali = nCausali + 1
+				ElseIf nCausali < CInt(nCausali) Then
+					nCausali = CInt(nCausali)
 				End If
 
-				fattureBody.DatiGenerali.DatiGeneraliDocumento.CreaCausali(nVoci)
+				fattureBody.DatiGenerali.DatiGeneraliDocumento.CreaCausali(nCausali)
 
 				strCausale = ff.txCausaleDocumento.Text
-				For i1 = 1 To nVoci
+				For i1 = 1 To nCausali
 					fattureBody.DatiGenerali.DatiGeneraliDocumento.Causale(i1 - 1) = Mid(strCausale, 1, 200)
 					strCausale = Mid(strCausale, 201)
 				Next
@@ -1646,14 +1646,14 @@ Public Class CFatturaElettronica
 
 			For i1 = 0 To ff.lvAllegati.Items.Count - 1
 				If ff.lvAllegati.Items.Item(i1).SubItems(3).Text <> "" Then
-					Aliquote = Allegati(i1)
-					Aliquote.NomeAttachment = ff.lvAllegati.Items.Item(i1).SubItems(0).Text
-					Aliquote.FormatoAttachment = ff.lvAllegati.Items.Item(i1).SubItems(1).Text
-					Aliquote.AlgoritmoCompressione = "ZIP"
-					Aliquote.DescrizioneAttachment = ff.lvAllegati.Items.Item(i1).SubItems(2).Text
-					Aliquote.Attachment = CreaAttachment(ff.lvAllegati.Items.Item(i1).SubItems(3).Text)
-					If Not Aliquote.NomeAttachment.ToLower.EndsWith(".zip") Then
-						Aliquote.NomeAttachment = Aliquote.NomeAttachment & ".zip"
+					oAllegato = Allegati(i1)
+					oAllegato.NomeAttachment = ff.lvAllegati.Items.Item(i1).SubItems(0).Text
+					oAllegato.FormatoAttachment = ff.lvAllegati.Items.Item(i1).SubItems(1).Text
+					oAllegato.AlgoritmoCompressione = "ZIP"
+					oAllegato.DescrizioneAttachment = ff.lvAllegati.Items.Item(i1).SubItems(2).Text
+					oAllegato.Attachment = CreaAttachment(ff.lvAllegati.Items.Item(i1).SubItems(3).Text)
+					If Not oAllegato.NomeAttachment.ToLower.EndsWith(".zip") Then
+						oAllegato.NomeAttachment = oAllegato.NomeAttachment & ".zip"
 					End If
 				End If
 			Next
