@@ -231,15 +231,15 @@ namespace GartaLix
                     break;
             }
 
-            string sFileName2 = pathModelli + sFileName;
+            string percorsoSfondo = pathModelli + sFileName;
 
-            WKLogService.WriteLog("namespace GartaLix->ReportSuccessioni->CreatePictureWatermark", "sFileName: " + sFileName2);
+            WKLogService.WriteLog("namespace GartaLix->ReportSuccessioni->CreatePictureWatermark", "sFileName: " + percorsoSfondo);
             WKLogService.WriteLog("namespace GartaLix->ReportSuccessioni->CreatePictureWatermark", "pNrPagina: " + pNrPagina);
             WKLogService.WriteLog("namespace GartaLix->ReportSuccessioni->CreatePictureWatermark", "pBlackAndWhite: " + pBlackAndWhite);
 
             try
             {
-                using (Bitmap bmpSource = new Bitmap(sFileName2))
+                using (Bitmap bmpSource = new Bitmap(percorsoSfondo))
                 {
                     imageWatermark.Image = new Bitmap( bmpSource );
                 }
