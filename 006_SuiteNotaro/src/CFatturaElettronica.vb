@@ -3075,7 +3075,7 @@ Public Class CFatturaElettronica
 			Dim i1, i2 As Integer
 			Dim Dati() As WKEInvoiceEN.DatiDDTType
 			Dim DatiDDT As WKEInvoiceEN.DatiDDTType
-			Dim nlinea As Long
+			Dim posVirgola As Long
 			Dim d As Date
 			Dim sDDT As String
 			oBody.DatiGenerali.CreaDatiDDT(ff.lvDDT.Items.Count)
@@ -3092,10 +3092,10 @@ Public Class CFatturaElettronica
 					If InStr(ff.lvDDT.Items(i1).SubItems(2).Text, ",", CompareMethod.Text) > 0 Then
 						sDDT = ff.lvDDT.Items(i1).SubItems(2).Text
 						While sDDT <> ""
-							nlinea = InStr(sDDT, ",", CompareMethod.Text)
-							If nlinea > 0 Then
-								dtNumeroLinea.Add(Mid(sDDT, 1, nlinea - 1))
-								sDDT = Mid(sDDT, nlinea + 1)
+							posVirgola = InStr(sDDT, ",", CompareMethod.Text)
+							If posVirgola > 0 Then
+								dtNumeroLinea.Add(Mid(sDDT, 1, posVirgola - 1))
+								sDDT = Mid(sDDT, posVirgola + 1)
 							Else
 								dtNumeroLinea.Add(sDDT)
 								sDDT = ""
@@ -3119,7 +3119,7 @@ Public Class CFatturaElettronica
 
 	Private Sub CaricaDatiDocumentoEN(ff As frmFatturaElettronica, ByVal oBody As WKEInvoiceEN.FatturaElettronicaBodyType)
 
-		Dim idLinea As Integer
+		Dim nDocumento As Integer
 		' La colonna idLinea memorizza una stringa di numeri, ognuno con un ID da riportare all'interno del blocco delle linee.
 		Dim dtEnumLineID As New List(Of Integer)
 		Dim dtNumeroLinea As New List(Of String)
@@ -3136,27 +3136,27 @@ Public Class CFatturaElettronica
 			Dim CnData As WKEInvoiceEN.DatiDocumentiCorrelatiType
 			Dim RData As WKEInvoiceEN.DatiDocumentiCorrelatiType
 			Dim FcData As WKEInvoiceEN.DatiDocumentiCorrelatiType
-			Dim nlinea As Long
+			Dim posVirgola As Long
 			Dim d As Date
 			Dim sDC As String
 
 			' Quanti elementi DOA abbiamo?
-			Dim nNDocAcquisto As Integer = 0
+			Dim nDocumenti As Integer = 0
 			For i1 = 0 To ff.lvAltriDatiVoci.Items.Count - 1
 				If ff.lvAltriDatiVoci.Items.Item(i1).SubItems(8).Text = "DOA" Then
-					nNDocAcquisto = nNDocAcquisto + 1
-					dtEnumLineID.Add(nNDocAcquisto)
+					nDocumenti = nDocumenti + 1
+					dtEnumLineID.Add(nDocumenti)
 				End If
 			Next
-			If nNDocAcquisto > 0 Then
+			If nDocumenti > 0 Then
 
-				oBody.DatiGenerali.CreaDatiOrdineAcquisto(nNDocAcquisto)
+				oBody.DatiGenerali.CreaDatiOrdineAcquisto(nDocumenti)
 				Dati = oBody.DatiGenerali.GetDatiOrdineAcquisto()
 				For i1 = 0 To ff.lvAltriDatiVoci.Items.Count - 1
 					If ff.lvAltriDatiVoci.Items.Item(i1).SubItems(8).Text = "DOA" Then
-						idLinea = idLinea + 1
+						nDocumento = nDocumento + 1
 						dtNumeroLinea = New List(Of String)
-						DoData = Dati(idLinea - 1)
+						DoData = Dati(nDocumento - 1)
 						DoData.IdDocumento = ff.lvAltriDatiVoci.Items.Item(i1).SubItems(2).Text
 
 						'--- Inserimento del numero di linea a cui riferirsi, se non è presente, lo saltiamo.
@@ -3164,10 +3164,10 @@ Public Class CFatturaElettronica
 							If InStr(ff.lvAltriDatiVoci.Items.Item(i1).SubItems(1).Text, ",", CompareMethod.Text) > 0 Then
 								sDC = ff.lvAltriDatiVoci.Items.Item(i1).SubItems(1).Text
 								While sDC <> ""
-									nlinea = InStr(sDC, ",", CompareMethod.Text)
-									If nlinea > 0 Then
-										dtNumeroLinea.Add(Mid(sDC, 1, nlinea - 1))
-										sDC = Mid(sDC, nlinea + 1)
+									posVirgola = InStr(sDC, ",", CompareMethod.Text)
+									If posVirgola > 0 Then
+										dtNumeroLinea.Add(Mid(sDC, 1, posVirgola - 1))
+										sDC = Mid(sDC, posVirgola + 1)
 									Else
 										dtNumeroLinea.Add(sDC)
 										sDC = ""
@@ -3230,23 +3230,23 @@ Public Class CFatturaElettronica
 			dtNumeroLinea = Nothing
 			dtNumeroLinea = New List(Of String)
 			' Quanti elementi DCO abbiamo?
-			nNDocAcquisto = 0
-			idLinea = 0
+			nDocumenti = 0
+			nDocumento = 0
 			For i1 = 0 To ff.lvAltriDatiVoci.Items.Count - 1
 				If ff.lvAltriDatiVoci.Items.Item(i1).SubItems(8).Text = "DCO" Then
-					nNDocAcquisto = nNDocAcquisto + 1
-					dtEnumLineID.Add(nNDocAcquisto)
+					nDocumenti = nDocumenti + 1
+					dtEnumLineID.Add(nDocumenti)
 				End If
 			Next
-			If nNDocAcquisto > 0 Then
+			If nDocumenti > 0 Then
 
-				oBody.DatiGenerali.CreaDatiContratto(nNDocAcquisto)
+				oBody.DatiGenerali.CreaDatiContratto(nDocumenti)
 				DatiDC = oBody.DatiGenerali.GetDatiContratto()
 				For i1 = 0 To ff.lvAltriDatiVoci.Items.Count - 1
 					If ff.lvAltriDatiVoci.Items.Item(i1).SubItems(8).Text = "DCO" Then
-						idLinea = idLinea + 1
+						nDocumento = nDocumento + 1
 						dtNumeroLinea = New List(Of String)
-						DcData = DatiDC(idLinea - 1)
+						DcData = DatiDC(nDocumento - 1)
 						DcData.IdDocumento = ff.lvAltriDatiVoci.Items.Item(i1).SubItems(2).Text
 
 						'--- Inserimento del numero di linea a cui riferirsi, se non è presente, lo saltiamo.
@@ -3254,10 +3254,10 @@ Public Class CFatturaElettronica
 							If InStr(ff.lvAltriDatiVoci.Items.Item(i1).SubItems(1).Text, ",", CompareMethod.Text) > 0 Then
 								sDC = ff.lvAltriDatiVoci.Items.Item(i1).SubItems(1).Text
 								While sDC <> ""
-									nlinea = InStr(sDC, ",", CompareMethod.Text)
-									If nlinea > 0 Then
-										dtNumeroLinea.Add(Mid(sDC, 1, nlinea - 1))
-										sDC = Mid(sDC, nlinea + 1)
+									posVirgola = InStr(sDC, ",", CompareMethod.Text)
+									If posVirgola > 0 Then
+										dtNumeroLinea.Add(Mid(sDC, 1, posVirgola - 1))
+										sDC = Mid(sDC, posVirgola + 1)
 									Else
 										dtNumeroLinea.Add(sDC)
 										sDC = ""
@@ -3317,23 +3317,23 @@ Public Class CFatturaElettronica
 			dtNumeroLinea = Nothing
 			dtNumeroLinea = New List(Of String)
 			' Quanti elementi DCN abbiamo?
-			nNDocAcquisto = 0
-			idLinea = 0
+			nDocumenti = 0
+			nDocumento = 0
 			For i1 = 0 To ff.lvAltriDatiVoci.Items.Count - 1
 				If ff.lvAltriDatiVoci.Items.Item(i1).SubItems(8).Text = "DCN" Then
-					nNDocAcquisto = nNDocAcquisto + 1
-					dtEnumLineID.Add(nNDocAcquisto)
+					nDocumenti = nDocumenti + 1
+					dtEnumLineID.Add(nDocumenti)
 				End If
 			Next
-			If nNDocAcquisto > 0 Then
+			If nDocumenti > 0 Then
 
-				oBody.DatiGenerali.CreaDatiConvenzioni(nNDocAcquisto)
+				oBody.DatiGenerali.CreaDatiConvenzioni(nDocumenti)
 				DatiCN = oBody.DatiGenerali.GetDatiConvenzione()
 				For i1 = 0 To ff.lvAltriDatiVoci.Items.Count - 1
 					If ff.lvAltriDatiVoci.Items.Item(i1).SubItems(8).Text = "DCN" Then
-						idLinea = idLinea + 1
+						nDocumento = nDocumento + 1
 						dtNumeroLinea = New List(Of String)
-						CnData = DatiCN(idLinea - 1)
+						CnData = DatiCN(nDocumento - 1)
 						CnData.IdDocumento = ff.lvAltriDatiVoci.Items.Item(i1).SubItems(2).Text
 
 						'--- Inserimento del numero di linea a cui riferirsi, se non è presente, lo saltiamo.
@@ -3341,10 +3341,10 @@ Public Class CFatturaElettronica
 							If InStr(ff.lvAltriDatiVoci.Items.Item(i1).SubItems(1).Text, ",", CompareMethod.Text) > 0 Then
 								sDC = ff.lvAltriDatiVoci.Items.Item(i1).SubItems(1).Text
 								While sDC <> ""
-									nlinea = InStr(sDC, ",", CompareMethod.Text)
-									If nlinea > 0 Then
-										dtNumeroLinea.Add(Mid(sDC, 1, nlinea - 1))
-										sDC = Mid(sDC, nlinea + 1)
+									posVirgola = InStr(sDC, ",", CompareMethod.Text)
+									If posVirgola > 0 Then
+										dtNumeroLinea.Add(Mid(sDC, 1, posVirgola - 1))
+										sDC = Mid(sDC, posVirgola + 1)
 									Else
 										dtNumeroLinea.Add(sDC)
 										sDC = ""
@@ -3406,23 +3406,23 @@ Public Class CFatturaElettronica
 			dtNumeroLinea = Nothing
 			dtNumeroLinea = New List(Of String)
 			' Quanti elementi DR (Ricevuta) abbiamo?
-			nNDocAcquisto = 0
-			idLinea = 0
+			nDocumenti = 0
+			nDocumento = 0
 			For i1 = 0 To ff.lvAltriDatiVoci.Items.Count - 1
 				If ff.lvAltriDatiVoci.Items.Item(i1).SubItems(8).Text = "DR" Then
-					nNDocAcquisto = nNDocAcquisto + 1
-					dtEnumLineID.Add(nNDocAcquisto)
+					nDocumenti = nDocumenti + 1
+					dtEnumLineID.Add(nDocumenti)
 				End If
 			Next
-			If nNDocAcquisto > 0 Then
+			If nDocumenti > 0 Then
 
-				oBody.DatiGenerali.CreaDatiRicezione(nNDocAcquisto)
+				oBody.DatiGenerali.CreaDatiRicezione(nDocumenti)
 				DatiR = oBody.DatiGenerali.GetDatiRicezione()
 				For i1 = 0 To ff.lvAltriDatiVoci.Items.Count - 1
 					If ff.lvAltriDatiVoci.Items.Item(i1).SubItems(8).Text = "DR" Then
-						idLinea = idLinea + 1
+						nDocumento = nDocumento + 1
 						dtNumeroLinea = New List(Of String)
-						RData = DatiR(idLinea - 1)
+						RData = DatiR(nDocumento - 1)
 						RData.IdDocumento = ff.lvAltriDatiVoci.Items.Item(i1).SubItems(2).Text
 
 						'--- Inserimento del numero di linea a cui riferirsi, se non è presente, lo saltiamo.
@@ -3430,10 +3430,10 @@ Public Class CFatturaElettronica
 							If InStr(ff.lvAltriDatiVoci.Items.Item(i1).SubItems(1).Text, ",", CompareMethod.Text) > 0 Then
 								sDC = ff.lvAltriDatiVoci.Items.Item(i1).SubItems(1).Text
 								While sDC <> ""
-									nlinea = InStr(sDC, ",", CompareMethod.Text)
-									If nlinea > 0 Then
-										dtNumeroLinea.Add(Mid(sDC, 1, nlinea - 1))
-										sDC = Mid(sDC, nlinea + 1)
+									posVirgola = InStr(sDC, ",", CompareMethod.Text)
+									If posVirgola > 0 Then
+										dtNumeroLinea.Add(Mid(sDC, 1, posVirgola - 1))
+										sDC = Mid(sDC, posVirgola + 1)
 									Else
 										dtNumeroLinea.Add(sDC)
 										sDC = ""
@@ -3495,23 +3495,23 @@ Public Class CFatturaElettronica
 			dtNumeroLinea = Nothing
 			dtNumeroLinea = New List(Of String)
 			' Quanti elementi DFC abbiamo?
-			nNDocAcquisto = 0
-			idLinea = 0
+			nDocumenti = 0
+			nDocumento = 0
 			For i1 = 0 To ff.lvAltriDatiVoci.Items.Count - 1
 				If ff.lvAltriDatiVoci.Items.Item(i1).SubItems(8).Text = "DFC" Then
-					nNDocAcquisto = nNDocAcquisto + 1
-					dtEnumLineID.Add(nNDocAcquisto)
+					nDocumenti = nDocumenti + 1
+					dtEnumLineID.Add(nDocumenti)
 				End If
 			Next
-			If nNDocAcquisto > 0 Then
+			If nDocumenti > 0 Then
 				Dim i3 As Integer
-				oBody.DatiGenerali.CreaDatiFattureCollegate(nNDocAcquisto)
+				oBody.DatiGenerali.CreaDatiFattureCollegate(nDocumenti)
 				DatiFC = oBody.DatiGenerali.GetDatiFattureCollegate()
 				For i1 = 0 To ff.lvAltriDatiVoci.Items.Count - 1
 					If ff.lvAltriDatiVoci.Items.Item(i1).SubItems(8).Text = "DFC" Then
-						idLinea = idLinea + 1
+						nDocumento = nDocumento + 1
 						dtNumeroLinea = New List(Of String)
-						FcData = DatiFC(idLinea - 1)
+						FcData = DatiFC(nDocumento - 1)
 						FcData.IdDocumento = ff.lvAltriDatiVoci.Items.Item(i1).SubItems(2).Text
 
 						'--- Inserimento del numero di linea a cui riferirsi, se non è presente, lo saltiamo.
@@ -3519,10 +3519,10 @@ Public Class CFatturaElettronica
 							If InStr(ff.lvAltriDatiVoci.Items.Item(i1).SubItems(1).Text, ",", CompareMethod.Text) > 0 Then
 								sDC = ff.lvAltriDatiVoci.Items.Item(i1).SubItems(1).Text
 								While sDC <> ""
-									nlinea = InStr(sDC, ",", CompareMethod.Text)
-									If nlinea > 0 Then
-										dtNumeroLinea.Add(Mid(sDC, 1, nlinea - 1))
-										sDC = Mid(sDC, nlinea + 1)
+									posVirgola = InStr(sDC, ",", CompareMethod.Text)
+									If posVirgola > 0 Then
+										dtNumeroLinea.Add(Mid(sDC, 1, posVirgola - 1))
+										sDC = Mid(sDC, posVirgola + 1)
 									Else
 										dtNumeroLinea.Add(sDC)
 										sDC = ""
