@@ -10,41 +10,41 @@ Public Class CMain
         If Left(Command(), 3) = "/EI" Then
             WKLogService.WriteLog("WKSN_Utilita->Main", "INIZIO FATTURAZIONE ELETTRONICA")
             Dim ofattura As New CFatturaElettronica
-            Dim Start As Integer = InStr(1, Command(), "/CFG")
-            Dim Server As Integer = InStr(1, Command(), "/Server")
-            Dim Database As Integer = InStr(1, Command(), "/Database")
-            Dim Utente As Integer = InStr(1, Command(), "/Utente")
-            Dim PassW As Integer = InStr(1, Command(), "/PassW")
-            If Start > 0 Then
-                If Mid(Command(), Start + 4, 1) = "1" Then
+            Dim posCfg As Integer = InStr(1, Command(), "/CFG")
+            Dim posServer As Integer = InStr(1, Command(), "/Server")
+            Dim posDatabase As Integer = InStr(1, Command(), "/Database")
+            Dim posUtente As Integer = InStr(1, Command(), "/Utente")
+            Dim posPassW As Integer = InStr(1, Command(), "/PassW")
+            If posCfg > 0 Then
+                If Mid(Command(), posCfg + 4, 1) = "1" Then
                     WKLogService.WriteLog("WKSN_Utilita->Main", "Namirial configurato")
                     ofattura.NamirialConfigurato = True
                 Else
                     WKLogService.WriteLog("WKSN_Utilita->Main", "Namirial non configurato")
                 End If
-                If Server > 0 Then
-                    ofattura.stServer = Mid(Command(), Server + 7, Database - Server - 7)
+                If posServer > 0 Then
+                    ofattura.stServer = Mid(Command(), posServer + 7, posDatabase - posServer - 7)
                 End If
 
-                If Database > 0 Then
-                    ofattura.stDatabase = Mid(Command(), Database + 9, If(Utente > 0, Utente - Database - 9, Len(Command())))
+                If posDatabase > 0 Then
+                    ofattura.stDatabase = Mid(Command(), posDatabase + 9, If(posUtente > 0, posUtente - posDatabase - 9, Len(Command())))
                 End If
 
-                If Utente > 0 Then
-                    ofattura.stUtente = Mid(Command(), Utente + 7, If(PassW > 0, PassW - Utente - 7, Len(Command())))
+                If posUtente > 0 Then
+                    ofattura.stUtente = Mid(Command(), posUtente + 7, If(posPassW > 0, posPassW - posUtente - 7, Len(Command())))
                 End If
-                If PassW > 0 Then
-                    ofattura.stPassW = Mid(Command(), PassW + 6, PassW + 6)
+                If posPassW > 0 Then
+                    ofattura.stPassW = Mid(Command(), posPassW + 6, posPassW + 6)
                 End If
 
                 If ofattura.stServer = "" Then
                     ofattura.ISAccess = True
                 End If
-                ofattura.CreaFattura(Mid(Command(), 4, Start - 4))
+                ofattura.CreaFattura(Mid(Command(), 4, posCfg - 4))
             Else
-                Dim Object1 As Integer
-                If Object1 > 0 Then
-                    ofattura.OggettoParcella = Mid(Command(), Object1 + 8)
+                Dim posOggetto As Integer
+                If posOggetto > 0 Then
+                    ofattura.OggettoParcella = Mid(Command(), posOggetto + 8)
                 End If
                 ofattura.CreaFattura(Mid(Command(), 4))
 
@@ -59,23 +59,23 @@ Public Class CMain
             WKLogService.WriteLog("WKSN_Utilita->Main", "FINE Show Electronic Invoice.")
         ElseIf Command().Contains("/EMAILCONINVIO") Then
             Dim oFattElettr As New CFatturaElettronica
-            Dim Nfe As Integer = InStr(1, Command(), "/NFE")
-            Dim Pdf As Integer = InStr(1, Command(), "/PDF")
+            Dim posNfe As Integer = InStr(1, Command(), "/NFE")
+            Dim posPdf As Integer = InStr(1, Command(), "/PDF")
             WKLogService.WriteLog("WKSN_Utilita->Main", "INIZIO Send Electronic Invoice: " & Command())
-            Dim lic As String = Mid(Command(), Nfe + 4, 1)
+            Dim lic As String = Mid(Command(), posNfe + 4, 1)
             oFattElettr.NroLicenzeFattureConfigurate = CInt(lic)
-            oFattElettr.nInvioPDF = Mid(Command(), Pdf + 4, 1)
+            oFattElettr.nInvioPDF = Mid(Command(), posPdf + 4, 1)
             WKLogService.WriteLog("WKSN_Utilita->Main", "INIZIO Send Electronic Invoice 1 : " & Command())
             oFattElettr.SendInvoicesEmail(Command.Replace("/NFE" & lic & " /PDF" & oFattElettr.nInvioPDF & " /EMAILCONINVIO", String.Empty))
             WKLogService.WriteLog("WKSN_Utilita->Main", "FINE Send Electronic Invoice.")
         ElseIf Command().Contains("/INVIO") Then
             Dim oFattElettr As New CFatturaElettronica
             'Namirial invio
-            Dim Nfe As Integer = InStr(1, Command(), "/NFE")
-            Dim Pdf As Integer = InStr(1, Command(), "/PDF")
-            Dim lic As String = Mid(Command(), Nfe + 4, 1)
+            Dim posNfe As Integer = InStr(1, Command(), "/NFE")
+            Dim posPdf As Integer = InStr(1, Command(), "/PDF")
+            Dim lic As String = Mid(Command(), posNfe + 4, 1)
             oFattElettr.NroLicenzeFattureConfigurate = CInt(lic)
-            oFattElettr.nInvioPDF = Mid(Command(), Pdf + 4, 1)
+            oFattElettr.nInvioPDF = Mid(Command(), posPdf + 4, 1)
             WKLogService.WriteLog("WKSN_Utilita->Main", "INIZIO Send Electronic Invoice: " & Command())
             oFattElettr.SendInvoices(Command.Replace("/NFE" & lic & " /PDF" & oFattElettr.nInvioPDF & " /INVIO", String.Empty))
             WKLogService.WriteLog("WKSN_Utilita->Main", "FINE Send Electronic Invoice.")
