@@ -16,8 +16,8 @@ namespace GartaLix
 			GartaLix.WKSNDichiarazione clsStampa = new GartaLix.WKSNDichiarazione();
 			int iNumPagineDich = clsStampa.NumPagine(sFileName);
 			// Segmento must be nonzero, or this integer division throws DivideByZeroException.
-			int iNumPagine=iNumPagineDich / Segmento;
-			int iRestoPagine=iNumPagineDich % Segmento;
+			int numeroCicli=iNumPagineDich / Segmento;
+			int pagineEccesso=iNumPagineDich % Segmento;
 			clsStampa = null;
 			GC.Collect();
 			// Documents over 51 pages, such as 52, go to frmWait with the language; it is shown non-modally, so
