@@ -221,8 +221,8 @@ Partial Public Class frmFatturaElettronica
 
                     lvAltriDatiVoci.BeginUpdate()
 
-                    Dim iii As ListViewItem
-                    iii = lvAltriDatiVoci.Items.Add("Dati fatture collegate")
+                    Dim itemFatturaCollegata As ListViewItem
+                    itemFatturaCollegata = lvAltriDatiVoci.Items.Add("Dati fatture collegate")
                     If Not String.IsNullOrEmpty(.Field("CodiceSDIstr")) Then
                         If .Field("CodiceSDIstr") = 0 Then
                             If .Field("NumDoc") > 0 Then
@@ -250,21 +250,21 @@ Partial Public Class frmFatturaElettronica
                             strNumero = .Field("NumDocAlf")
                         End If
                     End If
-                    iii.SubItems.Add("")
-                    iii.SubItems.Add(strNumero)
+                    itemFatturaCollegata.SubItems.Add("")
+                    itemFatturaCollegata.SubItems.Add(strNumero)
                     Dim dataFatt As Object
                     dataFatt = .Field("DataSDI")
                     If dataFatt = "01/01/1900" Then
-                        iii.SubItems.Add(.Field("DataDoc"))
+                        itemFatturaCollegata.SubItems.Add(.Field("DataDoc"))
                     Else
-                        iii.SubItems.Add(.Field("DataSDI"))
+                        itemFatturaCollegata.SubItems.Add(.Field("DataSDI"))
                     End If
-                    iii.SubItems.Add("")
-                    iii.SubItems.Add("")
-                    iii.SubItems.Add("")
-                    iii.SubItems.Add("")
-                    iii.SubItems.Add("DFC")
-                    iii.EnsureVisible()
+                    itemFatturaCollegata.SubItems.Add("")
+                    itemFatturaCollegata.SubItems.Add("")
+                    itemFatturaCollegata.SubItems.Add("")
+                    itemFatturaCollegata.SubItems.Add("")
+                    itemFatturaCollegata.SubItems.Add("DFC")
+                    itemFatturaCollegata.EnsureVisible()
                     lngIDPersonaDocPrec = .Field("IDPers")
                     If .Field("NumDoc") > 0 Then
                         strNumero = .Field("NumDoc") & .Field("Lettera")
@@ -275,7 +275,7 @@ Partial Public Class frmFatturaElettronica
                     dataFatturaPrec = .Field("DataDoc")
                     txCausaleDocumento.Text = "Fattura fornitore " & .Field("Cognome") & IIf(.Field("Nome") <> "", " " & .Field("Nome"), "") _
                                                & " n." & strNumero & " del " & dataFatturaPrec.ToString("dd-MM-yyyy")
-                    iii = Nothing
+                    itemFatturaCollegata = Nothing
                     lvAltriDatiVoci.EndUpdate()
                 End If
                 .Close()
