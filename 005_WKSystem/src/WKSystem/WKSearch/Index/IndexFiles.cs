@@ -28,7 +28,7 @@ namespace WKSystem.WKSearch.Index
         private long mlngNumDocsIndexed=0;
         private long mlngNumDocsSkipped=0;
         private long mlngNumDocsErrored=0;
-        private TimeSpan mlngTotalTime;
+        private TimeSpan mtsTotalTime;
         private Boolean mbStopProcessing = false;
         private OnPercentCompleteChangedHandler OnPercentCompleteChangedEvent;
         private OnErrorIndexingHandler OnErrorIndexingEvent;
@@ -119,8 +119,8 @@ namespace WKSystem.WKSearch.Index
         }
         public TimeSpan TotalTime
         {
-            get { return mlngTotalTime; }
-            set { mlngTotalTime = value; }
+            get { return mtsTotalTime; }
+            set { mtsTotalTime = value; }
         }
         public Boolean StopProcessing
         {
@@ -564,7 +564,7 @@ namespace WKSystem.WKSearch.Index
                 writer.Dispose();
                 writer = null;
                 DateTime dtmEnd = DateTime.Now;
-                mlngTotalTime = dtmEnd.Subtract(dtmStart);
+                mtsTotalTime = dtmEnd.Subtract(dtmStart);
 
                 bOk = true;
             }
@@ -672,7 +672,7 @@ namespace WKSystem.WKSearch.Index
                 this.OnPercentCompleteChangedEvent(this, args, 100, mlngNumDocsIndexed, "Fatto...");
 
                 DateTime dtmEnd = DateTime.Now;
-                mlngTotalTime = dtmEnd.Subtract(dtmStart);
+                mtsTotalTime = dtmEnd.Subtract(dtmStart);
 
                 bOk = true;
             }
@@ -806,7 +806,7 @@ namespace WKSystem.WKSearch.Index
             writer.Dispose();
             writer = null;
             DateTime dtmEnd = DateTime.Now;
-            mlngTotalTime = dtmEnd.Subtract(dtmStart);
+            mtsTotalTime = dtmEnd.Subtract(dtmStart);
 
             bOk = true;
 
@@ -932,7 +932,7 @@ namespace WKSystem.WKSearch.Index
             writer.Dispose();
             writer = null;
             DateTime dtmEnd = DateTime.Now;
-            mlngTotalTime = dtmEnd.Subtract(dtmStart);
+            mtsTotalTime = dtmEnd.Subtract(dtmStart);
 
             bOk = true;
 
@@ -992,8 +992,8 @@ namespace WKSystem.WKSearch.Index
                         }
                     }
 
-                    long lSize = 10485760;
-                    if (file.Length < lSize && bOk != false)
+                    long maxFileSize = 10485760;
+                    if (file.Length < maxFileSize && bOk != false)
                     {
                         string nomeFile = file.Name;
                         int indexstart = nomeFile.LastIndexOf(".");
