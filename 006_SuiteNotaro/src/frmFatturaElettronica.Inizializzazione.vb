@@ -270,8 +270,6 @@ Partial Public Class frmFatturaElettronica
             Msg = "il progressivo invio."
         ElseIf Me.txCodiceDestinatario.Text = "" And Me.MaskedTxtPEC.Text.Trim = "" Then
             Msg = "Codice destinatario o PEC del cessionario. In assenza di tali informazioni è necessario specificare 0000000 come codice destinatario"
-        ElseIf Me.txCodiceDestinatario.Text = "" And Me.MaskedTxtPEC.Text.Trim = "" Then
-            Msg = "Codice destinatario"
         ElseIf Me.lbPIvaCessionario.Text = "" And Me.lbCFCessionario.Text = "" And Me.ProvinciaCessionario <> "EE" Then
             Msg = "partita iva o codice fiscale del cessionario"
         End If
