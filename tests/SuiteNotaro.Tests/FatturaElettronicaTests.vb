@@ -1,6 +1,5 @@
 Imports System.Reflection
 Imports SuiteNotaro
-Imports WKSystem.WKData
 Imports WKSystem.WKServicesLibrary
 Imports Xunit
 
@@ -12,6 +11,8 @@ Imports Xunit
 Public Class FatturaElettronicaTests
 
 	Private Shared ReadOnly PathDati As String = WKRegistry.GetKeyValue("HKEY_LOCAL_MACHINE\Software\PelsaFen\Notaro98", "PathDati")
+	''' <summary>The configuration of the self-billing invoices' issuer (codice, valore) that EI_LAutofatturaRiapertaRestaDelSuoTipo writes and takes away.</summary>
+	Private Shared ReadOnly ConfigurazioniAutofattura As String()() = {({"AFE_CognomeDenominazione", "Studio Notarile Verdi"}), ({"AFE_Indirizzo", "Via Roma 1"}), ({"AFE_Comune", "Padova"}), ({"AFE_CAP", "35121"}), ({"AFE_Provincia", "PD"}), ({"AFE_PartitaIva", "01234567890"})}
 
 	Private Shared Function Privato(nome As String, ParamArray argomenti As Object()) As Object
 		Return GetType(CFatturaElettronica).GetMethod(nome, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(New CFatturaElettronica, argomenti)
@@ -96,7 +97,7 @@ Public Class FatturaElettronicaTests
 		Dim sRadice As String = Path.Combine(WKRegistry.GetKeyValue("HKEY_LOCAL_MACHINE\Software\PelsaFen\Contab98", "PathDati"), "notaro")
 		Dim bRadiceEsisteva As Boolean = Directory.Exists(sRadice)
 		Dim sFile As String = Path.Combine(sRadice, "Parcelle XML/AutoFattureElettroniche/2026_F_V880101/IT01234567890_00001.xml")
-		For Each cfg In {({"AFE_CognomeDenominazione", "Studio Notarile Verdi"}), ({"AFE_Indirizzo", "Via Roma 1"}), ({"AFE_Comune", "Padova"}), ({"AFE_CAP", "35121"}), ({"AFE_Provincia", "PD"}), ({"AFE_PartitaIva", "01234567890"})}
+		For Each cfg In ConfigurazioniAutofattura
 			InvioFattureTests.Esegui("INSERT INTO Configurazioni (con_codice, con_Valore) VALUES (?, ?)", cfg(0), cfg(1))
 		Next
 		InvioFattureTests.Esegui("INSERT INTO TabIva (iva_Codice) VALUES (?)", "AF22")
@@ -120,7 +121,9 @@ Public Class FatturaElettronicaTests
 				If tipo = WKEInvoiceEN.TipoDocumentoType.TD18 Then Assert.Contains("<CodiceDestinatario>0000000</CodiceDestinatario><PECDestinatario>studio@pec.it</PECDestinatario>", sXml.Replace(vbCr, "").Replace(vbLf, "").Replace(" ", ""))
 			Next
 		Finally
-			InvioFattureTests.Esegui("DELETE FROM Configurazioni WHERE con_codice IN ('AFE_CognomeDenominazione', 'AFE_Indirizzo', 'AFE_Comune', 'AFE_CAP', 'AFE_Provincia', 'AFE_PartitaIva')")
+			For Each cfg In ConfigurazioniAutofattura
+				InvioFattureTests.Esegui("DELETE FROM Configurazioni WHERE con_codice = ?", cfg(0))
+			Next
 			InvioFattureTests.Esegui("DELETE FROM TabIva WHERE iva_Codice = 'AF22'")
 			For Each tabella In {"PrimaNota WHERE pri_ID", "PrimaNotaAliquote WHERE pra_IDPrimaNota", "DatiFatturaXML WHERE dfx_IDPrimaNota"}
 				InvioFattureTests.Esegui("DELETE FROM " & tabella & " = 880101")
@@ -194,11 +197,8 @@ Public Class FatturaElettronicaTests
 		Dim sFile As String = sCartella & "\FattureElettroniche.xml"
 		Dim sPrima As String = If(File.Exists(sFile), File.ReadAllText(sFile), Nothing)
 		Dim bCartellaEsisteva As Boolean = Directory.Exists(sCartella)
-		Using conn As New WKConnection(eWKProduct.SuiteNotaro)
-			conn.Connect()
-			conn.OpenDR("DELETE FROM paParcelle WHERE par_ID = 880001")
-			conn.OpenDR("INSERT INTO paParcelle (par_ID, par_IDRiferimento) VALUES (880001, 4321)")
-		End Using
+		InvioFattureTests.Esegui("DELETE FROM paParcelle WHERE par_ID = 880001")
+		InvioFattureTests.Esegui("INSERT INTO paParcelle (par_ID, par_IDRiferimento) VALUES (880001, 4321)")
 		Try
 			Directory.CreateDirectory(sCartella)
 			File.WriteAllText(sFile, "<parcelle><paParcelleElettroniche pal_IDParcella=""880001"" pal_Progressivo=""00001"" /></parcelle>")
@@ -207,10 +207,7 @@ Public Class FatturaElettronicaTests
 		Finally
 			If sPrima Is Nothing Then File.Delete(sFile) Else File.WriteAllText(sFile, sPrima)
 			If Not bCartellaEsisteva Then Directory.Delete(sCartella, True)
-			Using conn As New WKConnection(eWKProduct.SuiteNotaro)
-				conn.Connect()
-				conn.OpenDR("DELETE FROM paParcelle WHERE par_ID = 880001")
-			End Using
+			InvioFattureTests.Esegui("DELETE FROM paParcelle WHERE par_ID = 880001")
 		End Try
 	End Sub
 

@@ -1,6 +1,5 @@
 Imports System.Net
 Imports System.Net.Sockets
-Imports System.Text.RegularExpressions
 Imports SqlServerStandIn
 Imports SuiteNotaro
 Imports WKI.FATTELE.Namirial
@@ -61,7 +60,8 @@ Public Class InvioFattureTests
 	Public Sub Dispose() Implements IDisposable.Dispose
 		Pulisci()
 		For Each id In Parcelle
-			If Directory.Exists(Path.GetDirectoryName(FileFattura(id))) Then Directory.Delete(Path.GetDirectoryName(FileFattura(id)), True)
+			Dim cartella As String = Path.GetDirectoryName(FileFattura(id))
+			If Directory.Exists(cartella) Then Directory.Delete(cartella, True)
 		Next
 		If Not _cartellaParcelleEsisteva AndAlso Directory.Exists(CartellaParcelle) Then Directory.Delete(CartellaParcelle, True)
 	End Sub
@@ -89,14 +89,17 @@ Public Class InvioFattureTests
 		Return Valore("SELECT par_StatoFatturaElettronica FROM paParcelle WHERE par_ID = " & id)
 	End Function
 
+	Private Shared Function NomeFile(parcella As Integer) As String
+		Return Valore("SELECT fae_NomeFile FROM FattureElettroniche WHERE fae_IDParcella = " & parcella)
+	End Function
+
 	Private Shared Function IdSdi(parcella As Integer) As Long
-		Dim nome As String = Valore("SELECT fae_NomeFile FROM FattureElettroniche WHERE fae_IDParcella = " & parcella)
+		Dim nome As String = NomeFile(parcella)
 		Return CLng(Mid(nome, InStr(nome, "$$$") + 3))
 	End Function
 
 	Private Shared Function FileFattura(parcella As Integer) As String
-		Return Path.Combine(WKRegistry.GetKeyValue("HKEY_LOCAL_MACHINE\SOFTWARE\PelsaFen\Contab98", "PathDati"),
-							"Parcelle XML/AutoFattureElettroniche/2026_F_V" & parcella, "IT09876543210_" & parcella & ".xml")
+		Return Path.Combine(CartellaParcelle, "AutoFattureElettroniche/2026_F_V" & parcella, "IT09876543210_" & parcella & ".xml")
 	End Function
 
 	''' <summary>The rows of the parcelle 9201, 9202, their client and the notary 2's credentials.</summary>
@@ -152,8 +155,7 @@ Public Class InvioFattureTests
 
 		For Each id In Parcelle
 			Assert.Equal(4, StatoParcella(id))
-			Dim nome As String = Valore("SELECT fae_NomeFile FROM FattureElettroniche WHERE fae_IDParcella = " & id)
-			Assert.Matches("^IT09876543210_" & id & "\.xml\$\$\$\d+$", nome)
+			Assert.Matches("^IT09876543210_" & id & "\.xml\$\$\$\d+$", NomeFile(id))
 			Dim contenuto As String = Valore("SELECT fae_XMLZip FROM FattureElettroniche WHERE fae_IDParcella = " & id)
 			Assert.Equal(File.ReadAllBytes(FileFattura(id)), Convert.FromBase64String(contenuto))
 			Assert.Equal(1L, CLng(Valore("SELECT COUNT(*) FROM FattureElettronicheStati JOIN FattureElettroniche ON fae_ID = fst_IDFatturaElettronica WHERE fst_Stato = 4 AND fae_IDParcella = " & id)))
@@ -191,10 +193,10 @@ Public Class InvioFattureTests
 
 	''' <summary>A mapped state, one that takes the state of the case it is grouped with (SdIConsegnatoPA as SdIAccettata) and the system error (0).</summary>
 	<Theory>
-	<InlineData("ElaborataPreliminareDaConvalidare", 9, 2)>
-	<InlineData("SdIConsegnatoPA", 7, 2)>
-	<InlineData("ErroreSistema", 0, 2)>
-	Public Sub CheckMappaGliStatiDellHub(stato As String, atteso As Integer, righeStato As Integer)
+	<InlineData("ElaborataPreliminareDaConvalidare", 9)>
+	<InlineData("SdIConsegnatoPA", 7)>
+	<InlineData("ErroreSistema", 0)>
+	Public Sub CheckMappaGliStatiDellHub(stato As String, atteso As Integer)
 		Prepara(True)
 		FatturaDaInviare().SendInvoices(" 9201")
 		Notifica(IdSdi(9201), "Stato=" & stato)
@@ -202,7 +204,7 @@ Public Class InvioFattureTests
 		Call New CFatturaElettronica().CheckInvoicesElaborazione(" 9201")
 
 		Assert.Equal(atteso, StatoParcella(9201))
-		Assert.Equal(CLng(righeStato), CLng(Valore("SELECT COUNT(*) FROM FattureElettronicheStati JOIN FattureElettroniche ON fae_ID = fst_IDFatturaElettronica WHERE fae_IDParcella = 9201")))
+		Assert.Equal(2L, CLng(Valore("SELECT COUNT(*) FROM FattureElettronicheStati JOIN FattureElettroniche ON fae_ID = fst_IDFatturaElettronica WHERE fae_IDParcella = 9201")))
 	End Sub
 
 	''' <summary>The hub answers Ko to a request without credentials; the program logs it and shows it (the message is closed here).</summary>
@@ -218,7 +220,7 @@ Public Class InvioFattureTests
 		End Using
 
 		Assert.Equal(3, StatoParcella(9201))
-		Assert.Equal("IT09876543210_9201.xml", Valore("SELECT fae_NomeFile FROM FattureElettroniche WHERE fae_IDParcella = 9201"))
+		Assert.Equal("IT09876543210_9201.xml", NomeFile(9201))
 		Assert.Contains(File.ReadAllLines(log).Skip(righeLog), Function(riga) riga.Contains("Sendinvoice: Result KO :Fattura 9201, del ") AndAlso riga.EndsWith(":Credenziali mancanti: CodiceCliente e PasswordServizi sono obbligatori."))
 	End Sub
 
