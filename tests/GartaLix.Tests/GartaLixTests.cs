@@ -1,11 +1,12 @@
 using System;
+using System.Collections.Generic;
 using System.IO;
 using System.Linq;
 using System.Windows.Forms;
 using System.Xml;
 using DevExpress.XtraPrinting.Preview;
 using DevExpress.XtraReports.UI;
-using GartaLix;
+using WKSystem.WKServicesLibrary;
 using Xunit;
 
 namespace GartaLix.Tests
@@ -20,19 +21,19 @@ namespace GartaLix.Tests
         private static readonly string Cartella = AppDomain.CurrentDomain.BaseDirectory;
         private static readonly string Breve = Path.Combine(Cartella, "Dati", "DichiarazioneBreve.xml");
 
-        private readonly System.Collections.Generic.List<string> m_cartelle = new System.Collections.Generic.List<string>();
+        private readonly List<string> _cartelle = new List<string>();
 
         private string NuovaCartella()
         {
             string cartella = Path.Combine(Path.GetTempPath(), "gartalix-" + Guid.NewGuid().ToString("N"));
             Directory.CreateDirectory(cartella);
-            m_cartelle.Add(cartella);
+            _cartelle.Add(cartella);
             return cartella;
         }
 
         public void Dispose()
         {
-            foreach (string cartella in m_cartelle)
+            foreach (string cartella in _cartelle)
                 Directory.Delete(cartella, true);
         }
 
@@ -46,7 +47,7 @@ namespace GartaLix.Tests
 
         private static string Log()
         {
-            string log = Path.Combine(Cartella, "WKSystem.log");
+            string log = Path.Combine(Cartella, WKLogService.NomeFileLog);
             return File.Exists(log) ? File.ReadAllText(log) : string.Empty;
         }
 
@@ -62,6 +63,14 @@ namespace GartaLix.Tests
             string file = Path.Combine(cartella, "DichiarazioneLunga.xml");
             doc.Save(file);
             return file;
+        }
+
+        /// <summary>La fornitura della dichiarazione breve, letta dal file di prova.</summary>
+        private static Fornitura FornituraBreve()
+        {
+            XmlDocument doc = new XmlDocument();
+            doc.Load(Breve);
+            return Fornitura.Deserialize(doc.DocumentElement.ChildNodes[1].ChildNodes[0].OuterXml);
         }
 
         /// <summary>
@@ -100,7 +109,7 @@ namespace GartaLix.Tests
             finally { timer.Stop(); timer.Dispose(); }
         }
 
-        private static System.Collections.Generic.IEnumerable<Control> Controlli(Control c)
+        private static IEnumerable<Control> Controlli(Control c)
         {
             foreach (Control figlio in c.Controls)
             {
@@ -110,13 +119,13 @@ namespace GartaLix.Tests
         }
 
         [Fact]
-        public void NumPagine_ContaLePagineDelModello()
+        public void NumPagineContaLePagineDelModello()
         {
             Assert.Equal(26, new WKSNDichiarazione().NumPagine(Breve));
         }
 
         [Fact]
-        public void NumPagine_FileMancante_DaZeroEScriveIlLog()
+        public void NumPagineFileMancanteDaZeroEScriveIlLog()
         {
             string mancante = Path.Combine(NuovaCartella(), "nessuna.xml");
             Assert.Equal(0, new WKSNDichiarazione().NumPagine(mancante));
@@ -124,7 +133,7 @@ namespace GartaLix.Tests
         }
 
         [Fact]
-        public void GeneraPdf_IlBottonePdfDellAnteprimaScriveTutteLePagine()
+        public void GeneraPdfIlBottonePdfDellAnteprimaScriveTutteLePagine()
         {
             string pdf = Path.Combine(NuovaCartella(), "Successione.pdf");
             SalvaDallAnteprima(pdf, () => new WKSNDichiarazione().GeneraPdf(Breve));
@@ -132,7 +141,7 @@ namespace GartaLix.Tests
         }
 
         [Fact]
-        public void AnteprimaPdf_MostraIlSoloQuadroRichiesto()
+        public void AnteprimaPdfMostraIlSoloQuadroRichiesto()
         {
             string pdf = Path.Combine(NuovaCartella(), "QuadroEA.pdf");
             SalvaDallAnteprima(pdf, () => new WKSNDichiarazione().AnteprimaPdf(Breve, 2));
@@ -140,7 +149,7 @@ namespace GartaLix.Tests
         }
 
         [Fact]
-        public void StampaReportSegmentato_DichiarazioneLungaInTedesco_UnisceIBlocchiDeuECancellaIFile()
+        public void StampaReportSegmentatoDichiarazioneLungaInTedescoUnisceIBlocchiDeuECancellaIFile()
         {
             string cartella = NuovaCartella();
             string lunga = DichiarazioneLunga(cartella);
@@ -154,12 +163,13 @@ namespace GartaLix.Tests
             Assert.Equal(56, PaginePdf(Path.Combine(cartella, "StampaSuccessione.pdf")));
             Assert.Empty(Directory.GetFiles(cartella, "Succ*-*.pdf"));
             // Oltre 51 pagine la lingua passa alla finestra di attesa: modelli deu, nessuno italiano.
-            Assert.Contains("\\modelli\\DichiarazioneSuccessione\\deu\\ModSucc_deu_Pag0019.jpg", Log().Substring(prima));
-            Assert.DoesNotContain("\\ModSucc_Pag", Log().Substring(prima));
+            string scritto = Log().Substring(prima);
+            Assert.Contains("\\modelli\\DichiarazioneSuccessione\\deu\\ModSucc_deu_Pag0019.jpg", scritto);
+            Assert.DoesNotContain("\\ModSucc_Pag", scritto);
         }
 
         [Fact]
-        public void StampaReportSegmentato_DichiarazioneBreveInTedesco_UsaIModelliDeu()
+        public void StampaReportSegmentatoDichiarazioneBreveInTedescoUsaIModelliDeu()
         {
             string pdf = Path.Combine(NuovaCartella(), "Tedesco.pdf");
             int prima = Log().Length;
@@ -169,11 +179,9 @@ namespace GartaLix.Tests
         }
 
         [Fact]
-        public void Fornitura_SerializeEDeserialize_RestituisconoLaStessaDichiarazione()
+        public void FornituraSerializeEDeserializeRestituisconoLaStessaDichiarazione()
         {
-            XmlDocument doc = new XmlDocument();
-            doc.Load(Breve);
-            Fornitura letta = Fornitura.Deserialize(doc.DocumentElement.ChildNodes[1].ChildNodes[0].OuterXml);
+            Fornitura letta = FornituraBreve();
             string scritta = letta.Serialize();
             Fornitura riletta = Fornitura.Deserialize(scritta);
             Assert.Equal("RSSMRA40A01H501D", riletta.Dichiarazione.Frontespizio.CodiceFiscaleDefunto);
@@ -190,11 +198,9 @@ namespace GartaLix.Tests
         }
 
         [Fact]
-        public void Quadri_StampanoICodiciDegliEnumerativi()
+        public void QuadriStampanoICodiciDegliEnumerativi()
         {
-            XmlDocument doc = new XmlDocument();
-            doc.Load(Breve);
-            Fornitura fornitura = Fornitura.Deserialize(doc.DocumentElement.ChildNodes[1].ChildNodes[0].OuterXml);
+            Fornitura fornitura = FornituraBreve();
 
             SRDatiGenerali generali = new SRDatiGenerali();
             generali.SetFields(fornitura);
@@ -208,20 +214,18 @@ namespace GartaLix.Tests
         }
 
         [Fact]
-        public void ValoreQuota_SeparaLeCifreDecimali()
+        public void ValoreQuotaSeparaLeCifreDecimali()
         {
             Assert.Equal("1234  5  6", PrintUtils.ValoreQuota("1234,56"));
             Assert.Equal(string.Empty, PrintUtils.ValoreQuota(string.Empty));
         }
 
         [Fact]
-        public void SetSubReports_NumeraLePagineDiOgniQuadro()
+        public void SetSubReportsNumeraLePagineDiOgniQuadro()
         {
-            XmlDocument doc = new XmlDocument();
-            doc.Load(Breve);
             ReportSuccessioni rep = new ReportSuccessioni();
             rep.bNumPagine = true;
-            rep.fornitura = Fornitura.Deserialize(doc.DocumentElement.ChildNodes[1].ChildNodes[0].OuterXml);
+            rep.fornitura = FornituraBreve();
             rep.SetSubReports();
             // Frontespizio, dati generali, un modulo per quadro; il quadro EA ne ha uno per modulo.
             Assert.Equal(new[] { 1, 2, 3, 4, 5, 6, 7 }, rep.m_wmarkspages.Take(7));
