@@ -1,6 +1,5 @@
 using System;
 using System.Collections.Generic;
-using System.Data;
 using System.IO;
 using System.Linq;
 using System.Reflection;
@@ -11,6 +10,7 @@ using SuiteNotaro.Olap;
 using WKSN_Library;
 using WKSystem.WKData;
 using Xunit;
+using static TorreTo.Tests.Comune;
 
 namespace TorreTo.Tests
 {
@@ -39,22 +39,6 @@ namespace TorreTo.Tests
                     Esegui(n, "INSERT INTO ntrConfigurazioni (cfg_CodConfig, cfg_Valore, cfg_IDRiferimento, cfg_IDModulo, cfg_IDSottoModulo) VALUES (?, ?, ?, ?, ?)", riga);
             }
             cartelle.Dispose();
-        }
-
-        private static WKConnection Apri(eWKProduct prodotto)
-        {
-            var conn = new WKConnection(prodotto);
-            conn.Connect();
-            return conn;
-        }
-
-        private static void Esegui(WKConnection conn, string sql, params object[] valori)
-        {
-            using (var cmd = new OleDbCommand(sql, conn.OleDbConnection))
-            {
-                foreach (object v in valori) cmd.Parameters.AddWithValue("?", v);
-                cmd.ExecuteNonQuery();
-            }
         }
 
         private static List<object[]> Righe(eWKProduct prodotto, string sql, params object[] valori)
@@ -135,12 +119,6 @@ namespace TorreTo.Tests
             oggetto.GetType().GetMethod(metodo, BindingFlags.Instance | BindingFlags.NonPublic | BindingFlags.Public).Invoke(oggetto, argomenti);
         }
 
-        private static void Avvia(params string[] args)
-        {
-            typeof(frmDettaglioPricing).Assembly.GetType("TorreTo.Program")
-                .GetMethod("Main", BindingFlags.Static | BindingFlags.NonPublic).Invoke(null, new object[] { args });
-        }
-
         private static object[] Costo(int anno, int idNotaio, string sede, int mese, string codice)
         {
             return Righe(eWKProduct.suite_notaro, "SELECT cca_Valore, cca_Percentuale, cca_DescrCostoASA FROM cdaCostiAnno WHERE cca_IDRiferimento = 9801 AND cca_Anno = ? " +
@@ -206,16 +184,15 @@ namespace TorreTo.Tests
         public void RiferimentoSenzaCodiceContabileSaltatoENelLog()
         {
             Prepara();
-            string fileLog = Path.Combine(WKSN_Reg.sn_PathMain, "CDG", "Logs", Environment.UserName + "_CDG.log");
-            Directory.CreateDirectory(Path.GetDirectoryName(fileLog));   // as the program's start does
-            int inizio = File.Exists(fileLog) ? File.ReadAllText(fileLog).Length : 0;
+            Directory.CreateDirectory(Path.GetDirectoryName(LogCdg));   // as the program's start does
+            int inizio = File.Exists(LogCdg) ? File.ReadAllText(LogCdg).Length : 0;
             using (var form = new frmCDGDBAnalisiCubi())
             using (var n = Apri(eWKProduct.suite_notaro))
                 Invoca(form, "CreaCosti", 0, 0, n, Anno - 2, false);
 
             Assert.Equal(0, Conta(eWKProduct.suite_notaro, "SELECT COUNT(*) FROM cdaCostiAnno WHERE cca_IDRiferimento = 9802"));
             Assert.True(Conta(eWKProduct.suite_notaro, "SELECT COUNT(*) FROM cdaCostiAnno WHERE cca_IDRiferimento = 9801") > 0);
-            string log = File.ReadAllText(fileLog).Substring(inizio);
+            string log = File.ReadAllText(LogCdg).Substring(inizio);
             int riga = log.IndexOf("IDAssociazione: 9802; IDNotaio: 0");
             Assert.True(riga >= 0);
             Assert.Contains("riepilogo elaborato: " + Environment.NewLine, log.Substring(riga));

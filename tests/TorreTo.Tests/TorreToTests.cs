@@ -1,5 +1,4 @@
 using System;
-using System.Collections;
 using System.Data;
 using System.IO;
 using System.Linq;
@@ -7,11 +6,11 @@ using System.Reflection;
 using DevExpress.XtraGrid;
 using NPOI.HSSF.UserModel;
 using NPOI.SS.UserModel;
-using SqlServerStandIn;
 using TorreTo;
 using WKSN_Library;
 using WKSystem.WKData;
 using Xunit;
+using static TorreTo.Tests.Comune;
 
 namespace TorreTo.Tests
 {
@@ -29,7 +28,7 @@ namespace TorreTo.Tests
 
         public void Dispose()
         {
-            using (var cdg = new WKConnection(eWKProduct.CdG))
+            using (var cdg = Apri(eWKProduct.CdG))
             {
                 Esegui(cdg, "DELETE FROM cdaPricing WHERE cpc_IDRiferimento IN (?, ?)", 9901, 9902);
                 Esegui(cdg, "DELETE FROM opRiferimenti WHERE rif_ID IN (?, ?)", 9901, 9902);
@@ -39,34 +38,16 @@ namespace TorreTo.Tests
             cartelle.Dispose();
         }
 
-        private static void Esegui(WKConnection conn, string sql, params object[] valori)
-        {
-            if (conn.State != ConnectionState.Open) conn.Connect();
-            using (var cmd = new OleDbCommand(sql, conn.OleDbConnection))
-            {
-                for (int i = 0; i < valori.Length; i++) cmd.Parameters.AddWithValue("@p" + i, valori[i]);
-                cmd.ExecuteNonQuery();
-            }
-        }
-
         private static object Campo(object oggetto, string nome)
         {
             return oggetto.GetType().GetField(nome, BindingFlags.Instance | BindingFlags.NonPublic).GetValue(oggetto);
         }
 
-        private static void Avvia(params string[] args)
-        {
-            typeof(frmDettaglioPricing).Assembly.GetType("TorreTo.Program")
-                .GetMethod("Main", BindingFlags.Static | BindingFlags.NonPublic).Invoke(null, new object[] { args });
-        }
-
         [Fact]
         public void PricingMostraGliScaglioniComeLiMappaEdEsportaLeRighe()
         {
-            using (var cdg = new WKConnection(eWKProduct.CdG))
+            using (var cdg = Apri(eWKProduct.CdG))
             {
-                Esegui(cdg, "DELETE FROM cdaPricing WHERE cpc_IDRiferimento IN (9901, 9902)");
-                Esegui(cdg, "DELETE FROM opRiferimenti WHERE rif_ID IN (9901, 9902)");
                 Esegui(cdg, "INSERT INTO opRiferimenti (rif_ID, rif_Descrizione) VALUES (9901, 'zz Studio Prova'), (9902, 'zz Notaio Prova')");
                 string ins = "INSERT INTO cdaPricing (cpc_IDRiferimento, cpc_Anno, cpc_DescrASA, cpc_CodSede, cpc_DescrSede, cpc_ValoreDa, cpc_ValoreA, cpc_ValorePricing, cpc_TotaleAtti) VALUES (?, 2024, ?, 'SEDE_ND', 'Nessuna sede', ?, ?, 100, 1)";
                 Esegui(cdg, ins, 9901, "Compravendite", 0, 0);
@@ -120,8 +101,7 @@ namespace TorreTo.Tests
                          "<property name=\"FieldName\">[Measures].[Onorari Incassati]</property></x>", File.ReadAllText(Path.Combine(cartella, "Ricavi.xml")));
             Assert.Equal(vecchio, File.ReadAllText(Path.Combine(cartella, "standard_Ricavi.xml")));
             Assert.Equal(giaFatto, File.ReadAllText(Path.Combine(cartella, "Fatto.xml")));
-            string log = Path.Combine(PathMain, "CDG", "Logs", Environment.UserName + "_CDG.log");
-            Assert.Contains("INIZIO elaborazione parametro: /xml_mod " + radice, File.ReadAllText(log));
+            Assert.Contains("INIZIO elaborazione parametro: /xml_mod " + radice, File.ReadAllText(LogCdg));
         }
 
         [Fact]

@@ -1,11 +1,10 @@
 using System;
 using System.Collections;
-using System.Data;
 using System.Linq;
-using SqlServerStandIn;
 using WKSN_Library;
 using WKSystem.WKData;
 using Xunit;
+using static TorreTo.Tests.Comune;
 
 namespace TorreTo.Tests
 {
@@ -15,7 +14,7 @@ namespace TorreTo.Tests
     {
         public void Dispose()
         {
-            using (var conn = Notaro())
+            using (var conn = Apri(eWKProduct.suite_notaro))
             {
                 Esegui(conn, "DELETE FROM opNotai WHERE not_ID IN (?, ?)", 9911, 9912);
                 Esegui(conn, "DELETE FROM opRiferimenti WHERE rif_ID IN (?, ?)", 9901, 9902);
@@ -24,26 +23,10 @@ namespace TorreTo.Tests
             }
         }
 
-        private static WKConnection Notaro()
-        {
-            var conn = new WKConnection(eWKProduct.suite_notaro);
-            conn.Connect();
-            return conn;
-        }
-
-        private static void Esegui(WKConnection conn, string sql, params object[] valori)
-        {
-            using (var cmd = new OleDbCommand(sql, conn.OleDbConnection))
-            {
-                foreach (object v in valori) cmd.Parameters.AddWithValue("?", v);
-                cmd.ExecuteNonQuery();
-            }
-        }
-
         [Fact]
         public void ConfigurazioneScrittaAggiornataECancellata()
         {
-            using (var conn = Notaro())
+            using (var conn = Apri(eWKProduct.suite_notaro))
             {
                 WKSN_LibQuery.DeleteInConfigurazione(conn, 0, 0, 0, "", "ZZ_PROVA_TORRETO");
                 Assert.Equal("", WKSN_LibQuery.GetValoreConfigurazione(conn, 0, 0, 0, "ZZ_PROVA_TORRETO"));
@@ -57,17 +40,14 @@ namespace TorreTo.Tests
                 WKSN_LibQuery.DeleteInConfigurazione(conn, 0, 0, 0, "qualsiasi", "ZZ_PROVA_TORRETO");
                 Assert.Equal("", WKSN_LibQuery.GetValoreConfigurazione(conn, 0, 0, 0, "ZZ_PROVA_TORRETO"));
                 Assert.Equal("altro riferimento", WKSN_LibQuery.GetValoreConfigurazione(conn, 7, 0, 0, "ZZ_PROVA_TORRETO"));
-                WKSN_LibQuery.DeleteInConfigurazione(conn, 7, 0, 0, "", "ZZ_PROVA_TORRETO");
             }
         }
 
         [Fact]
         public void RiferimentiVisibiliConINotaiEICodiciContabili()
         {
-            using (var conn = Notaro())
+            using (var conn = Apri(eWKProduct.suite_notaro))
             {
-                Esegui(conn, "DELETE FROM opNotai WHERE not_ID IN (9911, 9912)");
-                Esegui(conn, "DELETE FROM opRiferimenti WHERE rif_ID IN (9901, 9902)");
                 Esegui(conn, "INSERT INTO opRiferimenti (rif_ID, rif_Descrizione, rif_Visibile, rif_CodContab) VALUES (9901, 'zz Studio', 1, 'CT99'), (9902, 'zz Nascosto', 0, NULL)");
                 Esegui(conn, "INSERT INTO opNotai (not_ID, not_Cognome, not_Nome, not_IDRiferimento, not_CodContab) VALUES (9911, 'Rossi', 'Mario', 9901, 'NT11'), (9912, 'Verdi', 'Anna', 9901, NULL)");
 
