@@ -1,4 +1,3 @@
-using System;
 using System.Collections.Generic;
 using System.IO;
 using System.IO.Compression;
@@ -61,23 +60,6 @@ namespace WKSearch.Tests
             foreach (int p in posizioni) pdf.Append(p.ToString("D10")).Append(" 00000 n \n");
             pdf.Append("trailer\n<< /Size ").Append(oggetti.Length + 1).Append(" /Root 1 0 R >>\nstartxref\n").Append(xref).Append("\n%%EOF\n");
             File.WriteAllBytes(file, Encoding.ASCII.GetBytes(pdf.ToString()));
-        }
-
-        /// <summary>A shell link whose LinkInfo holds the local path of target.</summary>
-        public static void Lnk(string file, string target)
-        {
-            byte[] percorso = Encoding.Default.GetBytes(target + "\0");
-            byte[] volume = { 0x11, 0, 0, 0, 3, 0, 0, 0, 0, 0, 0, 0, 0x10, 0, 0, 0, 0 };
-            int basePath = 0x1C + volume.Length, suffisso = basePath + percorso.Length;
-            MemoryStream ms = new MemoryStream();
-            BinaryWriter w = new BinaryWriter(ms);
-            w.Write(0x4C);
-            w.Write(new Guid("00021401-0000-0000-c000-000000000046").ToByteArray());
-            w.Write(0x2);
-            w.Write(new byte[0x4C - 24]);
-            w.Write(suffisso + 1); w.Write(0x1C); w.Write(1); w.Write(0x1C); w.Write(basePath); w.Write(0); w.Write(suffisso);
-            w.Write(volume); w.Write(percorso); w.Write((byte)0);
-            File.WriteAllBytes(file, ms.ToArray());
         }
     }
 }

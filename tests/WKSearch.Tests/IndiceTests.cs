@@ -25,7 +25,10 @@ namespace WKSearch.Tests
     {
         private const string ChiaveUtente = @"SOFTWARE\PelsaFen\Notaro98";
         private const string CampiCoda = "IDFile, PathFile, PathOld, GuidDoc, Operation, typeDoc, Instance, IDStudio, DBName, DBServer, Description";
-        private readonly string _locale = Path.Combine(Path.GetTempPath(), "wksearch-" + System.Guid.NewGuid().ToString("N"));
+        private const string GuidPratica = "bbbbbbbb-0000-0000-0000-000000000077";
+        private static readonly string[] NomiTrigger = { "TestIns", "TestUpd", "TestDel" };
+        private static readonly string MostraTrigger = "SHOW TRIGGERS WHERE `Trigger` IN ('" + string.Join("', '", NomiTrigger) + "')";
+        private readonly string _locale = Path.Combine(Path.GetTempPath(), "wksearch-" + Guid.NewGuid().ToString("N"));
         private readonly string _documenti;
         private readonly WKConnection _conn = new WKConnection(eWKProduct.SuiteNotaro);
         private readonly string _config = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BusinessPortalConfig.xml");
@@ -50,15 +53,13 @@ namespace WKSearch.Tests
             _configTrovato = File.Exists(_config) ? File.ReadAllBytes(_config) : null;
             File.Copy(Path.Combine(Radice(), "003_LuceneUI", "src", "BusinessPortalConfig.xml"), _config, true);
             _conn.Connect();
-            WKDR trigger = _conn.OpenDR("SHOW TRIGGERS WHERE `Trigger` IN ('TestIns', 'TestUpd', 'TestDel')");
+            WKDR trigger = _conn.OpenDR(MostraTrigger);
             while (!trigger.eof()) _trigger.Add(_conn.OpenDR("SHOW CREATE TRIGGER " + trigger.Field("Trigger")).Field("SQL Original Statement").ToString());
             using (OleDbCommand cmd = new OleDbCommand("SELECT " + CampiCoda + " FROM FileToIndex", _conn.OleDbConnection))
             using (OleDbDataReader dr = cmd.ExecuteReader())
                 while (dr.Read()) { object[] riga = new object[dr.FieldCount]; dr.GetValues(riga); _coda.Add(riga); }
-            Esegui("DROP TRIGGER IF EXISTS TestIns"); Esegui("DROP TRIGGER IF EXISTS TestUpd"); Esegui("DROP TRIGGER IF EXISTS TestDel");
-            Esegui("DELETE FROM gdoDocumentHeader WHERE doc_ID BETWEEN 99100 AND 99199");
-            Esegui("DELETE FROM prPratiche WHERE oasreGUID = 'bbbbbbbb-0000-0000-0000-000000000077'");
-            Esegui("INSERT INTO prPratiche (oasreGUID, pra_ID) VALUES ('bbbbbbbb-0000-0000-0000-000000000077', 77)");
+            TogliTriggerERighe();
+            Esegui("INSERT INTO prPratiche (oasreGUID, pra_ID) VALUES ('" + GuidPratica + "', 77)");
         }
 
         public void Dispose()
@@ -69,10 +70,8 @@ namespace WKSearch.Tests
             foreach (string chiave in _chiaviNuove) Registry.CurrentUser.DeleteSubKey(chiave, false);
             try { Directory.Delete(_locale, true); } catch (IOException) { }
             if (Directory.Exists(_pratiche)) Directory.Delete(_pratiche, true);
-            Esegui("DROP TRIGGER IF EXISTS TestIns"); Esegui("DROP TRIGGER IF EXISTS TestUpd"); Esegui("DROP TRIGGER IF EXISTS TestDel");
+            TogliTriggerERighe();
             foreach (string definizione in _trigger) Esegui(definizione);
-            Esegui("DELETE FROM gdoDocumentHeader WHERE doc_ID BETWEEN 99100 AND 99199");
-            Esegui("DELETE FROM prPratiche WHERE oasreGUID = 'bbbbbbbb-0000-0000-0000-000000000077'");
             Esegui("DELETE FROM FileToIndex");
             foreach (object[] riga in _coda) Esegui("INSERT INTO FileToIndex (" + CampiCoda + ") VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", riga);
             _conn.Dispose();
@@ -85,26 +84,30 @@ namespace WKSearch.Tests
             return d.FullName;
         }
 
-        private int Esegui(string sql, params object[] valori)
+        private void Esegui(string sql, params object[] valori)
         {
             using (OleDbCommand cmd = new OleDbCommand(sql, _conn.OleDbConnection))
             {
                 foreach (object v in valori) cmd.Parameters.AddWithValue("?", v);
-                return cmd.ExecuteNonQuery();
+                cmd.ExecuteNonQuery();
             }
         }
 
-        private static string Guid(int id) { return "99100000-0000-0000-0000-" + id.ToString("D12"); }
+        /// <summary>Drops the queue's triggers and the rows of the tests' documents and pratica.</summary>
+        private void TogliTriggerERighe()
+        {
+            foreach (string nome in NomiTrigger) Esegui("DROP TRIGGER IF EXISTS " + nome);
+            Esegui("DELETE FROM gdoDocumentHeader WHERE doc_ID BETWEEN 99100 AND 99199");
+            Esegui("DELETE FROM prPratiche WHERE oasreGUID = '" + GuidPratica + "'");
+        }
+
+        private static string GuidDoc(int id) { return "99100000-0000-0000-0000-" + id.ToString("D12"); }
 
         /// <summary>A row of gdoDocumentHeader for the file name in the test's folder.</summary>
         private void Riga(int id, string nome, string descrizione, string pratica = null, string dbDocGuid = null)
         {
-            using (OleDbCommand cmd = new OleDbCommand("INSERT INTO gdoDocumentHeader (doc_ID, doc_InstanceGUID, oasreGUID, doc_IDTypology, doc_Path, doc_Name, doc_Description, doc_DBDOCGUID) VALUES (?, ?, ?, 1, ?, ?, ?, ?)", _conn.OleDbConnection))
-            {
-                foreach (object v in new object[] { id, (object)pratica ?? DBNull.Value, Guid(id), _documenti, nome, descrizione, (object)dbDocGuid ?? DBNull.Value })
-                    cmd.Parameters.AddWithValue("?", v);
-                cmd.ExecuteNonQuery();
-            }
+            Esegui("INSERT INTO gdoDocumentHeader (doc_ID, doc_InstanceGUID, oasreGUID, doc_IDTypology, doc_Path, doc_Name, doc_Description, doc_DBDOCGUID) VALUES (?, ?, ?, 1, ?, ?, ?, ?)",
+                id, (object)pratica ?? DBNull.Value, GuidDoc(id), _documenti, nome, descrizione, (object)dbDocGuid ?? DBNull.Value);
         }
 
         private void QuattroDocumenti()
@@ -113,8 +116,8 @@ namespace WKSearch.Tests
             Documenti.Pdf(Path.Combine(_documenti, "rogito.pdf"), "Atto di compravendita immobile in Milano");
             Documenti.Rtf(Path.Combine(_documenti, "verbale.rtf"), "Verbale di assemblea condominiale straordinaria");
             Documenti.Docx(Path.Combine(_documenti, "procura.docx"), "Procura speciale a vendere il terreno agricolo");
-            Riga(99101, "nota.txt", "Promemoria mutuo", "bbbbbbbb-0000-0000-0000-000000000077");
-            Riga(99102, "rogito.pdf", "Rogito compravendita", "bbbbbbbb-0000-0000-0000-000000000077");
+            Riga(99101, "nota.txt", "Promemoria mutuo", GuidPratica);
+            Riga(99102, "rogito.pdf", "Rogito compravendita", GuidPratica);
             Riga(99103, "verbale.rtf", "Verbale assemblea");
             Riga(99104, "procura.docx", "Procura speciale");
         }
@@ -165,14 +168,14 @@ namespace WKSearch.Tests
             QuattroDocumenti();
             Documenti.Txt(Path.Combine(_documenti, "altrove.txt"), "Documento ippogrifo di un altro archivio");
             Riga(99105, "altrove.txt", "Altrove", null, "cccccccc-0000-0000-0000-000000000001");
-            new GestioneFileToIndex().InserisciFTI("vecchio.txt", "", Guid(99199), "1", "1", "", "", "", "", "Vecchia");
+            new GestioneFileToIndex().InserisciFTI("vecchio.txt", "", GuidDoc(99199), "1", "1", "", "", "", "", "Vecchia");
             File.WriteAllText(_config, "<WKExplorer></WKExplorer>");
 
             Avvia("I");
 
             Assert.Contains("WKSN_Base;WKSN_Library.InfoIndice", File.ReadAllText(_config));
             Assert.Equal(0, InCoda());
-            Assert.Equal(3, _conn.OpenDR("SHOW TRIGGERS WHERE `Trigger` IN ('TestIns', 'TestUpd', 'TestDel')").Count());
+            Assert.Equal(3, _conn.OpenDR(MostraTrigger).Count());
             Assert.Equal(new[] { "nota.txt" }, Nomi(Cerca(enSearchCriteria.AllWords, "mutuo ipotecario")));
             Assert.Equal(new[] { "rogito.pdf" }, Nomi(Cerca(enSearchCriteria.AllWords, "compravendita Milano")));
             Assert.Equal(new[] { "verbale.rtf" }, Nomi(Cerca(enSearchCriteria.AllWords, "condominiale")));
@@ -206,7 +209,7 @@ namespace WKSearch.Tests
             WKDR coda = _conn.OpenDR("SELECT GuidDoc, Operation FROM FileToIndex WHERE GuidDoc LIKE '99100000-%' ORDER BY IDFile");
             List<string> operazioni = new List<string>();
             while (!coda.eof()) operazioni.Add(coda.Field("GuidDoc") + " " + coda.Field("Operation"));
-            Assert.Equal(new[] { Guid(99106) + " 1", Guid(99103) + " 3", Guid(99101) + " 2" }, operazioni);
+            Assert.Equal(new[] { GuidDoc(99106) + " 1", GuidDoc(99103) + " 3", GuidDoc(99101) + " 2" }, operazioni);
 
             Avvia("R");
 
@@ -220,14 +223,14 @@ namespace WKSearch.Tests
         public void LaCodaLeggeLaRigaCheInserisciFTIScrive()
         {
             GestioneFileToIndex coda = new GestioneFileToIndex();
-            coda.InserisciFTI(Path.Combine(_documenti, "nota.txt"), "", Guid(99107), "3", "2", "bbbbbbbb-0000-0000-0000-000000000077", "", "", "", "Nota");
+            coda.InserisciFTI(Path.Combine(_documenti, "nota.txt"), "", GuidDoc(99107), "3", "2", GuidPratica, "", "", "", "Nota");
 
-            FileToIndex riga = Assert.Single(coda.getFTI(), f => f.GuidDoc.ToString() == Guid(99107));
+            FileToIndex riga = Assert.Single(coda.getFTI(), f => f.GuidDoc.ToString() == GuidDoc(99107));
 
             Assert.Equal(TipoOperazione.Modifica, riga.Operation);
             Assert.Equal(2, riga.typeDoc);
             Assert.Equal("Nota", riga.Description);
-            Assert.Equal(new System.Guid("bbbbbbbb-0000-0000-0000-000000000077"), riga.Instance);
+            Assert.Equal(new Guid(GuidPratica), riga.Instance);
             Assert.Equal(1, coda.CancellaFTI(riga.IDFile));
         }
 
@@ -239,7 +242,7 @@ namespace WKSearch.Tests
             Documenti.Txt(Path.Combine(cartella, "lettera.txt"), "Lettera al catasto di Bergamo");
             // As 001 inserts it: no oasreGUID, doc_Path relative to PathPratiche.
             Esegui("INSERT INTO gdoDocumentHeader (doc_ID, doc_Description, doc_InstanceGUID, doc_IDTypology, doc_Name, doc_Path) VALUES (99110, '', ?, 2, 'lettera.txt', ?)",
-                "bbbbbbbb-0000-0000-0000-000000000077", cartella.Substring(PathPratiche.Length + 1));
+                GuidPratica, cartella.Substring(PathPratiche.Length + 1));
 
             Avvia("R");
 
@@ -252,9 +255,9 @@ namespace WKSearch.Tests
         {
             GestioneFileToIndex coda = new GestioneFileToIndex();
             coda.InserisciFTI(Path.Combine(_documenti, "nota.txt"), "", "", "1", "2", "", "", "", "", "Senza GUID");
-            coda.InserisciFTI(Path.Combine(_documenti, "nota.txt"), "", Guid(99107), "1", "2", "", "", "", "", "Nota");
+            coda.InserisciFTI(Path.Combine(_documenti, "nota.txt"), "", GuidDoc(99107), "1", "2", "", "", "", "", "Nota");
 
-            Assert.Single(coda.getFTI(), f => f.GuidDoc.ToString() == Guid(99107));
+            Assert.Single(coda.getFTI(), f => f.GuidDoc.ToString() == GuidDoc(99107));
         }
 
         [Fact]
@@ -282,7 +285,7 @@ namespace WKSearch.Tests
             Documenti.Eml(Path.Combine(_documenti, "mail.eml"), "Visura", "Visura del fabbricato di Pavia");
             Documenti.Mht(Path.Combine(_documenti, "pagina.mht"), "Costituzione di usufrutto &amp; nuda propriet&agrave;");
             Documenti.Txt(Path.Combine(_locale, "successione.txt"), "Dichiarazione di successione del signor Neri");
-            Documenti.Lnk(Path.Combine(_documenti, "collegamento.lnk"), Path.Combine(_locale, "successione.txt"));
+            Collegamento.Scrivi(Path.Combine(_documenti, "collegamento.lnk"), Path.Combine(_locale, "successione.txt"));
             Documenti.Rtf(Path.Combine(_documenti, "vecchio.doc"), "Atto di donazione");
             Riga(99106, "mail.eml", "Mail");
             Riga(99107, "pagina.mht", "Pagina");
