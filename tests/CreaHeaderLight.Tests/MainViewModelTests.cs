@@ -3,7 +3,6 @@ using System.Collections.Concurrent;
 using System.Collections.Generic;
 using System.IO;
 using System.Linq;
-using System.Text;
 using System.Threading.Tasks;
 using CreaHeader_Light.EventAggregator.Messages;
 using CreaHeader_Light.Tools;
@@ -13,6 +12,7 @@ using Serilog;
 using Serilog.Core;
 using Serilog.Events;
 using SqlServerStandIn;
+using WKSearch.Tests;
 using Xunit;
 
 namespace CreaHeaderLight.Tests
@@ -27,14 +27,14 @@ namespace CreaHeaderLight.Tests
         private static Action<string> _suLog;
         private readonly string _sfx = Guid.NewGuid().ToString("N").Substring(0, 8);
         private readonly int _id = new Random().Next(100000, 2000000000);
-        private readonly string _pathPratiche = RegistryManager.GetFileSystemValues("Notaro98").PathPratiche;
+        private static readonly string _pathPratiche = RegistryManager.GetFileSystemValues("Notaro98").PathPratiche;
         private readonly List<Guid> _pratiche = new List<Guid>();
         // What a run changes outside the test's own rows, put back by Dispose.
         private readonly Dictionary<string, object> _dateHeader = new[] { "DataHeader_Pratiche", "DataHeader_Persone" }
             .ToDictionary(c => c, c => Scalare("SELECT cfg_Valore FROM ntrConfigurazioni WHERE cfg_CodConfig = @p0", c));
         private static readonly string _logVecchio = Path.Combine(RegistryManager.GetOldCreaHeaderValues("Notaro98").PathMain, "EXE", "CreaHeader.log");
         private readonly string[] _righeLogVecchio = File.Exists(_logVecchio) ? File.ReadAllLines(_logVecchio) : null;
-        private readonly bool _contattiCera = Directory.Exists(Path.Combine(RegistryManager.GetFileSystemValues("Notaro98").PathPratiche, "Contatti"));
+        private readonly bool _contattiCera = Directory.Exists(Path.Combine(_pathPratiche, "Contatti"));
         private readonly object _contatore = Scalare("SELECT Contatore FROM Contatori WHERE Tabella = 'gdoDocumentHeader'");
 
         private class GancioLog : ILogEventSink
@@ -174,26 +174,6 @@ namespace CreaHeaderLight.Tests
             return "";
         }
 
-        /// <summary>A shell link (MS-SHLLINK) whose LinkInfo holds the target as local base path.</summary>
-        private static void ScriviLnk(string file, string destinazione)
-        {
-            byte[] basePath = Encoding.Default.GetBytes(destinazione + "\0");
-            var volumeId = new byte[] { 0x11, 0, 0, 0, 3, 0, 0, 0, 0, 0, 0, 0, 0x10, 0, 0, 0, 0 };
-            int linkInfoSize = 0x1C + volumeId.Length + basePath.Length + 1;
-            var b = new List<byte>();
-            b.AddRange(BitConverter.GetBytes(0x4C));
-            b.AddRange(new Guid("00021401-0000-0000-C000-000000000046").ToByteArray());
-            b.AddRange(BitConverter.GetBytes(0x2 | 0x80)); // HasLinkInfo, IsUnicode
-            b.AddRange(new byte[0x4C - 0x18]);
-            foreach (int v in new[] { linkInfoSize, 0x1C, 1, 0x1C, 0x1C + volumeId.Length, 0, linkInfoSize - 1 })
-                b.AddRange(BitConverter.GetBytes(v));
-            b.AddRange(volumeId);
-            b.AddRange(basePath);
-            b.Add(0); // CommonPathSuffix
-            b.AddRange(new byte[4]); // TerminalBlock
-            File.WriteAllBytes(file, b.ToArray());
-        }
-
         public void Dispose()
         {
             foreach (var guid in _pratiche)
@@ -232,7 +212,7 @@ namespace CreaHeaderLight.Tests
             Scrivi(cartella1, "lettera.BU");
             Scrivi(cartella1, ".nascosto");
             string destinazione = Scrivi(Path.Combine(_pathPratiche, "Archivio" + _sfx), "RICEVUTE/bonifico.pdf");
-            ScriviLnk(Path.Combine(cartella1, "bonifico.lnk"), destinazione);
+            Collegamento.Scrivi(Path.Combine(cartella1, "bonifico.lnk"), destinazione);
 
             var cambiato = File.GetLastWriteTime(Scrivi(cartella2, "cambiato.txt", "nuovo testo"));
             var uguale = File.GetLastWriteTime(Scrivi(cartella2, "uguale.txt"));
@@ -278,8 +258,7 @@ namespace CreaHeaderLight.Tests
         [Fact]
         public void PersoneLanciaIlVecchioCreaHeaderEScriveLaData()
         {
-            string log = _logVecchio;
-            int righe = File.Exists(log) ? File.ReadAllLines(log).Length : 0;
+            int righe = _righeLogVecchio?.Length ?? 0;
             var inizio = DateTime.Now.AddSeconds(-1);
             MainViewModel finestra = null;
             Exception errore = null;
@@ -291,7 +270,7 @@ namespace CreaHeaderLight.Tests
             Assert.Null(errore);
             Assert.Contains(messaggi, m => m.Header == "Persone: operazione avviata");
             Assert.DoesNotContain(messaggi, m => m.IsError && m.Description.Contains("Persone"));
-            Assert.EndsWith("CreaHeader /N", File.ReadAllLines(log).Skip(righe).Single());
+            Assert.EndsWith("CreaHeader /N", File.ReadAllLines(_logVecchio).Skip(righe).Single());
             Assert.True(Configurazione("DataHeader_Persone") >= inizio);
         }
 
