@@ -137,7 +137,7 @@ namespace CreaHeader_Light
                 int firstN = txtBox.Text.IndexOf("\n");
                 int secondN = txtBox.Text.IndexOf("\n", firstN + sizeToReduce + 1);
 
-                txtBox.Text = txtBox.Text.Substring(0, firstN + 1) + "................\n" + txtBox.Text.Substring(secondN + 1, sizeToReduce);
+                txtBox.Text = txtBox.Text.Substring(0, firstN + 1) + "................\n" + txtBox.Text.Substring(secondN + 1);
             }
         }
 
