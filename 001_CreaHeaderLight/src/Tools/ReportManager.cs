@@ -103,6 +103,8 @@ namespace CreaHeader_Light.Tools
 
             
             Console.WriteLine(_pathReportFileName);
+            try
+            {
             using (StreamWriter file = new StreamWriter(_pathReportFileName, true))
             {
                 for (int i = 0; i < count; i++)
@@ -125,8 +127,11 @@ namespace CreaHeader_Light.Tools
                         Console.WriteLine("NO DEQUEUE!!!!!!!!!!");
                 }
             }
-
+            }
+            finally
+            {
             _timerDequeue.Start();
+            }
         }
 
         private void LogMessageHandler(TextLoggerMessage message)
