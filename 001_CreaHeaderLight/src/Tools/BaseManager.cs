@@ -101,7 +101,7 @@ namespace CreaHeader_Light.Tools
                     }
 
                     var res = cmd.ExecuteScalar();
-                    result = res == null ? default : (T)res;
+                    result = res == null || res == System.DBNull.Value ? default : (T)res;
                 }
             }
 
@@ -129,7 +129,7 @@ namespace CreaHeader_Light.Tools
                 }
 
                 var res = cmd.ExecuteScalar();
-                result = res == null ? default : (T)res;
+                result = res == null || res == System.DBNull.Value ? default : (T)res;
             }
 
             return result;
