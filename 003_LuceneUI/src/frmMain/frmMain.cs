@@ -488,9 +488,9 @@ namespace LuceneUI.frmMain
                 this.Cursor = Cursors.Default;
             }
 
-            indicizzazioneFermata =mobjIndexer.StopProcessing;
+            indicizzazioneFermata =mobjIndexer?.StopProcessing == true;
 
-            if (!mobjIndexer.StopProcessing)
+            if (mobjIndexer?.StopProcessing == false)
             {
                 mobjIndexer.GestisciLista();
             }
