@@ -126,7 +126,7 @@ namespace TorreTo
             {
                 result = false;
                 Conn = new WKConnection(eWKProduct.suite_notaro_temporary);
-                WKLogService.WriteLog("frmCDGDBAnalisiCubi", "Initialize - Conn = " + Conn.DataSource + " " + Conn.Server + " connString = " + Conn.ConnectionString);
+                WKLogService.WriteLog("frmCDGDBAnalisiCubi", "Initialize - Conn = " + Conn.DataSource + " " + Conn.Server);
                 try
                 {
                     result = Conn.Connect();
@@ -624,6 +624,7 @@ namespace TorreTo
 
         private void backgroundWorker1_DoWork(object sender, DoWorkEventArgs e)
         {            
+            if (InvokeRequired) { Invoke(new DoWorkEventHandler(backgroundWorker1_DoWork), sender, e); return; }
             
             if (!this.SoloCubi)
             {//azioni da eseguire se modulo totale attivo

@@ -161,6 +161,8 @@ namespace TorreTo.Tests
         public void ScrpStoricoFaLAnnoScorsoESilenziosoLAnnoCorrente()
         {
             Prepara();
+            string log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, WKSystem.WKServicesLibrary.WKLogService.NomeFileLog);
+            int inizio = File.Exists(log) ? File.ReadAllText(log).Length : 0;
             using (var form = new frmCDGDBAnalisiCubi())
             {
                 form.InitializeContent();
@@ -169,6 +171,8 @@ namespace TorreTo.Tests
             }
             Assert.Equal(70.0, Costo(Anno - 1, 9811, "ZZRM", 6, "C.1")[0]);
             Assert.Equal(0, Conta(eWKProduct.suite_notaro, "SELECT COUNT(*) FROM cdaCostiAnno WHERE cca_IDRiferimento = 9801 AND cca_Anno <> ?", Anno - 1));
+            // The OLAP connection's opening is logged without its connection string.
+            Assert.DoesNotContain(new WKConnection(eWKProduct.suite_notaro_temporary).ConnectionString, File.ReadAllText(log).Substring(inizio));
 
             Avvia("/SCRP", "/silent");
 
