@@ -426,14 +426,12 @@ namespace WKSystem.WKServicesLibrary
 		}
 		/// <summary>
 		/// Returns PathMain, preferring the per-user key, then the WOW6432Node key, then the plain
-		/// machine key. The first test runs through ExistKeyValue, which applies redirection
-		/// itself. Once the machine key carries the marker, the marker is looked for in the
-		/// per-user copy, so this branch is taken only when both keys hold it.
+		/// machine key. The per-user key is taken whenever the machine key carries the marker.
 		/// </summary>
 		public static string GetPathMain()
 		{
 			string PathMain = "";
-			if (WKRegistry.ExistKeyValue(HLM_RegBaseN98, "***GoToHKCU"))
+			if (_VerificaReindirizzamentoHKCU(HLM_RegBaseN98))
 			{
 				PathMain = WKRegistry.GetKeyValue(HCU_RegBaseSN, "PathMain");
 			}
