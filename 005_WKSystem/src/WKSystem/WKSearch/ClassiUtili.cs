@@ -184,6 +184,7 @@ namespace WKSystem.WKSearch
                 WKConnection objCnn;
                 objCnn = new WKConnection(eWKProduct.DocsPaWeb);
                 objCnn.Connect();
+                using (objCnn)
                 using (OleDbCommand cmd = new OleDbCommand(pQry, objCnn.OleDbConnection))
                 {
                     foreach (OleDbParameter p in pCommand.Parameters)
