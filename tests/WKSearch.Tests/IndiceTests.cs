@@ -147,7 +147,6 @@ namespace WKSearch.Tests
         private static IndexFiles Indicizzatore()
         {
             IndexFiles indice = new IndexFiles();
-            indice.OnPercentCompleteChanged += (s, e, pc, n, msg) => { };
             indice.IndexLocation = new InfoIndice().GetPathIndice();
             indice.IdStudio = new InfoIndice().getAllWKConfig()[0].GUID;
             return indice;
@@ -194,6 +193,17 @@ namespace WKSearch.Tests
             Assert.True(indice.StartIndexing());
 
             Assert.Equal(1, indice.NumDocsIndexed);
+        }
+
+        [Fact]
+        public void IndicizzaAncheSenzaChiSeguaLAvanzamento()
+        {
+            QuattroDocumenti();
+            IndexFiles indice = Indicizzatore();
+
+            Assert.True(indice.StartIndexing());
+
+            Assert.Equal(4, indice.NumDocsIndexed);
         }
 
         [Fact]
@@ -273,6 +283,7 @@ namespace WKSearch.Tests
             Assert.Equal(new[] { "procura.docx", "rogito.pdf" }, Nomi(Cerca(enSearchCriteria.AnyWord, "Milano terreno")));
             Assert.Equal(new[] { "nota.txt", "verbale.rtf" }, Nomi(Cerca(enSearchCriteria.NoneOfWords, "Milano terreno")));
             Assert.Equal(new[] { "procura.docx" }, Nomi(Cerca(enSearchCriteria.AnyWord, "Milano terreno", "procura\n\n")));
+            Assert.Equal(new[] { "procura.docx" }, Nomi(Cerca(enSearchCriteria.AnyWord, "Milano terreno", "procura")));
             Assert.Equal(new[] { "verbale.rtf" }, Nomi(Cerca(enSearchCriteria.NoneOfWords, "terreno", "\n78\n")));
             Assert.Equal(new[] { "nota.txt", "rogito.pdf", "verbale.rtf" }, Nomi(Cerca(enSearchCriteria.NoneOfWords, "terreno", "\n77\n")));
         }

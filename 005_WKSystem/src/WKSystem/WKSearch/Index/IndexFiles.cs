@@ -477,7 +477,8 @@ namespace WKSystem.WKSearch.Index
             Lucene.Net.Store.Directory directory = Lucene.Net.Store.FSDirectory.Open(new DirectoryInfo(this.mstrIndexLocation));
             bool bOk = false;
             EventArgs args = new EventArgs();
-            this.OnPercentCompleteChangedEvent(this, args, 0, 0, "Calcolo cartelle da indicizzare...");
+            if (OnPercentCompleteChangedEvent != null)
+                this.OnPercentCompleteChangedEvent(this, args, 0, 0, "Calcolo cartelle da indicizzare...");
 
             IndexWriter writer;
 
@@ -536,7 +537,8 @@ namespace WKSystem.WKSearch.Index
 
                         this.IndexDocs(writer, DatabasePath, doc_InstanceGuid, oasreguid, typeDoc, IdStudio, dr.Field("doc_Path").ToString(), (int)dr.Field("doc_ID"), false, Descrizione, "");
 
-                        this.OnPercentCompleteChangedEvent(this, args, intPC, mlngNumDocsIndexed, "Indexing " + DatabasePath);
+                        if (OnPercentCompleteChangedEvent != null)
+                            this.OnPercentCompleteChangedEvent(this, args, intPC, mlngNumDocsIndexed, "Indexing " + DatabasePath);
 
                         int intTmpPC = 0;
                         if (numDocumenti > 0)
@@ -559,7 +561,8 @@ namespace WKSystem.WKSearch.Index
 
 
 
-                this.OnPercentCompleteChangedEvent(this, args, 100, mlngNumDocsIndexed, "Finishing up...");
+                if (OnPercentCompleteChangedEvent != null)
+                    this.OnPercentCompleteChangedEvent(this, args, 100, mlngNumDocsIndexed, "Finishing up...");
                 writer.ForceMerge(1);
                 writer.Dispose();
                 writer = null;
@@ -577,7 +580,8 @@ namespace WKSystem.WKSearch.Index
             Lucene.Net.Store.Directory directory = Lucene.Net.Store.FSDirectory.Open(new DirectoryInfo(this.mstrIndexLocation));
             bool bOk = false;
             EventArgs args = new EventArgs();
-            this.OnPercentCompleteChangedEvent(this, args, 0, 0, "Calcolo cartelle da indicizzazre...");
+            if (OnPercentCompleteChangedEvent != null)
+                this.OnPercentCompleteChangedEvent(this, args, 0, 0, "Calcolo cartelle da indicizzazre...");
 
             IndexWriter writer;
             WKSearchConfig Config = InfoIndice.getWKConfig(IdStudio);
@@ -640,7 +644,8 @@ namespace WKSystem.WKSearch.Index
                             {
                             }
 
-                            this.OnPercentCompleteChangedEvent(this, args, intPC, mlngNumDocsIndexed, "Indexing " + DatabasePath);
+                            if (OnPercentCompleteChangedEvent != null)
+                                this.OnPercentCompleteChangedEvent(this, args, intPC, mlngNumDocsIndexed, "Indexing " + DatabasePath);
                         }
                         int intTmpPC = 0;
                         if (numDocumenti > 0)
@@ -669,7 +674,8 @@ namespace WKSystem.WKSearch.Index
 
 
 
-                this.OnPercentCompleteChangedEvent(this, args, 100, mlngNumDocsIndexed, "Fatto...");
+                if (OnPercentCompleteChangedEvent != null)
+                    this.OnPercentCompleteChangedEvent(this, args, 100, mlngNumDocsIndexed, "Fatto...");
 
                 DateTime dtmEnd = DateTime.Now;
                 mtsTotalTime = dtmEnd.Subtract(dtmStart);

@@ -288,7 +288,7 @@ namespace WKSystem.WKSearch.Search
                                 // The filter lines are parsed once per search, before the hit
                                 // loop. With exactly three lines, the second and third fill the
                                 // practice and archive lists; otherwise only the second line is
-                                // read.
+                                // read, when there is one.
                                 if (AdvancedFilter != string.Empty)
                                 {
                                     string[] dataAdvancedFilters = this.SplitStringByLineFeed(this.AdvancedFilter);
@@ -301,7 +301,7 @@ namespace WKSystem.WKSearch.Search
                                         }
                                         descrTipoRicercaDocAvanzata = dataAdvancedFilters[2];
                                     }
-                                    else
+                                    else if (dataAdvancedFilters.Length > 1)
                                     {
                                         if (dataAdvancedFilters[1] != string.Empty)
                                         {
