@@ -558,7 +558,7 @@ namespace GartaLix {
         }
         
         [System.Xml.Serialization.XmlIgnoreAttribute()]
-        public bool EstremiDonazionePrecedenteFieldSpecified {
+        public bool EstremiDonazionePrecedenteSpecified {
             get {
                 return this.estremiDonazionePrecedenteFieldSpecified;
             }
@@ -795,7 +795,7 @@ namespace GartaLix {
         }
         
         [System.Xml.Serialization.XmlArrayAttribute(Order=1)]
-        [System.Xml.Serialization.XmlArrayItemAttribute("ImmobileContiguo", IsNullable=false)]
+        [System.Xml.Serialization.XmlArrayItemAttribute("ImmobilePrincipale", IsNullable=false)]
         public System.Collections.Generic.List<Dichiarazione_SUC_TypeQuadroEHModuloImmobilePrincipale> SezioneII_AgevPrimaCasa {
             get {
                 return this.sezioneII_AgevPrimaCasaField;

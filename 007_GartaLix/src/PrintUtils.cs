@@ -17,10 +17,11 @@ namespace GartaLix
         public static string ValoreQuota(string pValore)
         {
             string retVal = string.Empty;
-            if (pValore != string.Empty)
+            if (!string.IsNullOrEmpty(pValore))
             {
                 string[] tmpRet = pValore.Split(',');
-                retVal = string.Format("{0}  {1}  {2}", tmpRet[0], tmpRet[1][0], tmpRet[1][1]);
+                string decimali = (tmpRet.Length > 1 ? tmpRet[1] : "").PadRight(2, '0');
+                retVal = string.Format("{0}  {1}  {2}", tmpRet[0], decimali[0], decimali[1]);
             }
 
             return retVal;

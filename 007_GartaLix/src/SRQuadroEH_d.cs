@@ -248,9 +248,9 @@ namespace GartaLix
 
                     MyEH = null;
                 }
-                catch (Exception)
+                catch (Exception exc)
                 {
-
+                    WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->SRQuadroEH_d->SetFields", "Errore composizione campi report: " + exc.Message);
                 }
             }
 

@@ -134,7 +134,7 @@ namespace GartaLix
                     WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->NumPagine", "Errore Calcolo NumPagine. " + e.Message);
                 }
                 rep.Dispose();
-                rep = null;
+                rep = new ReportSuccessioni();
                 WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->NumPagine", "FINE NumPagine");
             }
               objFornitura = null;
@@ -227,7 +227,7 @@ namespace GartaLix
                     WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "Errore Generazione PDF. " + e.Message);
                 }
                 rep.Dispose();
-                rep = null;
+                rep = new ReportSuccessioni();
                 emptySourceDS = null;
                 WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "FINE genera report");
             }
@@ -310,7 +310,7 @@ namespace GartaLix
                     WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "Errore Generazione PDF. " + e.Message);
                 }
                 rep.Dispose();
-                rep = null;
+                rep = new ReportSuccessioni();
                 emptySourceDS = null;
                 WKSystem.WKServicesLibrary.WKLogService.WriteLog("GartaLix->WKSNDichiarazione->GeneraPDF", "FINE genera report");
             }

@@ -121,7 +121,11 @@ namespace GartaLix.Tests
         [Fact]
         public void NumPagineContaLePagineDelModello()
         {
-            Assert.Equal(26, new WKSNDichiarazione().NumPagine(Breve));
+            WKSNDichiarazione dichiarazione = new WKSNDichiarazione();
+            Assert.Equal(26, dichiarazione.NumPagine(Breve));
+            // The same instance serves again after counting.
+            dichiarazione.LinguaModello = 1;
+            Assert.Equal(26, dichiarazione.NumPagine(Breve));
         }
 
         [Fact]
@@ -154,12 +158,26 @@ namespace GartaLix.Tests
             string cartella = NuovaCartella();
             string lunga = DichiarazioneLunga(cartella);
             int prima = Log().Length;
+            string messaggio = null;
+            Timer timer = new Timer { Interval = 300 };
+            timer.Tick += (s, e) =>
+            {
+                Form box = Application.OpenForms.Cast<Form>().FirstOrDefault(f => f.GetType().Name == "MessageBoxForm");
+                if (box == null) return;
+                messaggio = box.Text;
+                Controlli(box).OfType<Button>().First().PerformClick();
+            };
+            timer.Start();
             WKSNStampaReport.StampaReportSegmentato(lunga, 20, cartella, 1);
             while (Application.OpenForms.Count > 0)
             {
                 Application.DoEvents();
                 System.Threading.Thread.Sleep(50);
             }
+            timer.Stop();
+            timer.Dispose();
+            // Mono opens no document through Process.Start: the window says so, under its title, before it closes.
+            Assert.Equal("Successione Telematica - Stampa", messaggio);
             Assert.Equal(56, PaginePdf(Path.Combine(cartella, "StampaSuccessione.pdf")));
             Assert.Empty(Directory.GetFiles(cartella, "Succ*-*.pdf"));
             // Oltre 51 pagine la lingua passa alla finestra di attesa: modelli deu, nessuno italiano.
@@ -187,6 +205,11 @@ namespace GartaLix.Tests
             Assert.Equal("RSSMRA40A01H501D", riletta.Dichiarazione.Frontespizio.CodiceFiscaleDefunto);
             Assert.Equal(letta.Dichiarazione.QuadroEA.Length, riletta.Dichiarazione.QuadroEA.Length);
             Assert.Equal(scritta, riletta.Serialize());
+            // The further modules' main properties are read and written under their own name.
+            Assert.Equal("9", riletta.Dichiarazione.QuadroEH.Modulo[0].SezioneII_AgevPrimaCasa[0].DatiCatastali.Foglio);
+            // Riduzioni without the previous donation leaves its element out.
+            riletta.Dichiarazione.QuadroEH.PrimoModulo.SezioneIV_AltreAgevRiduz.Riduzioni.EstremiDonazionePrecedenteSpecified = false;
+            Assert.DoesNotContain("EstremiDonazionePrecedente", riletta.Serialize());
         }
 
         private static string Testo(XtraReport report, string nome)
@@ -218,6 +241,8 @@ namespace GartaLix.Tests
         {
             Assert.Equal("1234  5  6", PrintUtils.ValoreQuota("1234,56"));
             Assert.Equal(string.Empty, PrintUtils.ValoreQuota(string.Empty));
+            Assert.Equal("100  0  0", PrintUtils.ValoreQuota("100"));
+            Assert.Equal(string.Empty, PrintUtils.ValoreQuota(null));
         }
 
         [Fact]
