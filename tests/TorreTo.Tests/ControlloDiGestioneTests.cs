@@ -9,6 +9,7 @@ using SqlServerStandIn;
 using SuiteNotaro.Olap;
 using WKSN_Library;
 using WKSystem.WKData;
+using WKSystem.WKServicesLibrary;
 using Xunit;
 using static TorreTo.Tests.Comune;
 
@@ -161,7 +162,7 @@ namespace TorreTo.Tests
         public void ScrpStoricoFaLAnnoScorsoESilenziosoLAnnoCorrente()
         {
             Prepara();
-            string log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, WKSystem.WKServicesLibrary.WKLogService.NomeFileLog);
+            string log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, WKLogService.NomeFileLog);
             int inizio = File.Exists(log) ? File.ReadAllText(log).Length : 0;
             using (var form = new frmCDGDBAnalisiCubi())
             {
