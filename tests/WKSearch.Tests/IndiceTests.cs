@@ -122,15 +122,15 @@ namespace WKSearch.Tests
             Riga(99104, "procura.docx", "Procura speciale");
         }
 
-        /// <summary>Runs LuceneUI.exe with arg, as the README starts it: "I" until it ends, "R" until the queue of the test's rows is applied.</summary>
-        private void Avvia(string arg)
+        /// <summary>Runs LuceneUI.exe with arg, as the README starts it: "I" until it ends, "R" until the queue of the test's rows is applied (or while finché holds).</summary>
+        private void Avvia(string arg, Func<bool> finché = null)
         {
             ProcessStartInfo psi = new ProcessStartInfo("mono", "LuceneUI.exe " + arg) { WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory, UseShellExecute = false };
             psi.EnvironmentVariables["MONO_IOMAP"] = "all";
             using (Process p = Process.Start(psi))
             {
                 if (arg == "I") { Assert.True(p.WaitForExit(120000)); return; }
-                for (int i = 0; i < 120 && InCoda() > 0; i++) System.Threading.Thread.Sleep(500);
+                for (int i = 0; i < 120 && (finché ?? (() => InCoda() > 0))(); i++) System.Threading.Thread.Sleep(500);
                 p.Kill();
             }
         }
@@ -261,6 +261,41 @@ namespace WKSearch.Tests
         }
 
         [Fact]
+        public void LaCodaTieneLInserimentoDiUnFileNonAncoraPresenteEAccettaUnSoloNome()
+        {
+            Avvia("I");
+            string nome = Path.GetFileName(_locale) + ".txt";
+            string log = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logIndex.txt");
+            new GestioneFileToIndex().InserisciFTI(nome, "", GuidDoc(99111), "1", "2", "", "", "", "", "Lettera");
+            try
+            {
+                Avvia("R", () => !File.ReadAllText(log).Contains(nome + " .Guid:" + GuidDoc(99111) + " . File non trovato"));
+                Assert.Equal(1, InCoda());
+
+                Documenti.Txt(Path.Combine(PathPratiche, nome), "Lettera al catasto di Bergamo");
+                Avvia("R");
+                Assert.Equal(0, InCoda());
+                Assert.Equal(nome, Assert.Single(Cerca(enSearchCriteria.AllWords, "catasto Bergamo")).Description);
+            }
+            finally { File.Delete(Path.Combine(PathPratiche, nome)); }
+        }
+
+        [Fact]
+        public void UnaReindicizzazioneSaaSSenzaDatabaseLasciaLIndiceComEra()
+        {
+            QuattroDocumenti();
+            Avvia("I");
+            IndexFiles indice = Indicizzatore();
+            string server = new InfoIndice().getAllWKConfig()[0].DBServerOIS;
+
+            Assert.False(indice.StartIndexingSaaS(indice.IndexLocation, server, "indice_inesistente", "", "", indice.IdStudio, _documenti));
+            Assert.False(indice.StartIndexingSaaSDS(indice.IndexLocation, server, "indice_inesistente", "", "", indice.IdStudio, _documenti));
+
+            Assert.Contains("indice_inesistente", indice.Error);
+            Assert.Equal(new[] { "nota.txt" }, Nomi(Cerca(enSearchCriteria.AllWords, "mutuo ipotecario")));
+        }
+
+        [Fact]
         public void UnaRigaSenzaGuidNonFermaLaCodaDietroDiLei()
         {
             GestioneFileToIndex coda = new GestioneFileToIndex();
@@ -277,6 +312,9 @@ namespace WKSearch.Tests
             Avvia("I");
 
             Assert.Equal(new[] { "procura.docx" }, Nomi(Cerca(enSearchCriteria.AllWords, "procura terreno")));
+            Assert.Equal(new[] { "procura.docx" }, Nomi(Cerca(enSearchCriteria.AllWords, "procura  terreno ")));
+            Assert.Equal(new[] { "procura.docx", "rogito.pdf" }, Nomi(Cerca(enSearchCriteria.AnyWord, "Milano  terreno ")));
+            Assert.Equal(new[] { "nota.txt", "verbale.rtf" }, Nomi(Cerca(enSearchCriteria.NoneOfWords, "Milano  terreno ")));
             Assert.Empty(Cerca(enSearchCriteria.AllWords, "procura Milano"));
             Assert.Equal(new[] { "rogito.pdf" }, Nomi(Cerca(enSearchCriteria.ExactPhrase, "compravendita immobile")));
             Assert.Empty(Cerca(enSearchCriteria.ExactPhrase, "immobile compravendita"));

@@ -367,8 +367,9 @@ namespace WKSystem.WKSearch
             return iret;
         }
 
-        public void InserisciFTI(string path, string pathold, string guidDoc, string operation, string typedoc, string istance, string IdStudio, string dbname, string dbserver, string description)
+        public int InserisciFTI(string path, string pathold, string guidDoc, string operation, string typedoc, string istance, string IdStudio, string dbname, string dbserver, string description)
         {
+            int iret = 0;
             WKSearchConfig cfg = InfoIndice.getAllWKConfig()[0];
 
             string connectionString;
@@ -474,7 +475,7 @@ namespace WKSystem.WKSearch
 
                 try
                 {
-                    command.ExecuteNonQuery();
+                    iret = command.ExecuteNonQuery();
                 }
                 catch
                 {
@@ -485,6 +486,7 @@ namespace WKSystem.WKSearch
             }
             con.Dispose();
             con = null;
+            return iret;
         }
 
     }

@@ -427,7 +427,8 @@ namespace WKSystem.WKSearch.Index
                 }
                 nomefile = System.IO.Path.GetFileName(objFTI.PathFile);
                 cartellaFile = cartellaFile.Replace(nomefile, String.Empty);
-                cartellaFile = cartellaFile.Substring(0, cartellaFile.Length - 1);
+                cartellaFile = cartellaFile.Substring(0, Math.Max(cartellaFile.Length - 1, 0));
+                bool blnEseguita = true;
                 try
                 {
 
@@ -435,13 +436,13 @@ namespace WKSystem.WKSearch.Index
                     {
 
                         case TipoOperazione.Inserimento:
-                            this.addDocument(objFTI.PathFile, objFTI.GuidDoc, objFTI.typeDoc, objFTI.Instance, objFTI.IdStudio, cartellaFile, objFTI.iddoc, objFTI.Description, false);
+                            blnEseguita = this.addDocument(objFTI.PathFile, objFTI.GuidDoc, objFTI.typeDoc, objFTI.Instance, objFTI.IdStudio, cartellaFile, objFTI.iddoc, objFTI.Description, false);
                             break;
                         case TipoOperazione.Modifica:
-                            this.updateDocument(objFTI.PathOld, objFTI.PathFile, objFTI.GuidDoc, objFTI.typeDoc, objFTI.Instance, objFTI.IdStudio, cartellaFile, objFTI.iddoc, objFTI.Description, false);
+                            blnEseguita = this.updateDocument(objFTI.PathOld, objFTI.PathFile, objFTI.GuidDoc, objFTI.typeDoc, objFTI.Instance, objFTI.IdStudio, cartellaFile, objFTI.iddoc, objFTI.Description, false);
                             break;
                         case TipoOperazione.Cancella:
-                            this.removeDocument(objFTI.GuidDoc.ToString(), objFTI.IdStudio, false);
+                            blnEseguita = this.removeDocument(objFTI.GuidDoc.ToString(), objFTI.IdStudio, false);
                             break;
 
                     }
@@ -459,7 +460,8 @@ namespace WKSystem.WKSearch.Index
                     continue;
                 }
 
-                objGestisci.CancellaFTI(objFTI.IDFile);
+                if (blnEseguita)
+                    objGestisci.CancellaFTI(objFTI.IDFile);
             }
         }
 
@@ -735,9 +737,10 @@ namespace WKSystem.WKSearch.Index
             {
                 oCnn.Connect();
             }
-            catch
+            catch (Exception ex)
             {
                 bconnOk = false;
+                mstrError = ex.Message;
             }
 
             if (bconnOk)
@@ -805,6 +808,12 @@ namespace WKSystem.WKSearch.Index
             }
             oCnn.Dispose();
             oCnn = null;
+            if (!bconnOk)
+            {
+                // Senza database l'indice esistente resta com'era
+                writer.Rollback();
+                return false;
+            }
 
             if (OnPercentCompleteChangedEvent != null)
                 this.OnPercentCompleteChangedEvent(this, args, 100, mlngNumDocsIndexed, "Finishing up...");
@@ -868,9 +877,10 @@ namespace WKSystem.WKSearch.Index
             {
                 oCnn.Connect();
             }
-            catch
+            catch (Exception ex)
             {
                 bconnOk = false;
+                mstrError = ex.Message;
             }
             if (bconnOk)
             {
@@ -932,6 +942,12 @@ namespace WKSystem.WKSearch.Index
             }
             oCnn.Dispose();
             oCnn = null;
+            if (!bconnOk)
+            {
+                // Senza database l'indice esistente resta com'era
+                writer.Rollback();
+                return false;
+            }
             if (OnPercentCompleteChangedEvent != null)
                 this.OnPercentCompleteChangedEvent(this, args, 100, mlngNumDocsIndexed, "Finishing up...");
             writer.ForceMerge(1);

@@ -184,7 +184,7 @@ namespace WKSystem.WKSearch.Search
 
 
 
-                // The text is split on single spaces, and each piece is parsed on its own by the
+                // The text is split on spaces (no empty pieces), and each piece is parsed on its own by the
                 // analyzer. Criteria values not handled below leave the boolean query with no
                 // clauses, so nothing is found.
                 switch (SearchCriteria)
@@ -198,7 +198,7 @@ namespace WKSystem.WKSearch.Search
                         // every word is in its name. For "verbale consiglio", one group requires
                         // both terms in contents and the other both in name, and either group is
                         // enough.
-                        string[] strs = mstrSearchFor.Split(' ');
+                        string[] strs = mstrSearchFor.Split(new char[] { ' ' }, StringSplitOptions.RemoveEmptyEntries);
                         foreach (string str in strs)
                         {
                             bQueryContent.Add(queryParser.Parse(str), Occur.MUST);
@@ -223,7 +223,7 @@ namespace WKSystem.WKSearch.Search
                     case enSearchCriteria.ONE_WORD:         //SearchSomeOperators
                         string[] aSearchSplit;
 
-                        aSearchSplit = mstrSearchFor.Split(' ');
+                        aSearchSplit = mstrSearchFor.Split(new char[] { ' ' }, StringSplitOptions.RemoveEmptyEntries);
 
 
                         MultiFieldQueryParser parser = new MultiFieldQueryParser
@@ -249,7 +249,7 @@ namespace WKSystem.WKSearch.Search
 
                         bQueryMain.Add(wildcardQuery, Occur.SHOULD);
 
-                        string[] strssn = mstrSearchFor.Split(' ');
+                        string[] strssn = mstrSearchFor.Split(new char[] { ' ' }, StringSplitOptions.RemoveEmptyEntries);
                         foreach (string str in strssn)
                         {
                             // Each word is excluded from both name and contents, so "bozza"
